@@ -1,0 +1,54 @@
+Partial Class MDIParent1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CloseAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WindowsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CascadeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TileVerticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TileHorizontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents TSLJamTanggal As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuStrip As System.Windows.Forms.MenuStrip
+    Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MasterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CustomerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SupplierToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PegawaiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SatuanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TimerJam As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents GantiPasswordToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TransaksiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents POSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PenjualanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesOrderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesInvoiceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalesReturToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PembelianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OrderBeliToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PembelianToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReturBeliToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbinsert As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbcapslock As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbnumlock As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TimerKeyboardCheck As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents NamaUser As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents JabatanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItemBarangJasaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GudangToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KasBankToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TipeKendaraanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JenisKendaraanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

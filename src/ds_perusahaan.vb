@@ -1,0 +1,2 @@
+Partial Class ds_perusahaan
+End Class

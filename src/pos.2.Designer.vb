@@ -1,0 +1,4 @@
+Partial Class pos
+    Inherits System.Windows.Forms.Form
+
+End Class
