@@ -296,7 +296,7 @@ Partial Public Class lap_labarugi
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim adaUpdate As Boolean = False
-        For x = 0 To dtKSG.Rows.Count - 1
+        For x As Integer = 0 To dtKSG.Rows.Count - 1
             ' Only rows ticked as paid but still without a paid date get a receipt, so rows
             ' settled earlier are not receipted twice.
             If dtKSG(x)("lunas") = True And antiNullString(dtKSG(x)("tanggal_lunas")) = "" Then

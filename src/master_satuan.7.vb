@@ -101,7 +101,7 @@ Partial Public Class master_satuan
                     Exit Sub
                 End If
                 ComboBox2.Items.Add("SEMUA")
-                For x = 0 To dt.Rows.Count - 1
+                For x As Integer = 0 To dt.Rows.Count - 1
                     ComboBox2.Items.Add(dt(x).Item(0))
                 Next
                 ComboBox2.Text = "SEMUA"

@@ -795,9 +795,9 @@ Module module_update
 
                     cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\akuntansi\\cr_lap_kas_harian_bat.rpt','laporan_kas_harian_bat','2020-03-07 22:08:58',current_timestamp(),'15','1','0.000','0','1');"
 
-                    cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\history\cr_history_jual.rpt','history_beli_detail','2020-03-07 22:08:58',current_timestamp(),'15','1','0.000','0','1');"
+                    cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\history\\cr_history_jual.rpt','history_beli_detail','2020-03-07 22:08:58',current_timestamp(),'15','1','0.000','0','1');"
 
-                    cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\history\cr_history_jual.rpt','history_jual_detail','2020-03-07 22:08:58',current_timestamp(),'15','1','0.000','0','1');"
+                    cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\history\\cr_history_jual.rpt','history_jual_detail','2020-03-07 22:08:58',current_timestamp(),'15','1','0.000','0','1');"
 
                     cStringQuery += " insert into `m_satuan` (`nama_satuan`, `keterangan`, `waktu_input`, `waktu_edit`, `status`, `aktif`, `komisi`, `id_induk`, `default_pakai`) values('\\report\\stok\\cr_min_maxstok.rpt','daftar_minstok','2020-03-08 00:00:00','2020-03-08 17:29:03','15','1','0.000','0','1');"
 

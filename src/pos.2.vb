@@ -102,7 +102,7 @@ Partial Public Class pos
 
     Sub PerbaikiDGV()
 
-        For x = 0 To DataGridView1.Columns.Count - 1
+        For x As Integer = 0 To DataGridView1.Columns.Count - 1
             ' DisplayedCells sizes each column from the rows currently on screen only, so widths
             ' can change when scrolling.
             DataGridView1.Columns(x).AutoSizeMode = DataGridViewAutoSizeColumnMode.DisplayedCells
@@ -112,7 +112,7 @@ Partial Public Class pos
     End Sub
 
 
-    Private Sub TextBox4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles tbqty.KeyDown, tbharga.KeyDown, tbDiscQty.KeyDown, tbdiskonglobal.KeyDown, tbdiskon.KeyDown
+    Private Sub TextBox4_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles tbqty.KeyDown, tbharga.KeyDown, tbDiscQty.KeyDown, tbdiskonglobal.KeyDown, tbdiskon.KeyDown, cbsatuan.KeyDown
 
         ' Runs on every key in these boxes, not only Enter, so nothing can be typed until a
         ' customer name or code is present.

@@ -230,7 +230,7 @@ Partial Public Class pos
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub cbNamaCust_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbNamaCust.KeyDown
+    Private Sub cbNamaCust_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cbNamaCust.KeyDown, cbKodeCust.KeyDown
         If e.KeyData = Keys.Enter Then
             ' Enter copies the name selection to the code box and loads the customer.
             cbKodeCust.SelectedValue = cbNamaCust.SelectedValue

@@ -57,11 +57,6 @@ Partial Public Class transakiForm
 
     End Function
 
-    Private Function NilaiAngkaSql(ByVal nilai As Object) As String
-        ' Invariant culture keeps "." as the decimal separator in the SQL text whatever the
-        ' Windows locale is.
-        Return Convert.ToDecimal(nilai).ToString(CultureInfo.InvariantCulture)
-    End Function
 #End Region
 
 End Class

@@ -3,7 +3,7 @@ Partial Public Class transakiFormHotel
 
     Public DariMana As String '//salesinvoice, salesretur, buyretur, koreksistok, stokopname
     Public idEdit As Integer
-    Private dtPOSTransaksi As DataTable
+    Private dtPOSTransaksi As New DataTable
     Private idGudangVariabel As String
     Private dtPetugas As DataTable
     Private IdNotaCek As Integer
@@ -107,7 +107,7 @@ lanjutterjadi1:
 
     End Function
 
-    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
         SelesaiEditing_EndEdit_AcceptChange()
 
         If IsDBNull(DataGridView1.CurrentRow.Cells("checkout").Value) Then
@@ -182,7 +182,7 @@ cekKembali1:
         SelesaiEditing_EndEdit_AcceptChange()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         DataGridView1.EndEdit()
 
         Dim FormPanggil As New cariItem

@@ -69,7 +69,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim kode As New cariItem
         kode.Darimana = "customer"
         kode.ShowDialog()
@@ -82,7 +82,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub ComboBox1_selectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ComboBox1_selectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         MencariCustDariNamaCust()
     End Sub
 
@@ -197,7 +197,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub tbnamabarang_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub tbnamabarang_KeyDown(sender As Object, e As KeyEventArgs) Handles tbnamabarang.KeyDown
         ' dtItem1 is replaced on every key press, not only on Enter.
         dtItem1 = New DataTable
         If e.KeyData = Keys.Enter Then
@@ -404,7 +404,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs)
+    Private Sub TextBox6_TextChanged(sender As Object, e As EventArgs) Handles TextBox6.TextChanged
         Try
             diskonVar = tbnominalDiskon.Text
             HitungKembali()
@@ -416,16 +416,16 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton5_Click(sender As Object, e As EventArgs) Handles ToolStripButton5.Click
         Me.Close()
     End Sub
 
-    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton6_Click(sender As Object, e As EventArgs) Handles ToolStripButton6.Click
         DataGridView1.EndEdit()
         queriSimpanTransaksi()
     End Sub
 
-    Private Sub DataGridView1_DataError(sender As Object, e As DataGridViewDataErrorEventArgs)
+    Private Sub DataGridView1_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
         Try
 
         Catch ex As Exception
@@ -433,7 +433,7 @@ Partial Public Class transakiFormHotel
         End Try
     End Sub
 
-    Private Sub tbdiskonpersen_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub tbdiskonpersen_KeyDown(sender As Object, e As KeyEventArgs) Handles tbdiskonpersen.KeyDown
         Try
             diskonVar = tbnominalDiskon.Text
             HitungKembali()
@@ -442,7 +442,7 @@ Partial Public Class transakiFormHotel
         End Try
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton3_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         DataGridView1.EndEdit()
         Try
             Dim pesan As String
@@ -478,7 +478,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripButton2_Click(sender As Object, e As EventArgs) Handles ToolStripButton2.Click
 
 
         Dim ReportView As New ReportViewerForm
@@ -501,7 +501,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DataGridView1_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellDoubleClick
 
     End Sub
 
@@ -514,13 +514,13 @@ Partial Public Class transakiFormHotel
         hari = DateDiff(DateInterval.Day, Tanggal1, tanggal2)
         Return hari
     End Function
-    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs)
+    Private Sub DateTimePicker2_ValueChanged(sender As Object, e As EventArgs) Handles dtpTanggalIn.ValueChanged, dtpTanggalOut.ValueChanged
         ' Both dates are reduced to their date part before counting, so the time of day is
         ' ignored.
         Label9.Text = HitungTanggal(Format(Me.dtpTanggalIn.Value, "yyyy/MM/dd"), Format(Me.dtpTanggalOut.Value, "yyyy/MM/dd"))
     End Sub
 
-    Private Sub cbmarkup_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbmarkup_CheckedChanged(sender As Object, e As EventArgs) Handles cbmarkup.CheckedChanged
         If cbmarkup.Checked = True Then
             DataGridView1.Columns("harga_m").Visible = True
             DataGridView1.Columns("total_m").Visible = True
@@ -544,14 +544,14 @@ Partial Public Class transakiFormHotel
         End If
     End Sub
 
-    Private Sub rbDiscRp_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub rbDiscRp_CheckedChanged(sender As Object, e As EventArgs) Handles rbDiscRp.CheckedChanged
         ' Ignored until the first load finishes, so events raised while the form is set up do not
         ' change column settings.
         If isSelesaiLoadPertama = False Then Exit Sub
         UbahPersenGridview()
     End Sub
 
-    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+    Private Sub DataGridView1_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
         Try
 
         Catch ex As Exception
@@ -560,7 +560,7 @@ Partial Public Class transakiFormHotel
 
     End Sub
 
-    Private Sub cbCustomer_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub cbCustomer_CheckedChanged(sender As Object, e As EventArgs) Handles cbCustomer.CheckedChanged
         If cbCustomer.Checked Then
             Call LoadCust()
         End If
@@ -584,7 +584,7 @@ Partial Public Class transakiFormHotel
         TmpFrm.ShowDialog()
     End Sub
 
-    Private Sub ComboBox1_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub ComboBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles ComboBox1.KeyDown
         If e.KeyData = Keys.Enter Then
             MencariCustDariNamaCust()
         End If

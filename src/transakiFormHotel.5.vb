@@ -24,7 +24,7 @@ Partial Public Class transakiFormHotel
         End If
     End Sub
 
-    Private Sub TextBox2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub TextBox2_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
         ' KeyData also carries modifier keys, so Shift+Enter does not start a lookup.
         If e.KeyData = Keys.Enter Then
             MencariCustDariKodeCust()
@@ -70,7 +70,7 @@ Partial Public Class transakiFormHotel
         End If
     End Sub
 
-    Private Sub DataGridView1_MouseClick(sender As Object, e As MouseEventArgs)
+    Private Sub DataGridView1_MouseClick(sender As Object, e As MouseEventArgs) Handles DataGridView1.MouseClick
         If e.Button = Windows.Forms.MouseButtons.Right Then
             Me.ContextMenuStrip1.Show(DirectCast(sender, Control), e.Location)
         End If

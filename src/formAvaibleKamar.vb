@@ -1,0 +1,32 @@
+Public Class formAvaibleKamar
+
+    Private Sub formAvaibleKamar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        UbahProfileForm(Me)
+        dtpMasuk.Value = Date.Today
+        dtpKeluar.Value = Date.Today.AddDays(1)
+        LoadKamarKosong()
+    End Sub
+
+    Private Sub btCari_Click(sender As Object, e As EventArgs) Handles btCari.Click
+        LoadKamarKosong()
+    End Sub
+
+    ''' <summary>
+    ''' Active rooms (status 16) with no booking that is not checked out and overlaps the range, by
+    ''' the rule of transakiFormHotel.CekApakahAdaJadwal: a stay leaving on the in date or arriving
+    ''' on the out date does not block.
+    ''' </summary>
+    Sub LoadKamarKosong()
+        Dim SqL As String = "select nama_satuan from m_satuan where status=16 and aktif=1 and not exists" _
+            & " (select idrec from transaksi_detail where selesai_checkout=0 and idbarang=m_satuan.idrec" _
+            & " and tanggal_in < @keluar and tanggal_out > @masuk) order by nama_satuan"
+        Using con As New MySql.Data.MySqlClient.MySqlConnection(String.Format("server={0}; user id={1}; password={2}; database={3};port={4};", addressDB, userDB, PassDB, NamaDB, PortDB))
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(SqL, con)
+            cmd.Parameters.AddWithValue("@masuk", dtpMasuk.Value.Date)
+            cmd.Parameters.AddWithValue("@keluar", dtpKeluar.Value.Date)
+            Dim dt As New DataTable
+            Call New MySql.Data.MySqlClient.MySqlDataAdapter(cmd).Fill(dt)
+            DataGridView1.DataSource = dt
+        End Using
+    End Sub
+End Class
