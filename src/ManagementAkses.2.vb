@@ -41,6 +41,10 @@ Partial Public Class ManagementAkses
         dgvTransaksi.DataSource = Nothing
         dgvLaporan.DataSource = Nothing
         dgvTool.DataSource = Nothing
+        ' The check box columns are added again by every LoadProfileUser1 call, so the old ones go too.
+        For Each dgv As DataGridView In {dgvMaster, dgvTransaksi, dgvLaporan, dgvTool}
+            dgv.Columns.Clear()
+        Next
     End Sub
 
 End Class

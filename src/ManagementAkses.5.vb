@@ -156,6 +156,7 @@ Partial Public Class ManagementAkses
         isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='POS_KOLOM_DISKON_GLOBAL' and tag='UMUM' limit 0,1)," & IIf(cb_pos_kolom_diskon_global.Checked = True, 1, 0) & ",'')"
         isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='POS_KOLOM_KODEBARANG' and tag='UMUM' limit 0,1)," & IIf(cb_pos_kolom_kodebarang.Checked = True, 1, 0) & ",'')"
         isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='POS_KOLOM_BARCODE' and tag='UMUM' limit 0,1)," & IIf(cb_pos_kolom_barcode.Checked = True, 1, 0) & ",'')"
+        isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='POS_KOLOM_GUDANG' and tag='UMUM' limit 0,1)," & IIf(cb_pos_kolom_gudang.Checked = True, 1, 0) & ",'')"
         isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='POS_TANYA_PRINT_MODE' and tag='UMUM' limit 0,1)," & IIf(cb_tanya_mode_print.Checked = True, 1, 0) & ",'')"
 
 

@@ -117,6 +117,9 @@ Public Class ReportViewerForm
                     Case "history_jual_detail", "history_beli_detail"
                         namamaster = "history_jual_beli"
                         var_DS_Dataset1 = True
+                    Case "history_jual_detail_hotel"
+                        namamaster = "history_jual_hotel"
+                        var_DS_Dataset1 = True
 
 
                     Case "kartustok"
@@ -525,7 +528,7 @@ Public Class ReportViewerForm
                             objRepDOCBesar.SetParameterValue("p_total", TotalRupiahNota)
                         End If
                         If Not IsNothing(objRepDOCBesar.ParameterFields("p_denda")) Then
-                            objRepDOCBesar.SetParameterValue("p_denda", TotalRupiahNota)
+                            objRepDOCBesar.SetParameterValue("p_denda", TotalDendaHotel)
                         End If
 
                         ' The same amount is spelled twice. BahasaSpell is True for the Indonesian
@@ -623,8 +626,8 @@ Public Class ReportViewerForm
                             objRepDOCBesar.SetParameterValue("pjatuhtempo", Param_JatuhTempo)
                         End If
 
-                    Case "history_jual_detail", "history_beli_detail"
-                        If DariMana = "history_jual_detail" Then
+                    Case "history_jual_detail", "history_beli_detail", "history_jual_detail_hotel"
+                        If DariMana <> "history_beli_detail" Then
                             ' With the hotel module, the sales history sets only the optional
                             ' tanggal parameters. The ptanggal and total parameters below are
                             ' unguarded and are set for every history template.

@@ -19,14 +19,7 @@ Public Class formAvaibleKamar
     Sub LoadKamarKosong()
         Dim SqL As String = "select nama_satuan from m_satuan where status=16 and aktif=1 and not exists" _
             & " (select idrec from transaksi_detail where selesai_checkout=0 and idbarang=m_satuan.idrec" _
-            & " and tanggal_in < @keluar and tanggal_out > @masuk) order by nama_satuan"
-        Using con As New MySql.Data.MySqlClient.MySqlConnection(String.Format("server={0}; user id={1}; password={2}; database={3};port={4};", addressDB, userDB, PassDB, NamaDB, PortDB))
-            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(SqL, con)
-            cmd.Parameters.AddWithValue("@masuk", dtpMasuk.Value.Date)
-            cmd.Parameters.AddWithValue("@keluar", dtpKeluar.Value.Date)
-            Dim dt As New DataTable
-            Call New MySql.Data.MySqlClient.MySqlDataAdapter(cmd).Fill(dt)
-            DataGridView1.DataSource = dt
-        End Using
+            & " and tanggal_in < @p1 and tanggal_out > @p0) order by nama_satuan"
+        DataGridView1.DataSource = BacaTabel(SqL, dtpMasuk.Value.Date, dtpKeluar.Value.Date)
     End Sub
 End Class

@@ -422,7 +422,7 @@ Public Class formTransaksiExpedisi
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btSimpanBaru.Click, BtSimpanTutup.Click
         ' Loose comparison with Nothing also treats a value of 0 or "" as empty. All these checks
         ' run before any database work.
-        If cbCabang.SelectedValue = Nothing Then
+        If Modul_Cabang AndAlso cbCabang.SelectedValue = Nothing Then
             msgboxError("Harap isi cabang")
             Exit Sub
         End If

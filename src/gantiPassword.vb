@@ -63,6 +63,7 @@ Public Class gantiPassword
                 ' New accounts always start active.
                 vquery += " ('" & MySqlHelper.EscapeString(tb1.Text) & "','" & Encrypt(tb3.Text) & "','" & MySqlHelper.EscapeString(tb4.Text) & "',1,now());"
                 Call DataExecuteDML(vquery, False)
+                PerluRefresh = True
                 msgboxInfo("Tambah User Account Sukses")
                 Me.Close()
                 Exit Sub
@@ -80,6 +81,7 @@ Public Class gantiPassword
                 vquery += " password9='" & Encrypt(tb3.Text) & "',keterangan='" & MySqlHelper.EscapeString(tb4.Text) & "',aktif=" & vcek
                 vquery += " where username9='" & MySqlHelper.EscapeString(tb1.Text) & "';"
                 Call DataExecuteDML(vquery, False)
+                PerluRefresh = True
                 msgboxInfo("Edit User Account Sukses")
                 Me.Close()
                 Exit Sub
@@ -93,6 +95,7 @@ Public Class gantiPassword
                     ' Only a positive result closes the dialog; otherwise it stays open so the
                     ' user can retry.
                     If vhasil > 0 Then
+                        passlogin1 = tb4.Text
                         msgboxInfo("Perubahan password sukses dilakukan")
                         Me.Close()
                     Else

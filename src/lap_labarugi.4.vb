@@ -276,15 +276,15 @@ Partial Public Class lap_labarugi
     End Sub
 
     ''' <summary>
-    ''' Builds the receipt INSERT only; the caller executes it. kode_trx and waktu use the local
-    ''' clock, while waktu_input uses JamServer. Status 3 marks the receipt, booked to the cash or
+    ''' Builds the receipt INSERT only; the caller executes it. kode_trx uses the local clock, waktu
+    ''' the paid date given, while waktu_input uses JamServer. Status 3 marks the receipt, booked to the cash or
     ''' bank account flagged status=4 and default_pakai=1.
     ''' </summary>
     Function LunasQueri(ByVal TanggalnyaLunas As String, ByVal idNota As Integer, ByVal NominalNota As Double)
         Dim QueriInsert As String
         QueriInsert = mod_koneksi.QueriInsert("transaksi_uang", "kode_trx,waktu,nominal,status,idkasbank,waktu_input,keterangan,user,id_reftrx",
                                   "'" & NoBayarTerimaDana(Format(Date.Now, "yyyy-MM-dd HH:mm:ss"), "terimadana") _
-                                  & "','" & Format(Date.Now, "yyyy-MM-dd HH:mm:ss") _
+                                  & "','" & TanggalnyaLunas _
                                   & "'," & NominalNota & ",3," _
                                   & "(select idrec from m_satuan where status=4 and default_pakai=1)" _
                                   & ",'" & Format(JamServer, "yyyy-MM-dd HH:mm:ss") _

@@ -54,11 +54,11 @@ Partial Public Class lap_labarugi
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Select Case Darimana
-            Case "labarugi_normal"
+            Case "labarugi_normal", "labarugi_hotel"
                 ' This is the only report opened without MdiParent, so it shows as a separate
                 ' window and gets the dates as DateTime values, not text.
                 Dim formku As New ReportViewerForm
-                formku.DariMana = Darimana
+                formku.DariMana = "labarugi_normal"
                 formku.isiPenjualanJasa = tbPenjualanJasa.Text
                 formku.isiPenjualanSparepart = tbPenjualanSparepart.Text
                 formku.isiModalSparepart = tbModalSparepart.Text

@@ -628,7 +628,7 @@ Partial Public Class master_satuan
 
                     End If
 
-                    If DariMana = "kasbank" Then
+                    If DariMana = "kasbank" Or DariMana = "gudang" Then
                         tsbDefault.Visible = True
                     End If
 

@@ -333,6 +333,8 @@ Partial Public Class master_satuan
                 Dim tambahExpired As New tambah_expired
                 tambahExpired.Darimana = DariMana
                 tambahExpired.ShowDialog()
+                ' input beruntun (CheckBox2) menyimpan tanpa PerluRefresh dan Tutup menghapusnya
+                PerluRefresh = True
             Case "transaksihotel"
                 ' Nothing passed for an Integer arrives as 0.
                 PanggilTransaksiHotel(False, Nothing, False)

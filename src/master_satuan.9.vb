@@ -145,6 +145,9 @@ Partial Public Class master_satuan
                 Case "kasbank"
                     queri = queriUbahDefault(4, CInt(IDRecipt))
                     tsk = "Kas Bank"
+                Case "setting_report"
+                    queri = "UPDATE m_satuan SET default_pakai=0 WHERE `status`=15 AND keterangan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(antiNullString(DataGridView1.CurrentRow.Cells("keterangan").Value)) & "';UPDATE m_satuan SET default_pakai=1 WHERE idrec=" & CInt(IDRecipt) & ";"
+                    tsk = "Report"
                 Case "bayardana", "terimadana"
                     For i As Integer = 0 To Daftar_Check_manual.Length - 1
                         ' Nothing compares equal to "" in Visual Basic, so the unused slots left

@@ -37,7 +37,7 @@ Module module_queri
         Dim brg As String = "transaksi_detail.idbarang"
         Dim armada As String = "transaksi_detail.id_petugas1"
         Dim sql As String = "SELECT idrec,idnota,urutan,idbarang,idsatuan,qty_satuan,idgudang,qty,harga,qty*qty_satuan AS total_qty_satuan,qty*harga AS tot_before_disc"
-        sql &= ",diskon_persen1 AS diskon,diskon_persen_nominal_1 AS diskon_rupiah,diskon_qty,diskon_qty_nominal AS diskon_rupiah_qty,diskon_rupiah AS diskon_rupiah_global"
+        sql &= ",IF(diskon_persen1<>0 AND diskon_persen_nominal_1<>diskon_persen1,CONCAT(diskon_persen1,'%'),diskon_persen1) AS diskon,diskon_persen_nominal_1 AS diskon_rupiah,diskon_qty,diskon_qty_nominal AS diskon_rupiah_qty,diskon_rupiah AS diskon_rupiah_global"
         sql &= ",grand_total AS total,hbeli AS harga_beli,qty*hbeli AS total_beli,grand_total-qty*hbeli AS total_profit,komisi,hasil_komisi,is_ksg,level_harga,IFNULL(is_promo,0) AS is_promo"
         sql &= ",status_retur,IF(status_retur=1,'AWAL',IF(status_retur=2,'GANTI','')) AS status_retur_text,idnota_retur," & NamaDari("kode_nota", "transaksi_head", "transaksi_detail.idnota_retur") & " AS kode_nota"
         sql &= ",keterangan1,keterangan2,CAST(keterangan1 AS DECIMAL(20,3)) AS stok_awal,CAST(keterangan2 AS DECIMAL(20,3)) AS stok_akhir"
@@ -49,9 +49,8 @@ Module module_queri
         sql &= "," & NamaDari("nama_satuan", "m_satuan", "(SELECT idrec_satuan FROM m_barang_detail WHERE idrec_barang=" & brg & " AND urutan=1 LIMIT 0,1)") & " AS satuan_kecil"
         sql &= "," & NamaDari("nama_satuan", "m_satuan", "transaksi_detail.idgudang") & " AS gudang"
         sql &= ",DATE(tanggal_checkout) AS tanggal_expedisi,id_petugas1 AS id_platnomer,id_petugas2 AS id_sopir"
-        sql &= "," & NamaDari("nama", "m_supp_cust", armada) & " AS armada," & NamaDari("kota", "m_supp_cust", armada) & " AS plat_nomer"
+        sql &= ",id_petugas1 AS armada,id_petugas2 AS sopir," & NamaDari("kota", "m_supp_cust", armada) & " AS plat_nomer"
         sql &= "," & NamaDari("nama_satuan", "m_satuan", NamaDari("id_jeniskendaraan", "m_supp_cust", armada)) & " AS jenis_armada"
-        sql &= "," & NamaDari("nama", "m_supp_cust", "transaksi_detail.id_petugas2") & " AS sopir"
         sql &= " FROM transaksi_detail WHERE idnota=" & idNota & " ORDER BY urutan ASC"
         Return sql
     End Function
@@ -87,14 +86,13 @@ Module module_queri
 
     ' Promo m_barang_program yang berlaku pada waktu (semua = tanpa batas tanggal)
     Public Function queri_promo_semua(ByVal semua As Boolean, ByVal waktu As Date) As String
-        Dim sql As String = "SELECT idbarang,idsatuan,urutan,kriteria,qty_kriteria,kriteria2,qty_kriteria2,start_date,end_date,hjual1,hjual2,hjual3,hjual4,hjual5"
-        sql &= ",(SELECT qty_satuan FROM m_barang_detail WHERE idrec_barang=m_barang_program.idbarang AND idrec_satuan=m_barang_program.idsatuan LIMIT 0,1) AS qty_satuan FROM m_barang_program"
+        Dim sql As String = "SELECT idbarang,idsatuan,urutan,kriteria,qty_kriteria,kriteria2,qty_kriteria2,start_date,end_date,hjual1,hjual2,hjual3,hjual4,hjual5 FROM m_barang_program"
         If Not semua Then sql &= " WHERE DATE(start_date)<='" & Format(waktu, "yyyy-MM-dd") & "' AND DATE(end_date)>='" & Format(waktu, "yyyy-MM-dd") & "'"
         Return sql & " ORDER BY idbarang,idsatuan,urutan"
     End Function
 
     Public Function queri_jasaExpedisi() As String
-        Return "SELECT idrec,kodebarang,nama_barang FROM m_barang WHERE aktif=1 AND statusbarangjasa=2 ORDER BY nama_barang ASC"
+        Return "SELECT idrec,kodebarang,nama_barang,IFNULL((SELECT harga_jual FROM m_barang_detail WHERE idrec_barang=m_barang.idrec AND urutan=1 LIMIT 0,1),0) AS harga FROM m_barang WHERE aktif=1 AND statusbarangjasa=2 ORDER BY nama_barang ASC"
     End Function
 
     Public Function queri_platNomer() As String

@@ -47,11 +47,11 @@ Partial Public Class opsion
                         " insert into m_cabang (`idcabang`,`kodecabang`,`namacabang`,`alamat`,`telp`,`email`," &
                         " `keterangan`,`ip_jaringan`,`network_name`,`aktif`" &
                         " ,`kode_nota`,`huruf_nota`,`namafile_logo`" &
-                        " ,`user_db`,`pass_db`,`nama_db`,`port`) values " &
+                        " ,`user_db`,`pass_db`,`nama_db`,`port`,`footer1`,`footer2`,`footer3`,`default`) values " &
                         "(" & NilaiSql(.Cells("dgvcabang_idcabang").Value) & ",'" & Esc(.Cells("dgvcabang_kode").Value) & "','" & Esc(.Cells("dgvcabang_nama").Value) & "','" & Esc(.Cells("dgvcabang_alamat").Value) & "','" & Esc(.Cells("dgvcabang_telp").Value) & "','" & Esc(.Cells("dgvcabang_email").Value) & "'" &
                         ",'" & Esc(.Cells("dgvcabang_keterangan").Value) & "','" & Esc(.Cells("dgvcabang_ip").Value) & "','" & Esc(.Cells("dgvcabang_networkname").Value) & "'," & NilaiSql(.Cells("dgvcabang_aktif").Value) &
                         ",'" & Esc(.Cells("dgvcabang_kodenota").Value) & "','" & Esc(.Cells("dgvcabang_hurufnota").Value) & "','" & Esc(.Cells("dgvcabang_namafilelogo").Value) & "'" &
-                        ",'" & Esc(.Cells("dgvcabang_userdb").Value) & "','" & Esc(.Cells("dgvcabang_passdb").Value) & "','" & Esc(.Cells("nama_db").Value) & "','" & Esc(.Cells("dgvcabang_portdb").Value) & "');"
+                        ",'" & Esc(.Cells("dgvcabang_userdb").Value) & "','" & Esc(.Cells("dgvcabang_passdb").Value) & "','" & Esc(.Cells("nama_db").Value) & "','" & Esc(.Cells("dgvcabang_portdb").Value) & "','" & Esc(.Cells("kolom_footer1").Value) & "','" & Esc(.Cells("kolom_footer2").Value) & "','" & Esc(.Cells("kolom_footer3").Value) & "'," & NilaiSql(.Cells("default_kolom").Value) & ");"
                 End With
             Next
         End With

@@ -41,12 +41,13 @@ Partial Public Class pos
     End Sub
 
     Private Sub btDefaultCust_Click(sender As Object, e As EventArgs) Handles btDefaultCust.Click
-        ' The change of selection loads the customer through cbKodeCust_SelectedIndexChanged.
-        cbKodeCust.SelectedValue = var_default_Kode_cust
+        ' The change of selection loads the customer through cbKodeCust_SelectedIndexChanged. The
+        ' combo's values are Integer idrecs, which a String key does not match.
+        cbKodeCust.SelectedValue = CInt(var_default_Kode_cust)
     End Sub
 
     Private Sub btDefaultSales_Click(sender As Object, e As EventArgs) Handles btDefaultSales.Click
-        cbKodeSales.SelectedValue = var_default_Kode_Sales
+        cbKodeSales.SelectedValue = CInt(var_default_Kode_Sales)
     End Sub
 
     Private Sub btCariCustomer_Click(sender As Object, e As EventArgs) Handles btCariCustomer.Click
@@ -54,7 +55,7 @@ Partial Public Class pos
         Dim cari As New cariItem
         cari.Darimana = "customer"
         cari.ShowDialog()
-        If CariCustVarPOS <> "" Then cbKodeCust.SelectedValue = CariCustVarPOS
+        If CariCustVarPOS <> "" Then cbKodeCust.SelectedValue = CInt(CariCustVarPOS)
         CariCustVarPOS = ""
     End Sub
 

@@ -1,7 +1,7 @@
 Partial Public Class transakiForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub btTutup_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btTutup_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton5.Click
         Me.Close()
     End Sub
 

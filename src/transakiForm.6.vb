@@ -86,7 +86,7 @@ Partial Public Class transakiForm
                 ' urutan is the 1-based row position, e.g. the third row saves 3.
                 sql &= "," & NilaiAngkaSql(dtTransaksiTable(i).Item("idgudang")) & "," & i + 1
 
-                sql &= "," & NilaiAngkaSql(antiNullNumber(dtTransaksiTable(i).Item("komisi"))) & "," & NilaiAngkaSql(antiNullNumber(dtTransaksiTable(i).Item("hasil_komisi"))) & "," & IIf(antiNullBoolean(dtTransaksiTable(i).Item("is_ksg")) = True, 1, 0) & ""
+                sql &= "," & NilaiAngkaSql(antiNullNumber(dtTransaksiTable(i).Item("komisi"))) & "," & NilaiAngkaSql(antiNullNumber(dtTransaksiTable(i).Item("hasil_komisi"))) & "," & IIf(antiNullNumber(dtTransaksiTable(i).Item("is_ksg")) <> 0, 1, 0) & ""
                 sql += ",'" & MySqlHelper.EscapeString(If(stok_awal, "")) & "','" & MySqlHelper.EscapeString(If(stok_akhir, "")) & "'," & NilaiAngkaSql(antiNullNumber(dtTransaksiTable(i).Item("id_serialnumber"))) & ""
 
                 sql &= "," & NilaiAngkaSql(dtTransaksiTable(i).Item("level_harga")) & "" 'artinya level 1 2 3

@@ -423,6 +423,16 @@ CREATE TABLE `transaksi_absensi` (
   PRIMARY KEY (`idrec`)
 ) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_general_ci;
 
+-- points earned per note (SimpanPoin)
+CREATE TABLE `transaksi_poin` (
+  `idrec` INT(11) NOT NULL AUTO_INCREMENT,
+  `idnota` INT(11),
+  `id_suppcust` INT(11),
+  `poin` DOUBLE DEFAULT 0,
+  `waktu_input` DATETIME,
+  PRIMARY KEY (`idrec`)
+) ENGINE=InnoDB DEFAULT CHARSET=utf8mb4 COLLATE=utf8mb4_general_ci;
+
 -- ---------------------------------------------------------------- starting rows
 
 INSERT INTO `setting` (`nama`,`isi`,`isi2`) VALUES

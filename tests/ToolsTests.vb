@@ -51,6 +51,7 @@ Public Class ToolsTests
             wb.Write(fs)
         End Using
 
+        idlogin = "1"
         Dim form As New import_excel
         form.Show()
         Assert.Equal(1, form.ImportFile(file))

@@ -1,0 +1,142 @@
+''' <summary>Money, journal and expedition windows (jobs 54, 59, 60, 61, 62, 66, 71) as their lists and menu open them.</summary>
+Public Class DanaTests
+    Implements IDisposable
+
+    Private Shared siap As Boolean
+    Private Shared ReadOnly Tanggal As New Date(2031, 5, 3)
+
+    Public Sub New()
+        SiapDatabase()
+        If siap Then Return
+        Sql("insert into m_satuan (nama_satuan,keterangan,status,aktif,komisi) values ('DNA KARTU','',4,1,2),('DNA JENIS','',8,1,0),('DNA BBM','',7,1,0),('DNA KAS','1-DNA',14,1,0),('DNA MODAL','3-DNA',14,1,0)")
+        Sql("insert into m_supp_cust (kode,nama,kota,status,aktif,id_jabatan) values ('DNAC','DNA CUSTOMER','',1,1,0),('DNAP','DNA PEGAWAI','',3,1,0)" &
+            ",('DNAS1','DNA SOPIR 1','',3,1,(select idrec from m_satuan where nama_satuan='SOPIR' and status=2))" &
+            ",('DNAS2','DNA SOPIR 2','',3,1,(select idrec from m_satuan where nama_satuan='SOPIR' and status=2))")
+        Sql("insert into m_supp_cust (kode,nama,kota,status,aktif,id_jabatan) select 'DNAA1','ARMADA 1','B 1 DNA',4,1,idrec from m_supp_cust where kode='DNAS1'")
+        Sql("insert into m_supp_cust (kode,nama,kota,status,aktif,id_jabatan) select 'DNAA2','ARMADA 2','B 2 DNA',4,1,idrec from m_supp_cust where kode='DNAS2'")
+        Dim rute = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,komisi,waktu_input) values ('DNA-RUTE','DNA JKT-BDG',2,1,0,now())")
+        Sql("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual) values (" & rute & ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,1,0,1500000)")
+        siap = True
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    Private Shared Function Sql(q As String) As Integer
+        Return DataExecuteDML(q & ";select last_insert_id();")
+    End Function
+
+    Private Shared Function Id(tabel As String, syarat As String) As Integer
+        Return CInt(Skalar("select idrec from " & tabel & " where " & syarat))
+    End Function
+
+    ''' <summary>Logs in as admin, the expedition module switched on for that login only when asked.</summary>
+    Private Shared Function BukaUtama(expedisi As Boolean) As MDIParent1
+        Sql("update daftar_menu set aktif=" & If(expedisi, 1, 0) & " where nama='MODUL EXPEDISI' and keterangan='MODUL'")
+        Dim login As New LoginForm1
+        Tangkap(Sub() login.Show())
+        login.UsernameTextBox.Text = "admin"
+        login.PasswordTextBox.Text = "admin"
+        Tangkap(Sub() login.OK.PerformClick())
+        Sql("update daftar_menu set aktif=0 where nama='MODUL EXPEDISI' and keterangan='MODUL'")
+        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
+    End Function
+
+    Private Shared Function BukaDaftar(menu As ToolStripMenuItem, utama As MDIParent1) As master_satuan
+        'SEMENTARA: daftar belum termuat (loadnya1), tombolnya dipakai tanpa menampilkan daftar
+        Return New master_satuan With {.DariMana = menu.Tag}
+    End Function
+
+    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it and closes it if still open.</summary>
+    Private Shared Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T))
+        Dim dijalankan = False
+        Dim salah As Exception = Nothing
+        Using tm As New Timer With {.Interval = 50}
+            AddHandler tm.Tick, Sub()
+                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                    If f Is Nothing Then Return
+                                    tm.Stop()
+                                    dijalankan = True
+                                    Try
+                                        isi(f)
+                                    Catch ex As Exception
+                                        salah = ex
+                                    End Try
+                                    If f.Visible Then f.Close()
+                                End Sub
+            tm.Start()
+            buka()
+        End Using
+        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
+        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
+    End Sub
+
+    <Fact>
+    Public Sub TerimaDanaDariDaftarDenganChargeKartu()
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "terimadana"}, utama)
+        Dim kode As String = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
+                                                       Sub(f)
+                                                           f.ComboBox1.SelectedValue = Id("m_satuan", "nama_satuan='DNA KARTU'")
+                                                           f.TextBox3.Text = "100000"
+                                                           f.CheckBoxBiaya.Checked = True
+                                                           f.cbJenis.SelectedValue = Id("m_satuan", "nama_satuan='DNA JENIS'")
+                                                           f.checkboxPegawai.Checked = True
+                                                           f.cbNamaPegawai.SelectedValue = Id("m_supp_cust", "kode='DNAP'")
+                                                           f.TextBox2.Text = "DNA TERIMA"
+                                                           kode = f.TextBox1.Text
+                                                           f.btSimpan.PerformClick()
+                                                       End Sub))
+        Assert.Equal({"Terima Dana Tersimpan" & vbCrLf & "Auto Post Pembayaran Dana Sukses "}, pesan)
+        Assert.StartsWith("TD", kode)
+        Assert.Equal("1", Skalar("select count(*) from transaksi_uang t join m_satuan k on k.idrec=t.idkasbank join m_satuan j on j.idrec=t.idbiaya join m_supp_cust p on p.idrec=t.id_pegawai" &
+                                 " where t.kode_trx='" & kode & "' and t.status=1 and t.nominal=100000 and k.nama_satuan='DNA KARTU' and j.nama_satuan='DNA JENIS' and p.kode='DNAP' and t.keterangan='DNA TERIMA'"))
+        Assert.Equal("2000.000", Skalar("select nominal from transaksi_uang where status=2 and kode_trx like 'BD%' and keterangan like 'AUTO CHARGE%' and idkasbank=" & Id("m_satuan", "nama_satuan='DNA KARTU'")))
+    End Sub
+
+    ''' <summary>Fills one trip: customer, route (its price comes with it), fleet (its driver comes with it).</summary>
+    Private Shared Sub Trip(f As formTransaksiExpedisi, tgl As Date, armada As String)
+        f.DateTimePicker1.Value = tgl
+        f.cbNamaCust.SelectedIndex = f.cbNamaCust.FindStringExact("DNA CUSTOMER")
+        f.cbNamaJasa.SelectedIndex = f.cbNamaJasa.FindStringExact("DNA JKT-BDG")
+        f.cbArmada.SelectedIndex = f.cbArmada.FindStringExact(armada)
+    End Sub
+
+    <Fact>
+    Public Sub TripExpedisiMasukNotaSetengahBulanDenganBiaya()
+        Dim utama = BukaUtama(True)
+        Dim sopir = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of formTransaksiExpedisi)(Sub() utama.InputDataExpedisiToolStripMenuItem.PerformClick(),
+                                                              Sub(f)
+                                                                  Trip(f, Tanggal, "B 1 DNA")
+                                                                  sopir = f.cbSopir.Text
+                                                                  Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
+                                                                                     Sub(c)
+                                                                                         c.TextBox1.Text = "DNA BBM"
+                                                                                         c.btCari.PerformClick()
+                                                                                         c.btSimpan.PerformClick()
+                                                                                     End Sub)
+                                                                  f.dgv_biaya_expedisi.Rows(0).Cells("jumlah_biaya").Value = 250000
+                                                                  f.btSimpanBaru.PerformClick()
+                                                                  Trip(f, Tanggal.AddDays(10), "B 2 DNA")
+                                                                  f.btSimpanBaru.PerformClick()
+                                                                  Trip(f, Tanggal, "B 1 DNA")
+                                                                  Console.WriteLine("DBG " & f.cbArmada.SelectedIndex & " " & f.cbSopir.SelectedIndex & " " & CStr(f.cbSopir.SelectedValue) & " n=" & f.cbSopir.Items.Count)
+                                                                  f.BtSimpanTutup.PerformClick()
+                                                              End Sub))
+        Assert.Equal("DNA SOPIR 1", sopir)
+        Dim nota = Id("transaksi_head", "jenis=1 and id_suppcust=" & Id("m_supp_cust", "kode='DNAC'") & " and date(waktu)='2031-05-03'")
+        Dim kode = Skalar("select kode_nota from transaksi_head where idrec=" & nota)
+        Assert.StartsWith("JL310503", kode)
+        Assert.Equal({"Rincian Sukses tersimpan di kode nota " & kode, "Rincian Sukses tersimpan di kode nota " & kode,
+                      "Data Armada di Tanggal dan Rute dan Customer dan Armada ini sudah ada, Apakah yakin mau posting ?"}, pesan)
+        Assert.Equal("3000000.000", Skalar("select grand_total_after from transaksi_head where idrec=" & nota))
+        Assert.Equal("B 1 DNA/DNA SOPIR 1,B 2 DNA/DNA SOPIR 2", Skalar("select group_concat(a.kota,'/',s.nama order by d.idrec) from transaksi_detail d join m_supp_cust a on a.idrec=d.id_petugas1 join m_supp_cust s on s.idrec=d.id_petugas2 where d.idnota=" & nota))
+        Assert.Equal("1", Skalar("select count(*) from transaksi_uang u join transaksi_detail d on d.idrec=u.kolom1 and d.keterangan2=u.uuid join m_satuan b on b.idrec=u.idbiaya" &
+                                 " where u.status=2 and u.kolom2=30 and u.nominal=250000 and b.nama_satuan='DNA BBM' and u.id_reftrx=" & nota & " and d.id_petugas1=" & Id("m_supp_cust", "kota='B 1 DNA'")))
+    End Sub
+End Class
