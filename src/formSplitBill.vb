@@ -80,7 +80,6 @@ Public Class formSplitBill
 
     Sub SelesaiEditing_EndEdit_AcceptChange()
         DataGridView1.EndEdit()
-        dtSplitBill_SplitBill.AcceptChanges()
     End Sub
 
     Dim totalnya As Double

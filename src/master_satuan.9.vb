@@ -119,8 +119,8 @@ Partial Public Class master_satuan
     ''' </summary>
     Public Function queriUbahDefault(ByVal idStatus As Integer, ByVal idrecSelect As Integer)
         Dim queri = ""
-        queri += "UPDATE m_satuan SET default_pakai=0 WHERE `status`=" & idStatus & ";"
-        queri += "UPDATE m_satuan SET default_pakai=1 WHERE idrec=" & idrecSelect & " AND `status`=" & idStatus & ";"
+        queri += "update m_satuan SET default_pakai=0 WHERE `status`=" & idStatus & ";"
+        queri += "update m_satuan SET default_pakai=1 WHERE idrec=" & idrecSelect & " AND `status`=" & idStatus & ";"
         Return queri
     End Function
     Private Sub tsbDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDefault.Click
@@ -146,7 +146,7 @@ Partial Public Class master_satuan
                     queri = queriUbahDefault(4, CInt(IDRecipt))
                     tsk = "Kas Bank"
                 Case "setting_report"
-                    queri = "UPDATE m_satuan SET default_pakai=0 WHERE `status`=15 AND keterangan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(antiNullString(DataGridView1.CurrentRow.Cells("keterangan").Value)) & "';UPDATE m_satuan SET default_pakai=1 WHERE idrec=" & CInt(IDRecipt) & ";"
+                    queri = "update m_satuan set default_pakai=0 where `status`=15 and keterangan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(antiNullString(DataGridView1.CurrentRow.Cells("keterangan").Value)) & "';update m_satuan set default_pakai=1 where idrec=" & CInt(IDRecipt) & ";"
                     tsk = "Report"
                 Case "bayardana", "terimadana"
                     For i As Integer = 0 To Daftar_Check_manual.Length - 1

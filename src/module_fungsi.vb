@@ -38,7 +38,7 @@ Module module_fungsi
     End Function
 
     'SELECT dengan parameter @p0, @p1 ... lewat koneksi sendiri (setting koneksi sama dengan BukaKoneksi)
-    Private Function BacaTabel(ByVal sql As String, ByVal ParamArray nilai() As Object) As DataTable
+    Public Function BacaTabel(ByVal sql As String, ByVal ParamArray nilai() As Object) As DataTable
         Dim dt As New DataTable
         Using con As New MySql.Data.MySqlClient.MySqlConnection(String.Format("server={0};user id={1};password={2};database={3};port={4};pooling=false;Allow User Variables=True;Convert Zero Datetime=True;", addressDB, userDB, PassDB, NamaDB, PortDB))
             Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(sql, con)

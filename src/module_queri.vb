@@ -16,7 +16,7 @@ Module module_queri
         Dim st As String = "IF(transaksi_head.jenis IN (2,6,9),2,1)"
         Dim cust As String = "transaksi_head.id_suppcust"
         Dim sql As String = "idrec,jenis,kode_nota,waktu,id_suppcust,id_petugas,id_teknisi,id_tipekendaraan,id_jeniskendaraan,id_cabang,total"
-        sql &= ",CAST(REPLACE(IFNULL(diskon_persen,''),'%','') AS DECIMAL(20,3)) AS diskon_persen,diskon_persen_nominal,grand_total_after,keterangan1,keterangan3 AS nota_supplier"
+        sql &= ",CAST(REPLACE(IFNULL(diskon_persen,''),'%','') AS DECIMAL(20,3)) AS diskon_persen,diskon_persen AS diskon_teks,diskon_persen_nominal,grand_total_after,keterangan1,keterangan3 AS nota_supplier"
         sql &= ",plat_nomer,no_rangka,no_mesin,km_sekarang,IFNULL(is_ksg,0) AS is_ksg,ksg_ke,IFNULL(is_ppn,0) AS is_ppn,lunas,jatuh_tempo,tanggal_jatuh_tempo"
         sql &= "," & NamaDari("kode", "m_supp_cust", cust) & " AS kode_customer," & NamaDari("nama", "m_supp_cust", cust) & " AS nama_customer"
         sql &= "," & NamaDari("alamat", "m_supp_cust", cust) & " AS alamat_customer," & NamaDari("alamat", "m_supp_cust", cust) & " AS alamat"

@@ -130,7 +130,7 @@ Partial Public Class opsion
         Dim ds As New DataTable
         ' The idrec and nama_satuan columns are what the combos bind to. The kode alias is not
         ' used by the bindings here.
-        Dim z_idrec_satuan As String = "SELECT idrec,keterangan AS kode,nama_satuan FROM m_satuan WHERE `status`=14 AND aktif=1 ORDER BY nama_satuan ASC"
+        Dim z_idrec_satuan As String = "SELECT CAST(idrec AS DOUBLE) AS idrec,keterangan AS kode,nama_satuan FROM m_satuan WHERE `status`=14 AND aktif=1 ORDER BY nama_satuan ASC"
         LoadTable(z_idrec_satuan, ds)
         If SuksesKoneksi = False Then Exit Sub
         Dim i As Integer

@@ -52,30 +52,33 @@ Partial Public Class pos
 
     Private Sub btCariCustomer_Click(sender As Object, e As EventArgs) Handles btCariCustomer.Click
         CariCustVarPOS = ""
-        Dim cari As New cariItem
-        cari.Darimana = "customer"
-        cari.ShowDialog()
+        Using cari As New cariItem
+            cari.Darimana = "customer"
+            cari.ShowDialog()
+        End Using
         If CariCustVarPOS <> "" Then cbKodeCust.SelectedValue = CInt(CariCustVarPOS)
         CariCustVarPOS = ""
     End Sub
 
     Private Sub btCariSales_Click(sender As Object, e As EventArgs) Handles btCariSales.Click
         cariVarSales = ""
-        Dim cari As New cariItem
-        cari.Darimana = "pegawai"
-        cari.ShowDialog()
+        Using cari As New cariItem
+            cari.Darimana = "pegawai"
+            cari.ShowDialog()
+        End Using
         ' The staff search hands back the kode, which is what cbKodeSales shows.
         If cariVarSales <> "" Then cbKodeSales.SelectedIndex = cbKodeSales.FindStringExact(cariVarSales)
         cariVarSales = ""
     End Sub
 
     Private Sub btLihatProfile_Click(sender As Object, e As EventArgs) Handles btLihatProfile.Click
-        Dim profil As New tambah_customer
-        profil.StatusEdit = True
-        profil.idEdit = IDCustomer
-        profil.Darimana = "customer"
-        profil.btSimpan.Enabled = False
-        profil.ShowDialog()
+        Using profil As New tambah_customer
+            profil.StatusEdit = True
+            profil.idEdit = IDCustomer
+            profil.Darimana = "customer"
+            profil.btSimpan.Enabled = False
+            profil.ShowDialog()
+        End Using
     End Sub
 
     Private Sub cbJenisKendaraan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbJenisKendaraan.SelectedIndexChanged
@@ -202,9 +205,10 @@ Partial Public Class pos
     ''' </summary>
     Private Sub btPanggilYangTunda_Click(sender As Object, e As EventArgs) Handles btPanggilYangTunda.Click
         CariKodeNotaVarPOS = ""
-        Dim cari As New cariItem
-        cari.Darimana = "tunda"
-        cari.ShowDialog()
+        Using cari As New cariItem
+            cari.Darimana = "tunda"
+            cari.ShowDialog()
+        End Using
         If CariKodeNotaVarPOS = "" Then Exit Sub
         Dim idTunda As Integer = CariKodeNotaVarPOS
         CariKodeNotaVarPOS = ""
@@ -240,17 +244,19 @@ Partial Public Class pos
     End Sub
 
     Private Sub btPrintUlang_Click(sender As Object, e As EventArgs) Handles btPrintUlang.Click
-        Dim tanya As New formTanyaPrint
-        tanya.DariPrintUlang = True
-        tanya.ShowDialog()
+        Using tanya As New formTanyaPrint
+            tanya.DariPrintUlang = True
+            tanya.ShowDialog()
+        End Using
     End Sub
 
     ''' <summary>
     ''' A sales return is its own document (jenis 5); it is made on the Sales Retur screen.
     ''' </summary>
     Private Sub btRetur_Click(sender As Object, e As EventArgs) Handles btRetur.Click
-        Dim retur As New transakiForm
-        retur.DariMana = "salesretur"
-        retur.ShowDialog()
+        Using retur As New transakiForm
+            retur.DariMana = "salesretur"
+            retur.ShowDialog()
+        End Using
     End Sub
 End Class

@@ -176,7 +176,7 @@ Public Class tambah_satuan
                 Case "biaya"
                     ' Status 7 maps to KELUAR and any other status to MASUK. This matches
                     ' RadioButton1 (Keluar) and RadioButton2 (Masuk).
-                    Sqlnya = QueriCari("idrec,aktif,nama_satuan,komisi,keterangan,(if(`status`=7,'KELUAR','MASUK')) as jenisakun," & WaktuInputEdit_var, "m_satuan", "idrec=" & idEdit & "", "")
+                    Sqlnya = QueriCari("idrec,aktif,ifnull(default_pakai,0) as default_pakai,nama_satuan,komisi,keterangan,(if(`status`=7,'KELUAR','MASUK')) as jenisakun," & WaktuInputEdit_var, "m_satuan", "idrec=" & idEdit & "", "")
 
             End Select
             Dim dt As New DataTable

@@ -65,7 +65,7 @@ Partial Public Class transakiForm
         For Each c As DataGridViewColumn In DataGridView1.Columns.Cast(Of DataGridViewColumn)().Where(Function(x) x.Name = nama And x IsNot kolom).ToList()
             DataGridView1.Columns.Remove(c)
         Next
-        If kolom.DataGridView IsNot Nothing Then Exit Sub
+        If DataGridView1.Columns.Contains(kolom) Then Exit Sub
         kolom.Name = nama
         kolom.HeaderText = StrConv(nama, VbStrConv.ProperCase)
         kolom.DataPropertyName = properti

@@ -258,8 +258,8 @@ Partial Public Class transakiForm
 
                 ' Both combos take the same id so code and name show the same customer; the same
                 ' holds for sales at 248.
-                cbKodeCustomer.SelectedValue = antiNullString(dtHead(0).Item("id_suppcust"))
-                cbNamaCustomer.SelectedValue = antiNullString(dtHead(0).Item("id_suppcust"))
+                cbKodeCustomer.SelectedValue = dtHead(0).Item("id_suppcust")
+                cbNamaCustomer.SelectedValue = dtHead(0).Item("id_suppcust")
                 tbAlamatCustomer.Text = antiNullString(dtHead(0).Item("alamat_customer"))
 
                 tbKeteranganNota.Text = antiNullString(dtHead(0).Item("keterangan1"))
@@ -267,9 +267,9 @@ Partial Public Class transakiForm
                 ' Minimum and Maximum.
                 NumericUpDown1.Value = antiNullNumber(dtHead(0).Item("ksg_ke"))
 
-                cbKodeSales.SelectedValue = antiNullString(dtHead(0).Item("id_petugas"))
-                cbNamaSales.SelectedValue = antiNullString(dtHead(0).Item("id_petugas"))
-                tbdiskonpersen.Text = antiNullString(dtHead(0).Item("diskon_persen"))
+                cbKodeSales.SelectedValue = dtHead(0).Item("id_petugas")
+                cbNamaSales.SelectedValue = dtHead(0).Item("id_petugas")
+                tbdiskonpersen.Text = antiNullString(dtHead(0).Item("diskon_teks"))
 
                 If DariMana = "buyinvoice" Then
                     tbInvNoSupplier.Text = antiNullString(dtHead(0).Item("nota_supplier"))

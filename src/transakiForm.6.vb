@@ -67,6 +67,7 @@ Partial Public Class transakiForm
 
                         stok_akhir = UUID_Random()
                         stok_akhir = stok_akhir.Substring(1, 10)
+                        dtTransaksiTable(i).Item("keterangan2") = stok_akhir 'kode baris tetap sama bila nota disimpan lagi (biaya expedisi)
 
                     End If
 

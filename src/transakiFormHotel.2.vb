@@ -200,7 +200,6 @@ Partial Public Class transakiFormHotel
             End If
             'DETAIL
             Dim queriDetial As String = QueriTransaksiDetailHotel(idEdit, False)
-            dtPOSTransaksi = New DataTable
             LoadTable(queriDetial, dtPOSTransaksi)
             If Not SuksesKoneksi Then Exit Sub
 

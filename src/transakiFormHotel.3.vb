@@ -118,7 +118,7 @@ lanjutterjadi1:
                 DataGridView1.CurrentRow.Cells("tanggal_checkout").Value = Format(Date.Now, "yyyy/MM/dd HH:mm:ss")
             End If
         Else
-            DataGridView1.CurrentRow.Cells("tanggal_checkout").Value = Nothing
+            DataGridView1.CurrentRow.Cells("tanggal_checkout").Value = DBNull.Value
         End If
 
 
@@ -130,7 +130,7 @@ lanjutterjadi1:
                 DataGridView1.CurrentRow.Cells("tanggal_checkin").Value = Format(Date.Now, "yyyy/MM/dd HH:mm:ss")
             End If
         Else
-            DataGridView1.CurrentRow.Cells("tanggal_checkin").Value = Nothing
+            DataGridView1.CurrentRow.Cells("tanggal_checkin").Value = DBNull.Value
         End If
 
         If IsDBNull(DataGridView1.CurrentRow.Cells("petugas1").Value) Then

@@ -98,12 +98,13 @@ Public Class DanaTests
         Assert.Equal("2000.000", Skalar("select nominal from transaksi_uang where status=2 and kode_trx like 'BD%' and keterangan like 'AUTO CHARGE%' and idkasbank=" & Id("m_satuan", "nama_satuan='DNA KARTU'")))
     End Sub
 
-    ''' <summary>Fills one trip: customer, route (its price comes with it), fleet (its driver comes with it).</summary>
-    Private Shared Sub Trip(f As formTransaksiExpedisi, tgl As Date, armada As String)
+    ''' <summary>Fills one trip: customer, route (its price comes with it), fleet; the driver as the fleet proposed it (sopir "") or picked.</summary>
+    Private Shared Sub Trip(f As formTransaksiExpedisi, tgl As Date, armada As String, sopir As String)
         f.DateTimePicker1.Value = tgl
         f.cbNamaCust.SelectedIndex = f.cbNamaCust.FindStringExact("DNA CUSTOMER")
         f.cbNamaJasa.SelectedIndex = f.cbNamaJasa.FindStringExact("DNA JKT-BDG")
         f.cbArmada.SelectedIndex = f.cbArmada.FindStringExact(armada)
+        If sopir <> "" Then f.cbSopir.SelectedIndex = f.cbSopir.FindStringExact(sopir)
     End Sub
 
     <Fact>
@@ -112,7 +113,7 @@ Public Class DanaTests
         Dim sopir = ""
         Dim pesan = Tangkap(Sub() Dalam(Of formTransaksiExpedisi)(Sub() utama.InputDataExpedisiToolStripMenuItem.PerformClick(),
                                                               Sub(f)
-                                                                  Trip(f, Tanggal, "B 1 DNA")
+                                                                  Trip(f, Tanggal, "B 1 DNA", "")
                                                                   sopir = f.cbSopir.Text
                                                                   Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
                                                                                      Sub(c)
@@ -122,10 +123,9 @@ Public Class DanaTests
                                                                                      End Sub)
                                                                   f.dgv_biaya_expedisi.Rows(0).Cells("jumlah_biaya").Value = 250000
                                                                   f.btSimpanBaru.PerformClick()
-                                                                  Trip(f, Tanggal.AddDays(10), "B 2 DNA")
+                                                                  Trip(f, Tanggal.AddDays(10), "B 2 DNA", "DNA SOPIR 2")
                                                                   f.btSimpanBaru.PerformClick()
-                                                                  Trip(f, Tanggal, "B 1 DNA")
-                                                                  Console.WriteLine("DBG " & f.cbArmada.SelectedIndex & " " & f.cbSopir.SelectedIndex & " " & CStr(f.cbSopir.SelectedValue) & " n=" & f.cbSopir.Items.Count)
+                                                                  Trip(f, Tanggal, "B 1 DNA", "DNA SOPIR 1")
                                                                   f.BtSimpanTutup.PerformClick()
                                                               End Sub))
         Assert.Equal("DNA SOPIR 1", sopir)
@@ -138,5 +138,62 @@ Public Class DanaTests
         Assert.Equal("B 1 DNA/DNA SOPIR 1,B 2 DNA/DNA SOPIR 2", Skalar("select group_concat(a.kota,'/',s.nama order by d.idrec) from transaksi_detail d join m_supp_cust a on a.idrec=d.id_petugas1 join m_supp_cust s on s.idrec=d.id_petugas2 where d.idnota=" & nota))
         Assert.Equal("1", Skalar("select count(*) from transaksi_uang u join transaksi_detail d on d.idrec=u.kolom1 and d.keterangan2=u.uuid join m_satuan b on b.idrec=u.idbiaya" &
                                  " where u.status=2 and u.kolom2=30 and u.nominal=250000 and b.nama_satuan='DNA BBM' and u.id_reftrx=" & nota & " and d.id_petugas1=" & Id("m_supp_cust", "kota='B 1 DNA'")))
+    End Sub
+
+    Private Shared Sub Enter(c As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    <Fact>
+    Public Sub JurnalUmumDebitKreditTersimpan()
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "jurnal_umum"}, utama)
+        Dim kode = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_jurnal)(Sub() daftar.tsbTambah.PerformClick(),
+                                                      Sub(f)
+                                                          f.TextBox2.Text = "DNA SETORAN MODAL"
+                                                          f.tbKodeAkun.Text = "1-DNA"
+                                                          Enter(f.tbKodeAkun)
+                                                          f.tbDebit.Text = "500000"
+                                                          Enter(f.tbDebit)
+                                                          f.tbNamaAkun.Text = "DNA MODAL"
+                                                          Enter(f.tbNamaAkun)
+                                                          f.tbKredit.Text = "500000"
+                                                          Enter(f.tbKredit)
+                                                          kode = f.TextBox1.Text
+                                                          f.btSimpan.PerformClick()
+                                                      End Sub))
+        Assert.Equal({"Jurnal Umum Berhasil disimpan"}, pesan)
+        Assert.StartsWith("JU", kode)
+        Dim j = Id("transaksi_jurnal", "kode_jurnal='" & kode & "' and tot_debit=500000 and tot_kredit=500000 and keterangan='DNA SETORAN MODAL'")
+        Assert.Equal("DNA KAS:500000.000:0.000,DNA MODAL:0.000:500000.000", Skalar("select group_concat(s.nama_satuan,':',d.debit,':',d.kredit order by d.no_urut) from transaksi_jurnal_detail d join m_satuan s on s.idrec=d.id_akun where d.idrec_jurnal=" & j))
+    End Sub
+
+    <Fact>
+    Public Sub BayarDanaDikaitkanKeTripLewatBrowseDataNota()
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after) select 'DNA-EXP','2031-06-20',1,idrec,1500000,1500000 from m_supp_cust where kode='DNAC'")
+        Dim detil = Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,keterangan2,tanggal_checkout,id_petugas1,id_petugas2) values (" & nota & ",1," & Id("m_barang", "kodebarang='DNA-RUTE'") & ",1,1500000,1500000,'','2031-06-20'," & Id("m_supp_cust", "kode='DNAA2'") & "," & Id("m_supp_cust", "kode='DNAS2'") & ")")
+        Dim utama = BukaUtama(True)
+        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "bayardana"}, utama)
+        Dim rute = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
+                                                       Sub(f)
+                                                           Dalam(Of cariItem)(Sub() f.Button1.PerformClick(),
+                                                                              Sub(c)
+                                                                                  c.DateTimePicker1.Value = New Date(2031, 6, 20)
+                                                                                  c.DateTimePicker2.Value = New Date(2031, 6, 20)
+                                                                                  c.TextBox1.Text = "DNA-EXP"
+                                                                                  c.btCari.PerformClick()
+                                                                                  c.btSimpan.PerformClick()
+                                                                              End Sub)
+                                                           rute = f.tbNamaRute.Text & "/" & f.tbArmada.Text & "/" & f.tbSopir.Text
+                                                           f.TextBox3.Text = "75000"
+                                                           f.btSimpan.PerformClick()
+                                                       End Sub))
+        Assert.Equal({"Bayar Dana Tersimpan"}, pesan)
+        Assert.Equal("DNA JKT-BDG/B 2 DNA/DNA SOPIR 2", rute)
+        Dim uuid = Skalar("select keterangan2 from transaksi_detail where idrec=" & detil)
+        Assert.Equal(10, uuid.Length)
+        Assert.Equal("1", Skalar("select count(*) from transaksi_uang where status=2 and nominal=75000 and kolom2=30 and kolom1=" & detil & " and uuid='" & uuid & "'"))
     End Sub
 End Class

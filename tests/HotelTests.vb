@@ -46,16 +46,16 @@ Public Class HotelTests
         Return utama.MdiChildren.OfType(Of master_satuan)().Last()
     End Function
 
-    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it and closes it if still open.</summary>
+    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it, closes it if still open and disposes it.</summary>
     Private Shared Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T))
-        Dim dijalankan = False
+        Dim dibuka As T = Nothing
         Dim salah As Exception = Nothing
         Using tm As New Timer With {.Interval = 50}
             AddHandler tm.Tick, Sub()
                                     Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                     If f Is Nothing Then Return
                                     tm.Stop()
-                                    dijalankan = True
+                                    dibuka = f
                                     Try
                                         isi(f)
                                     Catch ex As Exception
@@ -66,8 +66,9 @@ Public Class HotelTests
             tm.Start()
             buka()
         End Using
+        Assert.True(dibuka IsNot Nothing, GetType(T).Name & " tidak terbuka")
+        dibuka.Dispose()
         If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
     End Sub
 
     Private Shared Sub Enter(c As Control)

@@ -16,13 +16,14 @@ Public Module Kit
         siap = True
     End Sub
 
-    ''' <summary>Runs act; each message box that opens meanwhile is closed, its text kept in the list returned.</summary>
-    Public Function Tangkap(act As Action) As List(Of String)
+    ''' <summary>Runs act; each message box that opens meanwhile is answered (jawab, else closed), its text kept in the list returned.</summary>
+    Public Function Tangkap(act As Action, Optional jawab As DialogResult = DialogResult.None) As List(Of String)
         Dim teks As New List(Of String)
         Using t As New Timer With {.Interval = 30}
             AddHandler t.Tick, Sub()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
                                        teks.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                                       If jawab <> DialogResult.None Then f.DialogResult = jawab
                                        f.Close()
                                    Next
                                End Sub

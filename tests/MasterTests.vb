@@ -19,7 +19,9 @@ Public Class MasterTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        utama.Dispose()
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
     End Sub
 
     Private Function Buka(menu As String) As master_satuan
@@ -32,20 +34,27 @@ Public Class MasterTests
     ''' (a closed dialog left to the finalizer makes Mono's Form.Dispose touch its owner on the finalizer thread). Returns the message texts.</summary>
     Private Function Dialog(Of T As Form)(isi As Action(Of T), act As Action, Optional jawab As DialogResult = DialogResult.None) As List(Of String)
         Dim dialognya As T = Nothing
+        Dim salah As Exception = Nothing
+        Dim pesan As List(Of String)
         Using tm As New Timer With {.Interval = 20}
             AddHandler tm.Tick, Sub()
                                     Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                     If dialognya IsNot Nothing OrElse f Is Nothing Then Return
                                     dialognya = f
-                                    isi(f)
+                                    Try
+                                        isi(f)
+                                    Catch ex As Exception
+                                        salah = ex
+                                    End Try
                                     If f.Visible Then f.Close()
                                 End Sub
             tm.Start()
-            Dim pesan = Tangkap(act, jawab)
-            Assert.True(dialognya IsNot Nothing, GetType(T).Name & " not opened")
-            dialognya.Dispose()
-            Return pesan
+            pesan = Tangkap(act, jawab)
         End Using
+        Assert.True(dialognya IsNot Nothing, GetType(T).Name & " not opened")
+        dialognya.Dispose()
+        If salah IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, salah)
+        Return pesan
     End Function
 
     Private Function Kolom(daftar As master_satuan, nama As String) As List(Of String)
@@ -216,7 +225,7 @@ Public Class MasterTests
     <Fact>
     Public Sub BarangTambahEditDanHapusDitolakBilaDipakai()
         Dim daftar = Buka("ItemBarangJasaToolStripMenuItem")
-        Dialog(Of tambah_barang)(Sub(f)
+        Dim pesan = Dialog(Of tambah_barang)(Sub(f)
                                      f.tbkode.Text = "BRG_T"
                                      f.tbnama.Text = "BARANG T"
                                      Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
@@ -228,6 +237,7 @@ Public Class MasterTests
                                      satuan.Rows.Add(r)
                                      f.btSimpan.PerformClick()
                                  End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Assert.Equal({"Barang Tersimpan"}, pesan)
         Dim id = Skalar("select idrec from m_barang where kodebarang='BRG_T'")
         Assert.Equal("1500.000", Skalar("select harga_jual from m_barang_detail where urutan=1 and idrec_barang=" & id))
         Pilih(daftar, "kodebarang", "BRG_T")

@@ -3,9 +3,16 @@ Public Class OpsiTests
         SiapDatabase()
     End Sub
 
+    ''' <summary>Masuk lewat LoginForm1; jendela utama sisa tes yang gagal dibuang dulu.</summary>
     Private Function Masuk(user As String, pass As String) As MDIParent1
+        For Each sisa In Application.OpenForms.OfType(Of MDIParent1)().ToList()
+            sisa.Dispose()
+        Next
         Dim login As New LoginForm1
         Tangkap(Sub() login.Show())
+        Do While login.BackgroundWorker1.IsBusy
+            Application.DoEvents()
+        Loop
         login.UsernameTextBox.Text = user
         login.PasswordTextBox.Text = pass
         Tangkap(Sub() login.OK.PerformClick())
@@ -17,7 +24,7 @@ Public Class OpsiTests
         Return Skalar("insert into login (username9,password9,aktif,waktu_input) values ('" & nama & "','" & Encrypt(pass) & "',1,NOW());select LAST_INSERT_ID();")
     End Function
 
-    ''' <summary>buka membuka dialog modal T; isi dijalankan sekali begitu dialog tampil, dialog dibuang setelah tertutup. Pesan yang muncul dikembalikan.</summary>
+    ''' <summary>buka membuka dialog modal T; isi dijalankan sekali begitu dialog tampil; dialog yang masih terbuka sesudahnya ditutup lalu dibuang. Pesan yang muncul dikembalikan.</summary>
     Private Function DiDialog(Of T As Form)(buka As Action, isi As Action(Of T)) As List(Of String)
         Dim dialog As T = Nothing
         Using tunggu As New Timer With {.Interval = 50}
@@ -26,6 +33,7 @@ Public Class OpsiTests
                                         If dialog Is Nothing Then Return
                                         tunggu.Stop()
                                         isi(dialog)
+                                        If dialog.Visible Then dialog.Close()
                                     End Sub
             tunggu.Start()
             Dim pesan = Tangkap(buka)

@@ -1,49 +1,70 @@
 ''' <summary>Transaksi &gt; POS and POS (Tanpa Harga), as the admin: the window as TampilkanPOS opens it, paid through bayarPOS.</summary>
 Public Class PosTests
-    Private Shared utama As MDIParent1
+    Implements IDisposable
+
+    Private ReadOnly utama As MDIParent1
 
     Public Sub New()
         SiapDatabase()
-        If utama Is Nothing Then
-            Dim login As New LoginForm1
-            Tangkap(Sub() login.Show())
-            login.UsernameTextBox.Text = "admin"
-            login.PasswordTextBox.Text = "admin"
-            Tangkap(Sub() login.OK.PerformClick())
-            utama = Application.OpenForms.OfType(Of MDIParent1)().Single()
-        End If
+        Dim login As New LoginForm1
+        Tangkap(Sub() login.Show())
+        Do While login.BackgroundWorker1.IsBusy
+            Application.DoEvents()
+        Loop
+        login.UsernameTextBox.Text = "admin"
+        login.PasswordTextBox.Text = "admin"
+        Tangkap(Sub() login.OK.PerformClick())
+        utama = Application.OpenForms.OfType(Of MDIParent1)().Single()
     End Sub
 
-    ''' <summary>An item of the test's own: one PCS unit at harga, opening stock stok.</summary>
-    Private Shared Function Barang(kode As String, harga As Double, stok As Double) As Integer
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>An item of the test's own: one PCS unit at harga (bought at half), opening stock 10.</summary>
+    Private Shared Function Barang(kode As String, harga As Double) As Integer
         Dim id = CInt(Skalar("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,komisi,waktu_input) values ('" & kode & "','BARANG " & kode & "',1,1,0,now());select last_insert_id();"))
-        Skalar("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual,harga_jual2,harga_jual3,harga_jual4,harga_jual5,barcode) values (" & id & ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,1," & harga / 2 & "," & harga & "," & harga & "," & harga & "," & harga & "," & harga & ",'" & kode & "');select 1;")
-        Skalar("insert into kartu_stok (idtransaksi,awal,masuk,keluar,akhir,idbarang,waktu,idgudang) values (0,0," & stok & ",0,0," & id & ",now(),(select idrec from m_satuan where status=3 and default_pakai=1));select 1;")
+        Skalar("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual,harga_jual2,harga_jual3,harga_jual4,harga_jual5,barcode) values (" & id & ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,1," & harga / 2 & "," & harga & "," & harga & "," & harga & "," & harga & "," & harga & ",'" & kode & "');" &
+               "insert into kartu_stok (idtransaksi,awal,masuk,keluar,akhir,idbarang,waktu,idgudang) values (0,0,10,0,0," & id & ",now()-interval 1 day,(select idrec from m_satuan where status=3 and default_pakai=1));select 1;")
         Return id
     End Function
 
-    ''' <summary>Raises KeyDown on the control as a key press would (the form's KeyPreview handler for the form itself).</summary>
+    ''' <summary>Raises KeyDown on the control as a key press would (on the form itself: its KeyPreview F-keys).</summary>
     Private Shared Sub Tekan(c As Control, k As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
-    ''' <summary>Runs pemicu; once a form T is shown meanwhile, aksi runs on it. Message boxes are closed; their texts are returned.</summary>
-    Private Shared Function SaatTerbuka(Of T As Form)(pemicu As Action, aksi As Action(Of T)) As List(Of String)
-        Return Tangkap(Sub()
-                           Using w As New Timer With {.Interval = 50}
-                               AddHandler w.Tick, Sub()
-                                                      Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                                      If f Is Nothing Then Return
-                                                      w.Stop()
-                                                      aksi(f)
-                                                  End Sub
-                               w.Start()
-                               pemicu()
-                           End Using
-                       End Sub)
+    ''' <summary>Runs pemicu; once a (modal) form T shows meanwhile, aksi runs on it and the form is closed if still open.
+    ''' Message boxes are answered with jawab and closed; their texts are returned.</summary>
+    Private Shared Function SaatTerbuka(Of T As Form)(pemicu As Action, aksi As Action(Of T), Optional jawab As DialogResult = DialogResult.No) As List(Of String)
+        Dim dijalankan = False
+        Dim salah As Exception = Nothing
+        Dim pesan = Tangkap(Sub()
+                                Using w As New Timer With {.Interval = 50}
+                                    AddHandler w.Tick, Sub()
+                                                           Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                                           If f Is Nothing Then Return
+                                                           w.Stop()
+                                                           dijalankan = True
+                                                           Try
+                                                               aksi(f)
+                                                           Catch ex As Exception
+                                                               salah = ex
+                                                           End Try
+                                                           If f.Visible Then f.Close()
+                                                       End Sub
+                                    w.Start()
+                                    pemicu()
+                                End Using
+                            End Sub, jawab)
+        If salah IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, salah)
+        Assert.True(dijalankan, GetType(T).Name & " not opened")
+        Return pesan
     End Function
 
-    Private Shared Function BukaPOS(Optional tanpaHarga As Boolean = False) As pos
+    Private Function BukaPOS(Optional tanpaHarga As Boolean = False) As pos
         Tangkap(Sub() If tanpaHarga Then utama.POSSJToolStripMenuItem.PerformClick() Else utama.POSToolStripMenuItem.PerformClick())
         Dim p = Application.OpenForms.OfType(Of pos)().Last()
         p.btDefaultCust.PerformClick()
@@ -51,44 +72,169 @@ Public Class PosTests
         Return p
     End Function
 
-    ''' <summary>Scans the code and enters the quantity, as the cashier does.</summary>
-    Private Shared Function Scan(p As pos, kode As String, qty As Double, Optional diskon As String = "") As List(Of String)
+    ''' <summary>Scans the code, types the quantity (and line discount) and presses Enter, as the cashier does.</summary>
+    Private Shared Function Scan(p As pos, kode As String, qty As Double, Optional diskon As String = "", Optional jawab As DialogResult = DialogResult.None) As List(Of String)
         Return Tangkap(Sub()
                            p.tbkodebarangbarcode.Text = kode
                            Tekan(p.tbkodebarangbarcode, Keys.Enter)
                            p.tbqty.Text = qty
                            If diskon <> "" Then p.tbdiskon.Text = diskon
                            Tekan(p.tbqty, Keys.Enter)
-                       End Sub)
+                       End Sub, jawab)
     End Function
 
+    ''' <summary>F10, then in bayarPOS the cash typed into the default account's row and Simpan; the print question is answered No.</summary>
+    Private Shared Function Bayar(p As pos, tunai As Double) As List(Of String)
+        Return SaatTerbuka(Of bayarPOS)(Sub() Tekan(p, Keys.F10), Sub(f)
+                                                                      KetikSel(f.DataGridView1, "nominal", tunai)
+                                                                      f.btSimpan.PerformClick()
+                                                                  End Sub)
+    End Function
+
+    ''' <summary>Types nilai into the first row's cell kolom and leaves it, as the user does.</summary>
+    Private Shared Sub KetikSel(dgv As DataGridView, kolom As String, nilai As Object)
+        dgv.CurrentCell = dgv.Rows(0).Cells(kolom)
+        dgv.BeginEdit(True)
+        dgv.EditingControl.Text = nilai
+        dgv.EndEdit()
+    End Sub
+
     Private Shared Function NotaDari(idBarang As Integer) As String
-        Return Skalar("select ifnull(max(idnota),0) from transaksi_detail where idbarang=" & idBarang)
+        Return Skalar("select max(idnota) from transaksi_detail where idbarang=" & idBarang)
     End Function
 
     <Fact>
     Public Sub JualTunaiDuaBarang()
-        Dim a = Barang("POSA1", 10000, 10)
-        Dim b = Barang("POSB1", 2500, 10)
+        Dim a = Barang("POSA1", 10000)
+        Dim b = Barang("POSB1", 2500)
         Dim p = BukaPOS()
         Assert.Empty(Scan(p, "POSA1", 1))
         Assert.Empty(Scan(p, "POSB1", 2))
-        Assert.Equal(2, p.DataGridView1.Rows.Count)
         Assert.Equal("15,000", p.LabelNominalAtas.Text)
 
-        Dim pesan = SaatTerbuka(Of bayarPOS)(Sub() Tekan(p, Keys.F10), Sub(f)
-                                                                         f.Button6.PerformClick()
-                                                                         f.btSimpan.PerformClick()
-                                                                     End Sub)
+        Dim pesan = Bayar(p, 100000)
         Dim nota = NotaDari(a)
+        Assert.Contains(Skalar("select kode_nota from transaksi_head where idrec=" & nota), pesan(0))
         Assert.Equal(nota, NotaDari(b))
         Assert.Equal("15000.000", Skalar("select grand_total_after from transaksi_head where jenis=1 and idrec=" & nota))
-        Assert.Equal("1.000", Skalar("select sum(keluar) from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
-        Assert.Equal("2.000", Skalar("select sum(keluar) from kartu_stok where idbarang=" & b & " and idtransaksi=" & nota))
+        Assert.Equal("1.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
+        Assert.Equal("2.000", Skalar("select keluar from kartu_stok where idbarang=" & b & " and idtransaksi=" & nota))
         Assert.Equal("100000.000", Skalar("select nominal from transaksi_uang where status=1 and id_reftrx=" & nota))
         Assert.Equal("85000.000", Skalar("select nominal from transaksi_uang where status=2 and keterangan='KEMBALIAN POS' and id_reftrx=" & nota))
-        Assert.Contains(pesan, Function(m) m.StartsWith("Payment "))
         Assert.Equal(0, p.DataGridView1.Rows.Count)
-        p.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DiskonPersenDanRupiahPerBaris()
+        Dim a = Barang("POSA2", 10000)
+        Dim b = Barang("POSB2", 2500)
+        Dim p = BukaPOS()
+        Scan(p, "POSA2", 1, "10%")
+        Scan(p, "POSB2", 2, "500")
+        Assert.Equal("13,000", p.LabelNominalAtas.Text)
+
+        Bayar(p, 13000)
+        Dim nota = NotaDari(a)
+        Assert.Equal("9000.000 1000.000", Skalar("select concat(grand_total,' ',diskon_persen_nominal_1) from transaksi_detail where idbarang=" & a))
+        Assert.Equal("4000.000 500.000", Skalar("select concat(grand_total,' ',diskon_persen_nominal_1) from transaksi_detail where idbarang=" & b))
+        Assert.Equal("13000.000", Skalar("select grand_total_after from transaksi_head where idrec=" & nota))
+    End Sub
+
+    <Fact>
+    Public Sub HargaPromoDariJumlah()
+        Dim a = Barang("POSP1", 10000)
+        Skalar("insert into m_barang_program (idbarang,idsatuan,urutan,kriteria,qty_kriteria,start_date,end_date,hjual1,hjual2,hjual3,hjual4,hjual5) values (" & a &
+               ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,'>=',3,now()-interval 1 day,now()+interval 1 day,8000,8000,8000,8000,8000);" &
+               "update daftar_menu set aktif=1 where nama='MODUL PROMO';select 1;")
+        utama.LoadModuleFunsgi()
+        Try
+            Dim p = BukaPOS()
+            Dim pesan = Scan(p, "POSP1", 3, jawab:=DialogResult.Yes)
+            Assert.Equal({"Ada Promo barang dan satuan ini, rubah ke PROMO ?"}, pesan)
+            Assert.Equal("24,000", p.LabelNominalAtas.Text)
+            Bayar(p, 24000)
+            Assert.Equal("8000.000 1", Skalar("select concat(harga,' ',is_promo) from transaksi_detail where idbarang=" & a))
+            Finally
+            Skalar("update daftar_menu set aktif=0 where nama='MODUL PROMO';select 1;")
+            utama.LoadModuleFunsgi()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TunaiKurangDariTotalDitolak()
+        Dim a = Barang("POSK1", 10000)
+        Dim p = BukaPOS()
+        Scan(p, "POSK1", 1)
+        Dim pesan = Bayar(p, 5000)
+        Assert.Contains("Pembayaran Kurang untuk Tunai Cash" & vbCrLf & "Harap Isi Nominal Yang benar !", pesan)
+        Assert.Equal("", Skalar("select ifnull(max(idnota),'') from transaksi_detail where idbarang=" & a))
+        Assert.Equal(1, p.DataGridView1.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub NotaDitundaLaluDipanggil()
+        Dim a = Barang("POST1", 4000)
+        Dim p = BukaPOS()
+        Scan(p, "POST1", 2)
+        Dim pesan = Tangkap(Sub() Tekan(p, Keys.F5))
+        Dim tunda = NotaDari(a)
+        Dim kode = Skalar("select kode_nota from transaksi_head where jenis=10 and idrec=" & tunda)
+        Assert.Equal({"Nota " & kode & " Ditunda"}, pesan)
+        Assert.Equal("0", Skalar("select count(*) from kartu_stok where idtransaksi=" & tunda))
+        Assert.Equal(0, p.DataGridView1.Rows.Count)
+
+        SaatTerbuka(Of cariItem)(Sub() Tekan(p, Keys.F6), Sub(f)
+                                                              f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("kode_nota")
+                                                              f.btSimpan.PerformClick()
+                                                          End Sub)
+        Assert.Equal(1, p.DataGridView1.Rows.Count)
+        Assert.Equal("POST1 2 8000", p.DataGridView1.Rows(0).Cells("kodebarang").Value & " " & p.DataGridView1.Rows(0).Cells("qty").Value & " " & p.DataGridView1.Rows(0).Cells("total").Value)
+        Assert.Equal("0", Skalar("select count(*) from transaksi_head where idrec=" & tunda))
+
+        Bayar(p, 8000)
+        Assert.Equal("2.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & NotaDari(a)))
+    End Sub
+
+    <Fact>
+    Public Sub ReturMengembalikanStok()
+        Dim a = Barang("POSR1", 5000)
+        Dim p = BukaPOS()
+        Scan(p, "POSR1", 2)
+        Bayar(p, 10000)
+        Dim jual = NotaDari(a)
+        Dim kode = Skalar("select kode_nota from transaksi_head where idrec=" & jual)
+        Assert.Equal("8.000", Skalar("select sum(masuk)-sum(keluar) from kartu_stok where idbarang=" & a))
+
+        SaatTerbuka(Of transakiForm)(Sub() p.btRetur.PerformClick(),
+                                     Sub(f)
+                                         Assert.Equal("salesretur", f.DariMana)
+                                         f.cbKodeCustomer.SelectedValue = p.cbKodeCust.SelectedValue
+                                         f.cbKodeSales.SelectedValue = p.cbKodeSales.SelectedValue
+                                         SaatTerbuka(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
+                                                                  Sub(c)
+                                                                      c.btCari.PerformClick()
+                                                                      c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("chkPilih").Value = True
+                                                                      c.btSimpan.PerformClick()
+                                                                  End Sub)
+                                         KetikSel(f.DataGridView1, "qty", 2)
+                                         f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                     End Sub)
+        Dim retur = Skalar("select idnota from transaksi_detail where idnota_retur=" & jual)
+        Assert.Equal("5", Skalar("select jenis from transaksi_head where idrec=" & retur))
+        Assert.Equal("2.000", Skalar("select masuk from kartu_stok where idtransaksi=" & retur))
+        Assert.Equal("10.000", Skalar("select sum(masuk)-sum(keluar) from kartu_stok where idbarang=" & a))
+    End Sub
+
+    <Fact>
+    Public Sub POSTanpaHarga()
+        Dim a = Barang("POSS1", 10000)
+        Dim p = BukaPOS(tanpaHarga:=True)
+        Assert.True(p.tbharga.ReadOnly)
+        Scan(p, "POSS1", 3)
+        Assert.Equal("0", p.LabelNominalAtas.Text)
+        Bayar(p, 0)
+        Dim nota = NotaDari(a)
+        Assert.Equal("0.000 0.000", Skalar("select concat(harga,' ',hbeli) from transaksi_detail where idnota=" & nota))
+        Assert.Equal("3.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
     End Sub
 End Class

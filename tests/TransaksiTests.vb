@@ -57,14 +57,14 @@ Public Class TransaksiTests
         Return utama.MdiChildren.OfType(Of master_satuan)().Last()
     End Function
 
-    ''' <summary>Runs buka; once transakiForm shows (modal), runs isi on it and closes it if still open. Returns the messages.</summary>
-    Private Shared Function Nota(buka As Action, isi As Action(Of transakiForm)) As List(Of String)
+    ''' <summary>Runs buka; once a form T shows (modal), runs isi on it and closes it if still open. Returns the messages.</summary>
+    Private Shared Function Dalam(Of T As Form)(buka As Action, isi As Action(Of T)) As List(Of String)
         Dim dijalankan = False
         Dim salah As Exception = Nothing
         Dim pesan = Tangkap(Sub()
                                 Using tm As New Timer With {.Interval = 50}
                                     AddHandler tm.Tick, Sub()
-                                                            Dim f = Application.OpenForms.OfType(Of transakiForm)().FirstOrDefault(Function(x) x.Visible)
+                                                            Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
                                                             If f Is Nothing Then Return
                                                             tm.Stop()
                                                             dijalankan = True
@@ -79,9 +79,15 @@ Public Class TransaksiTests
                                     buka()
                                 End Using
                             End Sub)
-        If salah IsNot Nothing Then Throw New Exception("di transakiForm", salah)
-        Assert.True(dijalankan, "transakiForm tidak terbuka")
+        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
+        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
         Return pesan
+    End Function
+
+    ''' <summary>A new note from the list's Tambah, filled by isi.</summary>
+    Private Function NotaBaru(menu As ToolStripMenuItem, isi As Action(Of transakiForm)) As List(Of String)
+        Dim daftar = BukaDaftar(menu)
+        Return Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(), isi)
     End Function
 
     Private Shared Sub Tekan(c As Control, k As Keys)
@@ -112,36 +118,174 @@ Public Class TransaksiTests
     Public Sub JualDuaBarisBukaLagiUbahDanCetak()
         Dim a = Barang("TRXJ1", 4000, 10000, 20), b = Barang("TRXJ2", 1000, 2500, 20)
         Dim daftar = BukaDaftar(utama.SalesInvoiceToolStripMenuItem)
-        Dim pesan = Nota(Sub() daftar.tsbTambah.PerformClick(),
-                         Sub(f)
-                             Kepala(f, pelanggan)
-                             Assert.Equal("JL TRX", f.tbAlamatCustomer.Text)
-                             Ketik(f, "TRXJ1", 2)
-                             Ketik(f, "TRXJ2", 4)
-                             f.tbdiskonpersen.Text = "10%"
-                             f.SimpanDanTutupToolStripMenuItem.PerformClick()
-                         End Sub)
+        Dim pesan = Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                           Sub(f)
+                                               Kepala(f, pelanggan)
+                                               Assert.Equal("JL TRX", f.tbAlamatCustomer.Text)
+                                               Ketik(f, "TRXJ1", 2)
+                                               Ketik(f, "TRXJ2", 4)
+                                               f.tbdiskonpersen.Text = "10%"
+                                               f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                           End Sub)
         Dim id = NotaDari(a)
         Assert.Equal(1, pesan.Count)
         Assert.Equal("1|" & pelanggan & "|30000.000|3000.000|27000.000", Skalar("select concat_ws('|',jenis,id_suppcust,total,diskon_persen_nominal,grand_total_after) from transaksi_head where idrec=" & id))
-        Assert.Equal("2:20000.000:0,4:10000.000:0", Skalar("select group_concat(concat_ws(':',qty+0,grand_total,is_ksg) order by urutan) from transaksi_detail where idnota=" & id))
+        Assert.Equal("2.000:20000.000:0,4.000:10000.000:0", Skalar("select group_concat(concat_ws(':',qty,grand_total,is_ksg) order by urutan) from transaksi_detail where idnota=" & id))
         Assert.Equal(18, Stok(a))
         Assert.Equal(16, Stok(b))
 
-        pesan = Nota(Sub() daftar.PanggilTransaksi("salesinvoice", True, id, False),
-                     Sub(f)
-                         Assert.Equal(pelanggan, f.cbKodeCustomer.SelectedValue)
-                         Assert.Equal(2, f.DataGridView1.Rows.Count)
-                         Isi(f.DataGridView1, 0, "qty", 3)
-                         f.SimpanStandbyToolStripMenuItem.PerformClick()
-                         f.PreviewNotaJualToolStripMenuItem.PerformClick()
-                     End Sub)
+        pesan = Dalam(Of transakiForm)(Sub() daftar.PanggilTransaksi("salesinvoice", True, id, False),
+                                       Sub(f)
+                                           Assert.Equal(pelanggan, f.cbKodeCustomer.SelectedValue)
+                                           Isi(f.DataGridView1, 0, "qty", 3)
+                                           f.SimpanStandbyToolStripMenuItem.PerformClick()
+                                           f.PreviewNotaJualToolStripMenuItem.PerformClick()
+                                       End Sub)
         Assert.Equal(1, pesan.Count)
-        Assert.Equal("40000.000", Skalar("select total from transaksi_head where idrec=" & id))
+        Assert.Equal("40000.000|36000.000", Skalar("select concat_ws('|',total,grand_total_after) from transaksi_head where idrec=" & id))
+        Assert.Equal("2", Skalar("select count(*) from transaksi_detail where idnota=" & id))
         Assert.Equal(17, Stok(a))
         Dim cetak = Application.OpenForms.OfType(Of ReportViewerForm)().Single()
         Dim doc = DirectCast(cetak.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Assert.Equal(2, doc.Database.Tables("pos_bengkel_detail_item").DataTable.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub BeliMemperbaruiHargaBeli()
+        Dim a = Barang("TRXB1", 4000, 6000, 0)
+        Dim pesan = NotaBaru(utama.PembelianToolStripMenuItem1,
+                             Sub(f)
+                                 Kepala(f, pemasok)
+                                 f.tbInvNoSupplier.Text = "INV-TRX"
+                                 Ketik(f, "TRXB1", 5)
+                                 Isi(f.DataGridView1, 0, "harga", 4500)
+                                 Isi(f.DataGridView1, 0, "update_harga_beli", True)
+                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                             End Sub)
+        Dim id = NotaDari(a)
+        Assert.Equal(1, pesan.Count)
+        Assert.Equal("2|" & pemasok & "|22500.000|INV-TRX", Skalar("select concat_ws('|',jenis,id_suppcust,grand_total_after,keterangan3) from transaksi_head where idrec=" & id))
+        Assert.Equal("5.000|4500.000", Skalar("select concat_ws('|',qty,harga) from transaksi_detail where idnota=" & id))
+        Assert.Equal("5.000", Skalar("select masuk from kartu_stok where idtransaksi=" & id))
+        Assert.Equal("4500.000|6000.000", Skalar("select concat_ws('|',harga_beli,harga_jual) from m_barang_detail where idrec_barang=" & a))
+    End Sub
+
+    <Fact>
+    Public Sub ReturJualDibatasiYangTerjual()
+        Dim a = Barang("TRXR1", 4000, 10000, 10)
+        Dim jual = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after) values ('JLTRXR',now(),1," & pelanggan & ",30000,30000)")
+        Sql("insert into transaksi_detail (idnota,urutan,idbarang,idsatuan,qty_satuan,idgudang,qty,harga,grand_total,level_harga) values (" & jual & ",1," & a &
+            ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,(select idrec from m_satuan where status=3 and default_pakai=1),3,10000,30000,1)")
+        Dim pesan = NotaBaru(utama.SalesReturToolStripMenuItem,
+                             Sub(f)
+                                 Kepala(f, pelanggan)
+                                 Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
+                                                    Sub(c)
+                                                        c.btCari.PerformClick()
+                                                        c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = "JLTRXR").Cells("chkPilih").Value = True
+                                                        c.btSimpan.PerformClick()
+                                                    End Sub)
+                                 Isi(f.DataGridView1, 0, "qty", 5)
+                                 Assert.Equal(3.0, CDbl(f.DataGridView1.Rows(0).Cells("qty").Value))
+                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                             End Sub)
+        Dim retur = CInt(Skalar("select idnota from transaksi_detail where idnota_retur=" & jual))
+        Assert.Equal(1, pesan.Count)
+        Assert.Equal("5|-30000.000", Skalar("select concat_ws('|',jenis,grand_total_after) from transaksi_head where idrec=" & retur))
+        Assert.Equal("3.000|1", Skalar("select concat_ws('|',qty,status_retur) from transaksi_detail where idnota=" & retur))
+        Assert.Equal(13, Stok(a))
+    End Sub
+
+    <Fact>
+    Public Sub OrderJualTanpaKartuStok()
+        Dim a = Barang("TRXO1", 4000, 10000, 10)
+        Dim pesan = NotaBaru(utama.SalesOrderToolStripMenuItem,
+                             Sub(f)
+                                 Kepala(f, pelanggan)
+                                 Ketik(f, "TRXO1", 4)
+                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                             End Sub)
+        Dim id = NotaDari(a)
+        Assert.Equal(1, pesan.Count)
+        Assert.Equal("10|40000.000", Skalar("select concat_ws('|',jenis,grand_total_after) from transaksi_head where idrec=" & id))
+        Assert.Equal("4.000", Skalar("select qty from transaksi_detail where idnota=" & id))
+        Assert.Equal("0", Skalar("select count(*) from kartu_stok where idtransaksi=" & id))
+        Assert.Equal(10, Stok(a))
+    End Sub
+
+    <Fact>
+    Public Sub KoreksiStokDenganQty()
+        Dim a = Barang("TRXK1", 4000, 10000, 10), b = Barang("TRXK2", 4000, 10000, 10)
+        Dim pesan = NotaBaru(utama.KoreksiStokToolStripMenuItem,
+                             Sub(f)
+                                 Ketik(f, "TRXK1", 3)
+                                 Ketik(f, "TRXK2", -2)
+                                 f.SimpanStandbyToolStripMenuItem.PerformClick()
+                                 f.tsbPrintNotaStok.PerformClick()
+                             End Sub)
+        Dim id = NotaDari(a)
+        Assert.Equal(1, pesan.Count)
+        Assert.Equal("3", Skalar("select jenis from transaksi_head where idrec=" & id))
+        Assert.Equal("3.000:10:13,-2.000:10:8", Skalar("select group_concat(concat_ws(':',qty,keterangan1,keterangan2) order by urutan) from transaksi_detail where idnota=" & id))
+        Assert.Equal(13, Stok(a))
+        Assert.Equal(8, Stok(b))
+        Dim cetak = Application.OpenForms.OfType(Of ReportViewerForm)().Single()
+        Dim doc = DirectCast(cetak.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
+        Assert.Equal(2, doc.Database.Tables("transaksi_detail_koreksi").DataTable.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OpnameDenganStokAkhir()
+        Dim a = Barang("TRXS1", 4000, 10000, 10)
+        Dim pesan = NotaBaru(utama.StokOpnameToolStripMenuItem,
+                             Sub(f)
+                                 f.rbStokAkhirKoreksi.Checked = True
+                                 Ketik(f, "TRXS1", 7)
+                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                             End Sub)
+        Dim id = NotaDari(a)
+        Assert.Equal(1, pesan.Count)
+        Assert.Equal("4", Skalar("select jenis from transaksi_head where idrec=" & id))
+        Assert.Equal("-3.000", Skalar("select qty from transaksi_detail where idnota=" & id))
+        Assert.Equal("3.000", Skalar("select keluar from kartu_stok where idtransaksi=" & id))
+        Assert.Equal(7, Stok(a))
+    End Sub
+
+    <Fact>
+    Public Sub JualExpedisiDenganBiayaPerjalanan()
+        Dim a = Barang("TRXE1", 4000, 10000, 10)
+        Dim armada = Sql("insert into m_supp_cust (kode,nama,kota,status,aktif) values ('TRXA','TRX TRUK','B 1 TRX',4,1)")
+        Dim sopir = Sql("insert into m_supp_cust (kode,nama,status,aktif,id_jabatan) values ('TRXP','TRX SOPIR',3,1,(select idrec from m_satuan where `status`=2 and nama_satuan='SOPIR' limit 1))")
+        If Skalar("select count(*) from m_supp_cust where idrec=" & sopir & " and id_jabatan is not null") = "0" Then
+            DataExecuteDML("update m_supp_cust set id_jabatan=" & Sql("insert into m_satuan (nama_satuan,status,aktif) values ('SOPIR',2,1)") & " where idrec=" & sopir)
+        End If
+        Dim biaya = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('TRX SOLAR',7,1)")
+        Modul_Expedisi = True
+        Try
+            Dim daftar = BukaDaftar(utama.SalesInvoiceToolStripMenuItem)
+            Dim pesan = Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                               Sub(f)
+                                                   Kepala(f, pelanggan)
+                                                   Ketik(f, "TRXE1", 1)
+                                                   Isi(f.DataGridView1, 0, "armada", armada)
+                                                   Isi(f.DataGridView1, 0, "sopir", sopir)
+                                                   f.SimpanStandbyToolStripMenuItem.PerformClick()
+                                                   Dalam(Of tambah_trxbiaya_expedisi)(Sub() f.tsbTambahBiaya.PerformClick(),
+                                                                                      Sub(b)
+                                                                                          b.cbNamaBiaya.SelectedValue = biaya
+                                                                                          b.TextBox3.Text = 150000
+                                                                                          b.btSimpan.PerformClick()
+                                                                                      End Sub)
+                                                   Assert.Equal("150,000", f.tbTotalBiaya.Text)
+                                                   f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                               End Sub)
+            Dim id = NotaDari(a)
+            Assert.Equal(3, pesan.Count) ' Harap isi Sopir (armada entered first), then two saves
+            Assert.Equal(armada & "|" & sopir, Skalar("select concat_ws('|',id_petugas1,id_petugas2) from transaksi_detail where idnota=" & id))
+            Assert.Equal("150000.000|" & biaya, Skalar("select concat_ws('|',u.nominal,u.idbiaya) from transaksi_uang u join transaksi_detail d on d.idrec=u.kolom1 where u.kolom2=30 and d.idnota=" & id))
+        Finally
+            Modul_Expedisi = False
+        End Try
     End Sub
 
 End Class
