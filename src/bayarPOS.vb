@@ -182,6 +182,7 @@ Public Class bayarPOS
                 DataGridView1.CurrentCell = DataGridView1.Rows(i).Cells("nominal")
                 DataGridView1.BeginEdit(True)
                 DataGridView1.Rows(i).Cells("nominal").Value = NominalIsi
+                If DataGridView1.EditingControl IsNot Nothing Then DataGridView1.EditingControl.Text = NominalIsi 'Mono: the open editor keeps its own text
                 If selesaiisi = True Then
                     DataGridView1.EndEdit()
                 End If

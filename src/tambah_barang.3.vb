@@ -352,7 +352,7 @@ Partial Public Class tambah_barang
                     ' If the category id cannot be selected, the combo is left blank instead of
                     ' stopping the load.
                     Try
-                        ComboBox4.SelectedValue = antiNullString(dt(0)("id_kategori"))
+                        ComboBox4.SelectedValue = CInt(antiNullNumber(dt(0)("id_kategori")))
                     Catch ex As Exception
                         ComboBox4.Text = ""
                     End Try

@@ -375,7 +375,7 @@ Partial Public Class tambah_barang
                 akhirTextCommand = akhirTextCommand & ",'" & MySqlHelper.EscapeString(tbKeterangan2.Text) & "','" & MySqlHelper.EscapeString(tbKeterangan3.Text) & "','" & MySqlHelper.EscapeString(tbKeterangan4.Text) & "'"
 
                 akhirTextCommand = akhirTextCommand & "," & CDbl(tbMinStok.Text) & "," & CDbl(tbMaxStok.Text) & "," &
-                            cbSupplier.SelectedValue
+                            antiNullNumber(cbSupplier.SelectedValue)
 
                 xxQueriUpdate = QueriInsert("m_barang", awalTextCommand, akhirTextCommand, True)
                 xxqueriUpdateFoto = xxqueriUpdateFoto & QueriFotoInsert()

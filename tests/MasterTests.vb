@@ -228,13 +228,16 @@ Public Class MasterTests
         Dim pesan = Dialog(Of tambah_barang)(Sub(f)
                                      f.tbkode.Text = "BRG_T"
                                      f.tbnama.Text = "BARANG T"
+                                     ' the unit row goes into the grid's table; rebinding shows it (Mono's grid binds its new row through AddNew)
                                      Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
+                                     f.dgv_satuanDetil.DataSource = Nothing
                                      Dim r = satuan.NewRow
                                      r("nama_satuan") = "PCS"
                                      r("qty_satuan") = 1
                                      r("harga_beli") = 1000
                                      r("harga_jual") = 1500
                                      satuan.Rows.Add(r)
+                                     f.dgv_satuanDetil.DataSource = satuan
                                      f.btSimpan.PerformClick()
                                  End Sub, Sub() daftar.tsbTambah.PerformClick())
         Assert.Equal({"Barang Tersimpan"}, pesan)

@@ -114,6 +114,8 @@ Public Class OpsiTests
             If idMenu = 2 Then baris.Cells("chktambah").Value = 1
         Next
         akses.cb_disable_edit_harga.Checked = True
+        akses.cb_gudang_tampil.Checked = True
+        akses.checklistBoxGudang.SetItemChecked(akses.checklistBoxGudang.Items.IndexOf("NORMAL"), True)
         akses.cb_pos_kolom_barcode.Checked = True
         Assert.Equal({"Profile Management Akses Tersimpan"}, Tangkap(Sub() akses.btSimpan.PerformClick()))
         utama.Dispose()
@@ -125,11 +127,13 @@ Public Class OpsiTests
         Assert.False(utama.TransaksiToolStripMenuItem.Visible)
         Assert.False(utama.ToolsMenu.Visible)
         Assert.True(Umum_Var_disable_edit_harga)
+        Assert.Equal(Skalar("select idrec from m_satuan where status=3 and nama_satuan='NORMAL'"), varString_IDGudang)
         Tangkap(Sub() utama.CustomerToolStripMenuItem.PerformClick())
         Dim daftar = utama.MdiChildren.OfType(Of master_satuan)().Single()
         Assert.True(daftar.tsbTambah.Available)
         Assert.False(daftar.tsbHapus.Available)
-        utama.Dispose()
+        Masuk("admin", "admin").Dispose()
+        Assert.False(Umum_Var_gudang_tampil)
     End Sub
 
     <Fact>
