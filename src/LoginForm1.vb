@@ -181,7 +181,7 @@ Public Class LoginForm1
         ExitTOTAL()
     End Sub
     Private Sub LoginForm1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The update check starts first so it runs while the screen and the connection load.
+        ' The update check starts first; it waits for this window's thread, so it runs once Load has read the connection.
         BackgroundWorker1.RunWorkerAsync()
 
         UbahProfileForm(Me)
@@ -300,6 +300,7 @@ Public Class LoginForm1
         ' This runs on a worker thread, so no controls are touched here.
         dariLogin = True
 
-        CekUpdate()
+        ' The check runs on the window's thread once Load has read the connection: the program has one shared connection.
+        Me.Invoke(New MethodInvoker(AddressOf CekUpdate))
     End Sub
 End Class

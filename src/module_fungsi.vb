@@ -164,13 +164,8 @@ Module module_fungsi
         End Using
     End Sub
 
-    'Dari login (BackgroundWorker, dariLogin=True) tanpa kotak pesan; dari menu Tools > Update dengan pesan.
-    'Dari login, Update1 jalan di thread jendela login setelah Load-nya membaca koneksi: satu koneksi db_con dipakai bersama.
+    'Dari login (BackgroundWorker, dariLogin=True) tanpa kotak pesan; dari menu Tools > Update dengan pesan
     Public Sub CekUpdate()
-        If dariLogin AndAlso Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).InvokeRequired Then
-            Application.OpenForms(0).Invoke(New MethodInvoker(AddressOf CekUpdate))
-            Exit Sub
-        End If
         Try
             Update1(dariLogin)
         Catch ex As Exception
