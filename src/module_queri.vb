@@ -1,7 +1,7 @@
 Module module_queri
 
     ' Pembayaran nota (jual/retur jual/hotel status 1, beli/retur beli status 2); totalbayar dikurangi kembalian POS
-    Private Function QueriBayar(ByVal statusSql As String, ByVal idNotaSql As String, ByVal bersih As Boolean) As String
+    Public Function QueriBayar(ByVal statusSql As String, ByVal idNotaSql As String, ByVal bersih As Boolean) As String
         Dim sql As String = "(SELECT IFNULL(SUM(IF(`status`=" & statusSql & " AND jangan_jumlah=0,nominal,0))"
         If bersih Then sql &= "-SUM(IF(" & statusSql & "=1 AND `status`=2 AND keterangan='KEMBALIAN POS',nominal,0))"
         Return sql & ",0) FROM transaksi_uang WHERE id_reftrx=" & idNotaSql & ")"

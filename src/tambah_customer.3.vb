@@ -287,7 +287,7 @@ Partial Public Class tambah_customer
                 If Modul_Expedisi And Darimana = "daftar_armada" Then
                     ComboBox1.Text = antiNullString(dt(0)("sopir"))
 
-                    ComboBox2.SelectedValue = antiNullString(dt(0)("id_jeniskendaraan"))
+                    ComboBox2.SelectedValue = CInt(antiNullNumber(dt(0)("id_jeniskendaraan")))
                 Else
                     ComboBox1.Text = antiNullString(dt(0)("nama_satuan"))
                 End If

@@ -79,7 +79,7 @@ Public Class MasterTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tb, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
-    ' jobs 13-16, 17, 19, 20, 22, 23, 25, 94: lists of m_satuan rows with the tambah_satuan dialog
+    ' jobs 13-17, 19, 20, 22, 23, 25, 94: lists of m_satuan rows with the tambah_satuan dialog
     <Theory>
     <InlineData("SatuanToolStripMenuItem", 1)>
     <InlineData("JabatanToolStripMenuItem", 2)>
@@ -176,37 +176,51 @@ Public Class MasterTests
         Assert.Equal(lain, Skalar("select count(*) from m_satuan where status=15 and default_pakai=1 and keterangan<>'laporan_t'"))
     End Sub
 
-    ' jobs 9, 10, 11, 26: m_supp_cust lists with the tambah_customer dialog
+    ' jobs 9, 10, 11, 26: m_supp_cust lists with the tambah_customer dialog (the fleet with the expedition module, its fleet type kept on edit)
     <Theory>
     <InlineData("CustomerToolStripMenuItem", 1)>
     <InlineData("SupplierToolStripMenuItem", 2)>
     <InlineData("PegawaiToolStripMenuItem", 3)>
     <InlineData("ArmadaToolStripMenuItem", 4)>
     Public Sub DaftarSuppCustTambahEditHapus(menu As String, status As Integer)
-        If status = 4 Then Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('JENIS_T',6,1,now())")
-        Dim kode = "SC" & status & "_T"
-        Dim daftar = Buka(menu)
-        Dialog(Of tambah_customer)(Sub(f)
-                                       f.tbkode.Text = kode
-                                       f.tbnama.Text = "NAMA " & status
-                                       f.tbkota.Text = "KOTA " & status
-                                       f.btSimpan.PerformClick()
-                                   End Sub, Sub() daftar.tsbTambah.PerformClick())
-        Dim id = Skalar("select idrec from m_supp_cust where status=" & status & " and kode='" & kode & "'")
-        Assert.Equal("KOTA " & status, Skalar("select kota from m_supp_cust where idrec=" & id))
-        Assert.Contains(kode, Kolom(daftar, "kode"))
+        Dim jenis As Integer = 0
+        If status = 4 Then
+            Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('AAA_JENIS_T',6,1,now())")
+            jenis = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('JENIS_T',6,1,now())")
+            Modul_Expedisi = True
+        End If
+        Try
+            Dim kode = "SC" & status & "_T"
+            Dim daftar = Buka(menu)
+            Dialog(Of tambah_customer)(Sub(f)
+                                           f.tbkode.Text = kode
+                                           f.tbnama.Text = "NAMA " & status
+                                           f.tbkota.Text = "KOTA " & status
+                                           If jenis > 0 Then f.ComboBox2.SelectedValue = jenis
+                                           f.btSimpan.PerformClick()
+                                       End Sub, Sub() daftar.tsbTambah.PerformClick())
+            Dim id = Skalar("select idrec from m_supp_cust where status=" & status & " and kode='" & kode & "'")
+            Assert.Equal("KOTA " & status, Skalar("select kota from m_supp_cust where idrec=" & id))
+            Assert.Contains(kode, Kolom(daftar, "kode"))
 
-        Pilih(daftar, "kode", kode)
-        Dialog(Of tambah_customer)(Sub(f)
-                                       f.tbnama.Text = "UBAH " & status
-                                       f.btSimpan.PerformClick()
-                                   End Sub, Sub() daftar.tsbEdit.PerformClick())
-        Assert.Equal("UBAH " & status, Skalar("select nama from m_supp_cust where idrec=" & id))
-        Assert.Contains("UBAH " & status, Kolom(daftar, "nama"))
+            Pilih(daftar, "kode", kode)
+            Dialog(Of tambah_customer)(Sub(f)
+                                           f.tbnama.Text = "UBAH " & status
+                                           f.btSimpan.PerformClick()
+                                       End Sub, Sub() daftar.tsbEdit.PerformClick())
+            Assert.Equal("UBAH " & status, Skalar("select nama from m_supp_cust where idrec=" & id))
+            Assert.Contains("UBAH " & status, Kolom(daftar, "nama"))
+            If jenis > 0 Then
+                Assert.Equal(CStr(jenis), Skalar("select id_jeniskendaraan from m_supp_cust where idrec=" & id))
+                Assert.Contains("JENIS_T", Kolom(daftar, "jenis_armada"))
+            End If
 
-        Pilih(daftar, "kode", kode)
-        Hapus(daftar)
-        Assert.Equal("0", Skalar("select count(*) from m_supp_cust where idrec=" & id))
+            Pilih(daftar, "kode", kode)
+            Hapus(daftar)
+            Assert.Equal("0", Skalar("select count(*) from m_supp_cust where idrec=" & id))
+        Finally
+            Modul_Expedisi = False
+        End Try
     End Sub
 
     <Fact>
