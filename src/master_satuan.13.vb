@@ -34,7 +34,7 @@ Partial Public Class master_satuan
             Case "daftar_fastmoving", "daftar_slowmoving"
                 ' jumlah terjual (satuan dasar) per barang; hotel: kamar (m_satuan) dari nota hotel
                 Dim hari As String = If(cbWaktu.Checked, CStr(DateDiff(DateInterval.Day, DateTimePicker1.Value.Date, DateTimePicker2.Value.Date) + 1), "(datediff(max(transaksi_head.waktu),min(transaksi_head.waktu))+1)")
-                Return Laporan("select d.idbarang," & If(Modul_Hotel, "'' as kode,b.nama_satuan as nama,'' as satuan", "b.kodebarang as kode,b.nama_barang as nama,s.nama_satuan as satuan") &
+                Return Laporan("select d.idbarang," & If(Modul_Hotel, "b.nama_satuan as nama", "b.kodebarang as kode,b.nama_barang as nama,s.nama_satuan as satuan") &
                                ",sum(d.qty*d.qty_satuan) as totaljual,sum(d.qty*d.qty_satuan)/" & hari & " as rata_jual_perhari,min(transaksi_head.waktu) as startjual,max(transaksi_head.waktu) as endjual" &
                                " from transaksi_detail d join transaksi_head on transaksi_head.idrec=d.idnota join " & If(Modul_Hotel, "m_satuan", "m_barang") & " b on b.idrec=d.idbarang" & satuanKecil,
                                "transaksi_head.jenis=" & If(Modul_Hotel, 7, 1) & Periode("transaksi_head.waktu"),
@@ -49,10 +49,11 @@ Partial Public Class master_satuan
                 Dim jual As Boolean = DariMana = "history_jual_detail"
                 Dim kode As String = If(jual, "'JUAL','RJ AWAL','RJ GANTI'", "'BELI','RB AWAL','RB GANTI'")
                 Dim kolom As String = "select d.idrec,transaksi_head.idrec as id_reftrx,transaksi_head.waktu,transaksi_head.kode_nota,transaksi_head.lunas,ifnull(transaksi_head.is_ppn,0) as is_ppn" &
-                    ",transaksi_head.id_suppcust,c.kode as kode_customer,c.nama as nama_customer,d.idbarang,if(b.statusbarangjasa=2,'JASA','ITEM') as jenis,b.kodebarang as kode_barang" &
-                    ",if(transaksi_head.jenis=7,km.nama_satuan,b.nama_barang) as nama_barang,d.qty,d.qty_satuan,st.nama_satuan as satuan,d.harga,d.hbeli" &
-                    ",d.qty*d.harga as tot_before_diskon,d.qty*d.harga-d.grand_total as total_diskon,d.grand_total,l.username9 as kode_user,sl.nama as sales" &
+                    ",transaksi_head.id_suppcust,c.kode as kode_customer,c.nama as nama_customer,d.idbarang,if(transaksi_head.jenis=7,km.nama_satuan,b.nama_barang) as nama_barang,d.qty,d.qty_satuan,st.nama_satuan as satuan,d.harga,d.hbeli" &
+                    ",d.qty*d.harga as tot_before_diskon,d.qty*d.harga-d.grand_total as total_diskon,d.grand_total,l.username9 as kode_user" &
                     ",elt(if(transaksi_head.jenis in (5,6),if(d.status_retur=2,3,2),1)," & kode & ") as darimana"
+                ' jenis, kode barang dan sales tidak ditata tampilan hotel
+                If Not Modul_Hotel Then kolom &= ",if(b.statusbarangjasa=2,'JASA','ITEM') as jenis,b.kodebarang as kode_barang,sl.nama as sales"
                 If jual And Umum_var_bisalihatprofit_dipenjualan Then kolom &= ",d.qty*d.hbeli as total_beli,d.grand_total-d.qty*d.hbeli as total_profit"
                 If Not jual Or Modul_BengkelMotor Then kolom &= ",transaksi_head.plat_nomer,transaksi_head.km_sekarang"
                 If jual And Modul_Expedisi Then kolom &= ",a.nama as armada,sp.nama as sopir"
@@ -106,6 +107,8 @@ Partial Public Class master_satuan
                 Dim ke As String = "(select ifnull(max(u.cicilan_ke),0) from transaksi_uang u where u.id_reftrx=transaksi_head.idrec and u.`status`=1)"
                 Dim pokok As String = "transaksi_head.grand_total_after/transaksi_head.cicilan_bulan"
                 Dim kurang As String = "transaksi_head.grand_total_after-" & QueriBayar("1", "transaksi_head.idrec", True)
+                dtMaster = New DataTable
+                dtMaster.Columns.Add("lunas", GetType(Boolean))
                 Return Laporan("select transaksi_head.idrec,transaksi_head.lunas,transaksi_head.kode_nota,c.kode as kode_customer,c.nama as nama_customer,transaksi_head.waktu as waktu_nota" &
                                "," & pokok & " as rupiah_cicilan,transaksi_head.cicilan_bulan as total_cicilan," & ke & " as bayar_cicilan_ke," & ke & "+1 as cicilan_ke,transaksi_head.cicilan_persen as charge_persen" &
                                "," & pokok & "*transaksi_head.cicilan_persen/100 as charge_rupiah," & pokok & "*(1+transaksi_head.cicilan_persen/100) as total_harus_cicil," & kurang & " as kurangbayar" &

@@ -364,6 +364,7 @@ Partial Public Class master_satuan
                 IsiDataToolStrip("Kode Trx,Nama Kas,Kode Nota,Keterangan,Nomer ID,Nama ID")
                 rebuild_dt_terimabayardana()
                 tsbDefault.Text = "Simpan Check"
+                tsbDefault.Visible = tsbEdit.Available
                 cborder.Items.Add("Kode Trx")
                 cborder.Items.Add("Nama Kas")
                 cborder.Items.Add("Nama Biaya")

@@ -358,6 +358,7 @@ Partial Public Class master_satuan
 
             tambah_trxdana1.dariBayarJualBeli = True
             tambah_trxdana1.idNotadariBayarJualBeli = DataGridView1.CurrentRow.Cells("idrec").Value
+            tambah_trxdana1.KodeNota = antiNullString(DataGridView1.CurrentRow.Cells("kode_nota").Value)
 
             tambah_trxdana1.cbJenis.Visible = False
             tambah_trxdana1.CheckBoxBiaya.Visible = False
@@ -419,7 +420,7 @@ Partial Public Class master_satuan
     End Sub
     Public Function queriUpdateCek(ByVal ceknya As Integer, ByVal idrec1 As Integer)
         Dim queri = ""
-        queri += "update transaksi_uang set check_manual=" & ceknya & " where idrec=" & idrec1 & ";"
+        queri += "update transaksi_uang set check_manual=" & Math.Abs(ceknya) & " where idrec=" & idrec1 & ";"
         Return queri
     End Function
     Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit

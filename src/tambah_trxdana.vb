@@ -235,7 +235,7 @@ Public Class tambah_trxdana
 
                                 TextBox3.Text = Format(nomPersen, "#,0.###")
                                 DateTimePicker1.Value = antiNullString(dt(0).Item("waktu"))
-                                ComboBox1.SelectedValue = antiNullString(dt(0).Item("idkasbank"))
+                                ComboBox1.SelectedValue = CInt(antiNullNumber(dt(0).Item("idkasbank")))
 
                                 Dim idpegawai As Integer = antiNullString(dt(0).Item("id_pegawai"))
                                 If idpegawai = 0 Then

@@ -190,7 +190,7 @@ Partial Public Class transakiFormHotel
                 StatusLunas = Not (antiNullNumber(data(0).Item("lunas")) = 0)
                 TotalBayar = antiNullNumber(data(0).Item("totalbayar"))
                 cbPetugas.Text = antiNullString(data(0).Item("petugas"))
-                tbdiskonpersen.Text = antiNullString(data(0).Item("diskon_persen"))
+                tbdiskonpersen.Text = antiNullString(data(0).Item("diskon_teks"))
                 If data(0).Item("is_ppn") = 1 Then
                     cbPajak.Checked = True
                 Else

@@ -46,8 +46,8 @@ Public Class DanaTests
     End Function
 
     Private Shared Function BukaDaftar(menu As ToolStripMenuItem, utama As MDIParent1) As master_satuan
-        'SEMENTARA: daftar belum termuat (loadnya1), tombolnya dipakai tanpa menampilkan daftar
-        Return New master_satuan With {.DariMana = menu.Tag}
+        menu.PerformClick()
+        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
     End Function
 
     ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it and closes it if still open.</summary>
@@ -74,28 +74,13 @@ Public Class DanaTests
         Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
     End Sub
 
-    <Fact>
-    Public Sub TerimaDanaDariDaftarDenganChargeKartu()
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "terimadana"}, utama)
-        Dim kode As String = ""
-        Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
-                                                       Sub(f)
-                                                           f.ComboBox1.SelectedValue = Id("m_satuan", "nama_satuan='DNA KARTU'")
-                                                           f.TextBox3.Text = "100000"
-                                                           f.CheckBoxBiaya.Checked = True
-                                                           f.cbJenis.SelectedValue = Id("m_satuan", "nama_satuan='DNA JENIS'")
-                                                           f.checkboxPegawai.Checked = True
-                                                           f.cbNamaPegawai.SelectedValue = Id("m_supp_cust", "kode='DNAP'")
-                                                           f.TextBox2.Text = "DNA TERIMA"
-                                                           kode = f.TextBox1.Text
-                                                           f.btSimpan.PerformClick()
-                                                       End Sub))
-        Assert.Equal({"Terima Dana Tersimpan" & vbCrLf & "Auto Post Pembayaran Dana Sukses "}, pesan)
-        Assert.StartsWith("TD", kode)
-        Assert.Equal("1", Skalar("select count(*) from transaksi_uang t join m_satuan k on k.idrec=t.idkasbank join m_satuan j on j.idrec=t.idbiaya join m_supp_cust p on p.idrec=t.id_pegawai" &
-                                 " where t.kode_trx='" & kode & "' and t.status=1 and t.nominal=100000 and k.nama_satuan='DNA KARTU' and j.nama_satuan='DNA JENIS' and p.kode='DNAP' and t.keterangan='DNA TERIMA'"))
-        Assert.Equal("2000.000", Skalar("select nominal from transaksi_uang where status=2 and kode_trx like 'BD%' and keterangan like 'AUTO CHARGE%' and idkasbank=" & Id("m_satuan", "nama_satuan='DNA KARTU'")))
+    Private Shared Sub Enter(c As Control)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Sub PilihBaris(daftar As master_satuan, idrec As Integer)
+        Dim baris = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("idrec").Value) = idrec)
+        daftar.DataGridView1.CurrentCell = baris.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
     End Sub
 
     ''' <summary>Fills one trip: customer, route (its price comes with it), fleet; the driver as the fleet proposed it (sopir "") or picked.</summary>
@@ -105,6 +90,29 @@ Public Class DanaTests
         f.cbNamaJasa.SelectedIndex = f.cbNamaJasa.FindStringExact("DNA JKT-BDG")
         f.cbArmada.SelectedIndex = f.cbArmada.FindStringExact(armada)
         If sopir <> "" Then f.cbSopir.SelectedIndex = f.cbSopir.FindStringExact(sopir)
+    End Sub
+
+    <Fact>
+    Public Sub TerimaDanaDariDaftar()
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(utama.PenerimaanDanaToolStripMenuItem1, utama)
+        Dim kode As String = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
+                                                       Sub(f)
+                                                           f.TextBox3.Text = "100000"
+                                                           f.CheckBoxBiaya.Checked = True
+                                                           f.cbJenis.SelectedIndex = f.cbJenis.FindStringExact("DNA JENIS")
+                                                           f.checkboxPegawai.Checked = True
+                                                           f.cbNamaPegawai.SelectedIndex = f.cbNamaPegawai.FindStringExact("DNA PEGAWAI")
+                                                           f.TextBox2.Text = "DNA TERIMA"
+                                                           kode = f.TextBox1.Text
+                                                           f.btSimpan.PerformClick()
+                                                       End Sub))
+        Assert.Equal({"Terima Dana Tersimpan"}, pesan)
+        Assert.StartsWith("TD", kode)
+        Assert.Equal("CASH/DNA JENIS/DNA PEGAWAI", Skalar("select concat(k.nama_satuan,'/',j.nama_satuan,'/',p.nama) from transaksi_uang t join m_satuan k on k.idrec=t.idkasbank join m_satuan j on j.idrec=t.idbiaya join m_supp_cust p on p.idrec=t.id_pegawai" &
+                                                           " where t.kode_trx='" & kode & "' and t.status=1 and t.nominal=100000 and t.keterangan='DNA TERIMA'"))
+        Assert.Equal(1, daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) CStr(r.Cells("kode_trx").Value) = kode))
     End Sub
 
     <Fact>
@@ -140,14 +148,10 @@ Public Class DanaTests
                                  " where u.status=2 and u.kolom2=30 and u.nominal=250000 and b.nama_satuan='DNA BBM' and u.id_reftrx=" & nota & " and d.id_petugas1=" & Id("m_supp_cust", "kota='B 1 DNA'")))
     End Sub
 
-    Private Shared Sub Enter(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
     <Fact>
     Public Sub JurnalUmumDebitKreditTersimpan()
         Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "jurnal_umum"}, utama)
+        Dim daftar = BukaDaftar(utama.JurnalUmumToolStripMenuItem, utama)
         Dim kode = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_jurnal)(Sub() daftar.tsbTambah.PerformClick(),
                                                       Sub(f)
@@ -174,7 +178,7 @@ Public Class DanaTests
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after) select 'DNA-EXP','2031-06-20',1,idrec,1500000,1500000 from m_supp_cust where kode='DNAC'")
         Dim detil = Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,keterangan2,tanggal_checkout,id_petugas1,id_petugas2) values (" & nota & ",1," & Id("m_barang", "kodebarang='DNA-RUTE'") & ",1,1500000,1500000,'','2031-06-20'," & Id("m_supp_cust", "kode='DNAA2'") & "," & Id("m_supp_cust", "kode='DNAS2'") & ")")
         Dim utama = BukaUtama(True)
-        Dim daftar = BukaDaftar(New ToolStripMenuItem With {.Tag = "bayardana"}, utama)
+        Dim daftar = BukaDaftar(utama.PembayaranDanaToolStripMenuItem, utama)
         Dim rute = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
                                                        Sub(f)
@@ -195,5 +199,71 @@ Public Class DanaTests
         Dim uuid = Skalar("select keterangan2 from transaksi_detail where idrec=" & detil)
         Assert.Equal(10, uuid.Length)
         Assert.Equal("1", Skalar("select count(*) from transaksi_uang where status=2 and nominal=75000 and kolom2=30 and kolom1=" & detil & " and uuid='" & uuid & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub BayarPiutangSebagianDenganKartuLaluLunas()
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas) select 'DNA-PIU',now(),1,idrec,400000,400000,0 from m_supp_cust where kode='DNAC'")
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(utama.DaftarPiutangToolStripMenuItem, utama)
+        Dim tagihan As New List(Of String), lunas As New List(Of String)
+        For Each kartu In {True, False}
+            PilihBaris(daftar, nota)
+            Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbBayar.PerformClick(),
+                                                   Sub(f)
+                                                       tagihan.Add(f.TextBox3.Text)
+                                                       If kartu Then
+                                                           f.ComboBox1.SelectedIndex = f.ComboBox1.FindStringExact("DNA KARTU")
+                                                           f.TextBox3.Text = "150000"
+                                                       End If
+                                                       f.btSimpan.PerformClick()
+                                                   End Sub))
+            lunas.Add(Skalar("select lunas from transaksi_head where idrec=" & nota))
+        Next
+        Assert.Equal({"400,000", "250,000"}, tagihan)
+        Assert.Equal({"0", "1"}, lunas)
+        Assert.Equal("150000.000,250000.000", Skalar("select group_concat(nominal order by idrec) from transaksi_uang where status=1 and id_reftrx=" & nota))
+        Assert.Equal("3000.000", Skalar("select nominal from transaksi_uang where status=2 and keterangan='AUTO CHARGE DNA-PIU' and id_reftrx=" & nota))
+    End Sub
+
+    <Fact>
+    Public Sub BayarCicilanDenganCharge()
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas,cicilan_bulan,cicilan_persen) select 'DNA-CCL',now(),1,idrec,300000,300000,0,3,2.5 from m_supp_cust where kode='DNAC'")
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(utama.DaftarCicilanToolStripMenuItem, utama)
+        PilihBaris(daftar, nota)
+        Dim tagihan = ""
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbBayar.PerformClick(),
+                                                       Sub(f)
+                                                           tagihan = f.TextBox3.Text
+                                                           f.btSimpan.PerformClick()
+                                                       End Sub))
+        Assert.Equal({"Terima Dana Tersimpan"}, pesan)
+        Assert.Equal("102,500", tagihan)
+        Assert.Equal("1:1:2500.000,1:0:100000.000", Skalar("select group_concat(cicilan_ke,':',jangan_jumlah,':',nominal order by idrec) from transaksi_uang where status=1 and id_reftrx=" & nota))
+        Assert.Equal("0", Skalar("select lunas from transaksi_head where idrec=" & nota))
+        PilihBaris(daftar, nota)
+        Assert.Equal(2, CInt(daftar.DataGridView1.CurrentRow.Cells("cicilan_ke").Value))
+    End Sub
+
+    <Fact>
+    Public Sub EditTerimaDanaMemostingUlangChargeDanMelunasi()
+        Dim kartu = Id("m_satuan", "nama_satuan='DNA KARTU'")
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas) select 'DNA-EDT',now(),1,idrec,400000,400000,0 from m_supp_cust where kode='DNAC'")
+        Dim u = Sql("insert into transaksi_uang (kode_trx,waktu,status,nominal,idkasbank,id_reftrx,keterangan) values ('DNA-TD',now(),1,150000," & kartu & "," & nota & ",'')")
+        Sql("insert into transaksi_uang (kode_trx,waktu,status,nominal,idkasbank,id_reftrx,keterangan) values ('DNA-BD',now(),2,3000," & kartu & "," & nota & ",'AUTO CHARGE DNA-EDT')")
+        Dim utama = BukaUtama(False)
+        Dim daftar = BukaDaftar(utama.PenerimaanDanaToolStripMenuItem1, utama)
+        PilihBaris(daftar, u)
+        Dim kas = ""
+        Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbEdit.PerformClick(),
+                                               Sub(f)
+                                                   kas = f.ComboBox1.Text
+                                                   f.TextBox3.Text = "400000"
+                                                   f.btSimpan.PerformClick()
+                                               End Sub))
+        Assert.Equal("DNA KARTU", kas)
+        Assert.Equal("1:400000.000:" & kartu & ",2:8000.000:" & kartu, Skalar("select group_concat(status,':',nominal,':',idkasbank order by status) from transaksi_uang where id_reftrx=" & nota))
+        Assert.Equal("1", Skalar("select lunas from transaksi_head where idrec=" & nota))
     End Sub
 End Class
