@@ -9,6 +9,7 @@ Public Class DaftarTransaksiTests
         SiapDatabase()
         If pelanggan <> 0 Then Return
         pelanggan = Sql("insert into m_supp_cust (kode,nama,alamat,status,aktif) values ('DTC','DT PELANGGAN','-',1,1)")
+        Sql("insert into m_satuan (nama_satuan,status,aktif) values ('DT SUMBER',17,1)")
         kas = CInt(Skalar("select idrec from m_satuan where status=4 and nama_satuan='CASH'"))
     End Sub
 
