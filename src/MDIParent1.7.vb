@@ -59,6 +59,9 @@ Partial Public Class MDIParent1
                 If Long.TryParse(bagian.Trim(), id) Then idGudang.Add(id.ToString())
             Next
             varString_IDGudang = If(idGudang.Count = 0, "0", String.Join(",", idGudang))
+        Else
+            'tanpa batasan gudang: semua gudang (daftar stok memakai varString_IDGudang di IN (...))
+            varString_IDGudang = HasilDataScalar("select ifnull(group_concat(idrec),0) from m_satuan where `status`=3")
         End If
     End Sub
 
