@@ -146,7 +146,7 @@ Partial Public Class master_satuan
                     queri = queriUbahDefault(4, CInt(IDRecipt))
                     tsk = "Kas Bank"
                 Case "setting_report"
-                    queri = "update m_satuan set default_pakai=0 where `status`=15 and keterangan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(antiNullString(DataGridView1.CurrentRow.Cells("keterangan").Value)) & "';update m_satuan set default_pakai=1 where idrec=" & CInt(IDRecipt) & ";"
+                    queri = "update m_satuan set default_pakai=0 where `status`=15 and keterangan=(select keterangan from (select keterangan from m_satuan where idrec=" & CInt(IDRecipt) & ") r);update m_satuan set default_pakai=1 where idrec=" & CInt(IDRecipt) & ";"
                     tsk = "Report"
                 Case "bayardana", "terimadana"
                     For i As Integer = 0 To Daftar_Check_manual.Length - 1

@@ -3,14 +3,12 @@ Public Class ToolsTests
         SiapDatabase()
     End Sub
 
+    ''' <summary>What LoginForm1's OK does for admin (CekLogin, then MDIParent1), without LoginForm1's background update check.</summary>
     Private Function BukaUtama() As MDIParent1
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        login.Dispose()
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
+        Assert.True(CekLogin("admin", "admin"))
+        Dim utama As New MDIParent1
+        Tangkap(Sub() utama.Show())
+        Return utama
     End Function
 
     Private Function BarangBaru(kode As String, minStok As Integer) As String
@@ -51,7 +49,7 @@ Public Class ToolsTests
             wb.Write(fs)
         End Using
 
-        idlogin = "1"
+        Assert.True(CekLogin("admin", "admin"))
         Dim form As New import_excel
         form.Show()
         Assert.Equal(1, form.ImportFile(file))
