@@ -48,10 +48,10 @@ Public Class import_excel
             Dim kodeCust As String = CStr(Sel(baris, 2))
             Dim kodeBarang As String = CStr(Sel(baris, 3))
             Dim satuan As String = CStr(Sel(baris, 4))
-            Dim idcust As String = HasilDataScalar(QueriCari("idrec", "m_supp_cust", "status=1 and kode='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(kodeCust) & "' limit 1"))
-            Dim dtBarang As New DataTable
-            LoadTable("select b.idrec,d.idrec_satuan,d.qty_satuan,d.harga_beli,b.statusbarangjasa from m_barang b join m_barang_detail d on d.idrec_barang=b.idrec join m_satuan s on s.idrec=d.idrec_satuan" &
-                      " where b.kodebarang='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(kodeBarang) & "' and s.nama_satuan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(satuan) & "' limit 1", dtBarang)
+            Dim dtCust As DataTable = BacaTabel("select idrec from m_supp_cust where status=1 and kode=@p0 limit 1", kodeCust)
+            Dim idcust As String = If(dtCust.Rows.Count = 0, "", dtCust(0)(0).ToString())
+            Dim dtBarang As DataTable = BacaTabel("select b.idrec,d.idrec_satuan,d.qty_satuan,d.harga_beli,b.statusbarangjasa from m_barang b join m_barang_detail d on d.idrec_barang=b.idrec join m_satuan s on s.idrec=d.idrec_satuan" &
+                      " where b.kodebarang=@p0 and s.nama_satuan=@p1 limit 1", kodeBarang, satuan)
             If idcust = "" Or dtBarang.Rows.Count = 0 Then
                 dtGagal.Rows.Add(r + 1, Sel(baris, 0), kodeCust, kodeBarang, satuan, If(idcust = "", "Customer tidak dikenal", "Barang/Satuan tidak dikenal"))
                 Continue For

@@ -37,18 +37,31 @@ Module module_fungsi
         End Using
     End Function
 
-    'SELECT dengan parameter @p0, @p1 ... lewat koneksi sendiri (setting koneksi sama dengan BukaKoneksi)
+    'Perintah dengan parameter @p0, @p1 ... di koneksi sendiri (setting koneksi sama dengan BukaKoneksi)
+    Private Function PerintahSendiri(ByVal sql As String, ByVal nilai() As Object) As MySql.Data.MySqlClient.MySqlCommand
+        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, New MySql.Data.MySqlClient.MySqlConnection(String.Format("server={0};user id={1};password={2};database={3};port={4};pooling=false;Allow User Variables=True;Convert Zero Datetime=True;", addressDB, userDB, PassDB, NamaDB, PortDB)))
+        For i As Integer = 0 To nilai.Length - 1
+            cmd.Parameters.AddWithValue("@p" & i, nilai(i))
+        Next
+        Return cmd
+    End Function
+
+    'SELECT dengan parameter @p0, @p1 ...
     Public Function BacaTabel(ByVal sql As String, ByVal ParamArray nilai() As Object) As DataTable
         Dim dt As New DataTable
-        Using con As New MySql.Data.MySqlClient.MySqlConnection(String.Format("server={0};user id={1};password={2};database={3};port={4};pooling=false;Allow User Variables=True;Convert Zero Datetime=True;", addressDB, userDB, PassDB, NamaDB, PortDB))
-            Using da As New MySql.Data.MySqlClient.MySqlDataAdapter(sql, con)
-                For i As Integer = 0 To nilai.Length - 1
-                    da.SelectCommand.Parameters.AddWithValue("@p" & i, nilai(i))
-                Next
-                da.Fill(dt)
-            End Using
+        Using cmd As MySql.Data.MySqlClient.MySqlCommand = PerintahSendiri(sql, nilai), con As MySql.Data.MySqlClient.MySqlConnection = cmd.Connection, da As New MySql.Data.MySqlClient.MySqlDataAdapter(cmd)
+            da.Fill(dt)
         End Using
         Return dt
+    End Function
+
+    'INSERT/UPDATE/DELETE dengan parameter @p0, @p1 ...: idrec baru bila menyisipkan, selain itu jumlah baris
+    Public Function JalankanSql(ByVal sql As String, ByVal ParamArray nilai() As Object) As Integer
+        Using cmd As MySql.Data.MySqlClient.MySqlCommand = PerintahSendiri(sql, nilai), con As MySql.Data.MySqlClient.MySqlConnection = cmd.Connection
+            con.Open()
+            Dim jumlah As Integer = cmd.ExecuteNonQuery()
+            Return If(cmd.LastInsertedId > 0, CInt(cmd.LastInsertedId), jumlah)
+        End Using
     End Function
 
     '"nama:Tipe,..." -> kolom baru, urut seperti ditulis

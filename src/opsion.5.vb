@@ -112,7 +112,7 @@ Partial Public Class opsion
                 "POIN_REFUND_TUKAR", nud_tukar_poin.Value, "POIN_REFUND_RUPIAH", nud_tukar_rupiah.Value, "POIN_KATEGORI", String.Join(",", kategori))
         End If
 
-        BacaTabel(sql, nilai.ToArray())
+        JalankanSql(sql, nilai.ToArray())
 
         If Modul_Cabang Then
             DataGridView1.EndEdit()

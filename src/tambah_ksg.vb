@@ -7,10 +7,6 @@ Public Class tambah_ksg
     Public StatusEdit As Boolean
     Public idEdit As Integer
 
-    Private Function Aman(ByVal teks As String) As String
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(teks.Trim)
-    End Function
-
     Private Sub tambah_ksg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TabOrdernya(Me)
         UbahProfileForm(Me)
@@ -50,24 +46,24 @@ Public Class tambah_ksg
             msgboxError("KSG untuk model ini sudah ada")
             Exit Sub
         End If
-        Dim isian As String = "nama_satuan='" & Aman(TextBox1.Text) & "',keterangan='" & Aman(TextBox2.Text) & "',komisi=" & CDbl(TextBox3.Text).ToString(Globalization.CultureInfo.InvariantCulture) &
+        Dim isian As String = "nama_satuan=@p0,keterangan=@p1,komisi=" & CDbl(TextBox3.Text).ToString(Globalization.CultureInfo.InvariantCulture) &
             ",aktif=" & If(CheckBox1.Checked, 1, 0) & ",id_induk=" & idModel
         Dim queri As String
         If StatusEdit Then
             queri = QueriUpdate("m_satuan", isian & ",waktu_edit=NOW()", "idrec=" & idEdit) & "delete from m_satuan where status=9 and id_induk=" & idEdit & ";"
         Else
-            queri = "insert into m_satuan set status=9,waktu_input=NOW()," & isian & ";SELECT LAST_INSERT_ID();"
+            queri = "insert into m_satuan set status=9,waktu_input=NOW()," & isian & ";"
         End If
-        Dim hasil As Integer = DataExecuteDML(queri, False)
+        Dim hasil As Integer = JalankanSql(queri, TextBox1.Text.Trim, TextBox2.Text.Trim)
         If hasil <= 0 Then
             msgboxError("KSG Gagal Disimpan")
             PerluRefresh = False
             Exit Sub
         End If
         Dim idKSG As Integer = If(StatusEdit, idEdit, hasil)
-        Dim fasilitas() As String = TextBox4.Lines.Where(Function(x) x.Trim <> "").Select(Function(x) "('" & Aman(x) & "',9,1," & idKSG & ",0,NOW())").ToArray()
+        Dim fasilitas() As Object = TextBox4.Lines.Where(Function(x) x.Trim <> "").Select(Function(x) x.Trim).ToArray()
         If fasilitas.Length > 0 Then
-            DataExecuteDML("insert into m_satuan (nama_satuan,status,aktif,id_induk,komisi,waktu_input) values " & String.Join(",", fasilitas) & ";", False)
+            JalankanSql("insert into m_satuan (nama_satuan,status,aktif,id_induk,komisi,waktu_input) values " & String.Join(",", fasilitas.Select(Function(x, i) "(@p" & i & ",9,1," & idKSG & ",0,NOW())")) & ";", fasilitas)
         End If
         msgboxInfo("KSG Tersimpan")
         PerluRefresh = True

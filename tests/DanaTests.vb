@@ -1,6 +1,6 @@
 ''' <summary>Money, journal and expedition windows (jobs 54, 59, 60, 61, 62, 66, 71) as their lists and menu open them.</summary>
 Public Class DanaTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private Shared siap As Boolean
     Private Shared ReadOnly Tanggal As New Date(2031, 5, 3)
@@ -19,69 +19,9 @@ Public Class DanaTests
         siap = True
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Shared Function Sql(q As String) As Integer
-        Return DataExecuteDML(q & ";select last_insert_id();")
-    End Function
-
     Private Shared Function Id(tabel As String, syarat As String) As Integer
         Return CInt(Skalar("select idrec from " & tabel & " where " & syarat))
     End Function
-
-    ''' <summary>Logs in as admin, the expedition module switched on for that login only when asked.</summary>
-    Private Shared Function BukaUtama(expedisi As Boolean) As MDIParent1
-        Sql("update daftar_menu set aktif=" & If(expedisi, 1, 0) & " where nama='MODUL EXPEDISI' and keterangan='MODUL'")
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        Sql("update daftar_menu set aktif=0 where nama='MODUL EXPEDISI' and keterangan='MODUL'")
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Function
-
-    Private Shared Function BukaDaftar(menu As ToolStripMenuItem, utama As MDIParent1) As master_satuan
-        menu.PerformClick()
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
-
-    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it and closes it if still open.</summary>
-    Private Shared Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T))
-        Dim dijalankan = False
-        Dim salah As Exception = Nothing
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                    If f Is Nothing Then Return
-                                    tm.Stop()
-                                    dijalankan = True
-                                    Try
-                                        isi(f)
-                                    Catch ex As Exception
-                                        salah = ex
-                                    End Try
-                                    If f.Visible Then f.Close()
-                                End Sub
-            tm.Start()
-            buka()
-        End Using
-        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
-    End Sub
-
-    Private Shared Sub Enter(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Private Shared Sub PilihBaris(daftar As master_satuan, idrec As Integer)
-        Dim baris = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("idrec").Value) = idrec)
-        daftar.DataGridView1.CurrentCell = baris.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
-    End Sub
 
     ''' <summary>Fills one trip: customer, route (its price comes with it), fleet; the driver as the fleet proposed it (sopir "") or picked.</summary>
     Private Shared Sub Trip(f As formTransaksiExpedisi, tgl As Date, armada As String, sopir As String)
@@ -94,8 +34,8 @@ Public Class DanaTests
 
     <Fact>
     Public Sub TerimaDanaDariDaftar()
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(utama.PenerimaanDanaToolStripMenuItem1, utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.PenerimaanDanaToolStripMenuItem1)
         Dim kode As String = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
                                                        Sub(f)
@@ -117,7 +57,7 @@ Public Class DanaTests
 
     <Fact>
     Public Sub TripExpedisiMasukNotaSetengahBulanDenganBiaya()
-        Dim utama = BukaUtama(True)
+        Dim utama = BukaUtama(modul:="MODUL EXPEDISI")
         Dim sopir = ""
         Dim pesan = Tangkap(Sub() Dalam(Of formTransaksiExpedisi)(Sub() utama.InputDataExpedisiToolStripMenuItem.PerformClick(),
                                                               Sub(f)
@@ -150,20 +90,20 @@ Public Class DanaTests
 
     <Fact>
     Public Sub JurnalUmumDebitKreditTersimpan()
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(utama.JurnalUmumToolStripMenuItem, utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.JurnalUmumToolStripMenuItem)
         Dim kode = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_jurnal)(Sub() daftar.tsbTambah.PerformClick(),
                                                       Sub(f)
                                                           f.TextBox2.Text = "DNA SETORAN MODAL"
                                                           f.tbKodeAkun.Text = "1-DNA"
-                                                          Enter(f.tbKodeAkun)
+                                                          Tekan(f.tbKodeAkun)
                                                           f.tbDebit.Text = "500000"
-                                                          Enter(f.tbDebit)
+                                                          Tekan(f.tbDebit)
                                                           f.tbNamaAkun.Text = "DNA MODAL"
-                                                          Enter(f.tbNamaAkun)
+                                                          Tekan(f.tbNamaAkun)
                                                           f.tbKredit.Text = "500000"
-                                                          Enter(f.tbKredit)
+                                                          Tekan(f.tbKredit)
                                                           kode = f.TextBox1.Text
                                                           f.btSimpan.PerformClick()
                                                       End Sub))
@@ -177,8 +117,8 @@ Public Class DanaTests
     Public Sub BayarDanaDikaitkanKeTripLewatBrowseDataNota()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after) select 'DNA-EXP','2031-06-20',1,idrec,1500000,1500000 from m_supp_cust where kode='DNAC'")
         Dim detil = Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,keterangan2,tanggal_checkout,id_petugas1,id_petugas2) values (" & nota & ",1," & Id("m_barang", "kodebarang='DNA-RUTE'") & ",1,1500000,1500000,'','2031-06-20'," & Id("m_supp_cust", "kode='DNAA2'") & "," & Id("m_supp_cust", "kode='DNAS2'") & ")")
-        Dim utama = BukaUtama(True)
-        Dim daftar = BukaDaftar(utama.PembayaranDanaToolStripMenuItem, utama)
+        Dim utama = BukaUtama(modul:="MODUL EXPEDISI")
+        Dim daftar = BukaDaftar(utama, utama.PembayaranDanaToolStripMenuItem)
         Dim rute = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbTambah.PerformClick(),
                                                        Sub(f)
@@ -204,8 +144,8 @@ Public Class DanaTests
     <Fact>
     Public Sub BayarPiutangSebagianDenganKartuLaluLunas()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas) select 'DNA-PIU',now(),1,idrec,400000,400000,0 from m_supp_cust where kode='DNAC'")
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(utama.DaftarPiutangToolStripMenuItem, utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.DaftarPiutangToolStripMenuItem)
         Dim tagihan As New List(Of String), lunas As New List(Of String)
         For Each kartu In {True, False}
             PilihBaris(daftar, nota)
@@ -229,8 +169,8 @@ Public Class DanaTests
     <Fact>
     Public Sub BayarCicilanDenganCharge()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas,cicilan_bulan,cicilan_persen) select 'DNA-CCL',now(),1,idrec,300000,300000,0,3,2.5 from m_supp_cust where kode='DNAC'")
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(utama.DaftarCicilanToolStripMenuItem, utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.DaftarCicilanToolStripMenuItem)
         PilihBaris(daftar, nota)
         Dim tagihan = ""
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbBayar.PerformClick(),
@@ -252,8 +192,8 @@ Public Class DanaTests
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,lunas) select 'DNA-EDT',now(),1,idrec,400000,400000,0 from m_supp_cust where kode='DNAC'")
         Dim u = Sql("insert into transaksi_uang (kode_trx,waktu,status,nominal,idkasbank,id_reftrx,keterangan) values ('DNA-TD',now(),1,150000," & kartu & "," & nota & ",'')")
         Sql("insert into transaksi_uang (kode_trx,waktu,status,nominal,idkasbank,id_reftrx,keterangan) values ('DNA-BD',now(),2,3000," & kartu & "," & nota & ",'AUTO CHARGE DNA-EDT')")
-        Dim utama = BukaUtama(False)
-        Dim daftar = BukaDaftar(utama.PenerimaanDanaToolStripMenuItem1, utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.PenerimaanDanaToolStripMenuItem1)
         PilihBaris(daftar, u)
         Dim kas = ""
         Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbEdit.PerformClick(),

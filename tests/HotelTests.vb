@@ -1,6 +1,6 @@
 ''' <summary>Hotel module (jobs 46-53): bills, check-in/out, split, print, meter, available rooms, fines, mark-up, clash.</summary>
 Public Class HotelTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private Shared sumber As Boolean
 
@@ -12,16 +12,6 @@ Public Class HotelTests
         sumber = True
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Shared Function Sql(q As String) As Integer
-        Return DataExecuteDML(q & ";select last_insert_id();")
-    End Function
-
     ''' <summary>A room (m_satuan status 16) priced 200000 a night from HTL SUMBER.</summary>
     Private Shared Function Kamar(nama As String) As Integer
         Dim id = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('" & nama & "',16,1)")
@@ -29,83 +19,25 @@ Public Class HotelTests
         Return id
     End Function
 
-    ''' <summary>Logs in as admin with the hotel module switched on for that login only.</summary>
-    Private Shared Function BukaUtama() As MDIParent1
-        Sql("update daftar_menu set aktif=1 where nama='HOTEL' and keterangan='MODUL'")
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        Sql("update daftar_menu set aktif=0 where nama='HOTEL' and keterangan='MODUL'")
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Function
-
-    Private Shared Function BukaDaftar(menu As ToolStripMenuItem, utama As MDIParent1) As master_satuan
-        menu.PerformClick()
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
-
-    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it, closes it if still open and disposes it.</summary>
-    Private Shared Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T))
-        Dim dibuka As T = Nothing
-        Dim salah As Exception = Nothing
-        Using tm As New Timer With {.Interval = 50}
-            AddHandler tm.Tick, Sub()
-                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                    If f Is Nothing Then Return
-                                    tm.Stop()
-                                    dibuka = f
-                                    Try
-                                        isi(f)
-                                    Catch ex As Exception
-                                        salah = ex
-                                    End Try
-                                    If f.Visible Then f.Close()
-                                End Sub
-            tm.Start()
-            buka()
-        End Using
-        Assert.True(dibuka IsNot Nothing, GetType(T).Name & " tidak terbuka")
-        dibuka.Dispose()
-        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-    End Sub
-
-    Private Shared Sub Enter(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    ''' <summary>Types nilai into a grid cell and leaves it, as the user does.</summary>
-    Private Shared Sub Isi(dgv As DataGridView, baris As Integer, kolom As String, nilai As Object)
-        dgv.CurrentCell = dgv.Rows(baris).Cells(kolom)
-        dgv.CurrentCell.Value = nilai
-        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, baris)})
-    End Sub
-
     ''' <summary>New bill for HTLC from HTL SUMBER, masuk..keluar, with the rooms typed in.</summary>
     Private Shared Sub NotaBaru(f As transakiFormHotel, masuk As Date, keluar As Date, ParamArray kamar() As String)
         f.TextBox2.Text = "HTLC"
-        Enter(f.TextBox2)
+        Tekan(f.TextBox2)
         f.cbSumber.SelectedIndex = f.cbSumber.FindStringExact("HTL SUMBER")
         f.dtpTanggalIn.Value = masuk
         f.dtpTanggalOut.Value = keluar
         For Each k In kamar
             f.tbnamabarang.Text = k
-            Enter(f.tbnamabarang)
+            Tekan(f.tbnamabarang)
         Next
-    End Sub
-
-    Private Shared Sub PilihNota(daftar As master_satuan, idNota As Integer)
-        Dim baris = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells("idrec").Value) = idNota)
-        daftar.DataGridView1.CurrentCell = baris.Cells.Cast(Of DataGridViewCell)().First(Function(c) c.Visible)
     End Sub
 
     <Fact>
     Public Sub InapDuaKamarCheckinCheckoutSplitDanPrint()
         Dim k1 = Kamar("HTL-101"), k2 = Kamar("HTL-102")
         Dim masuk = Date.Today.AddDays(100)
-        Dim utama = BukaUtama()
-        Dim daftar = BukaDaftar(utama.TransaksiHotelToolStripMenuItem, utama)
+        Dim utama = BukaUtama(modul:="HOTEL")
+        Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
 
         Dim pesan = Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbTambah.PerformClick(),
                                                         Sub(f)
@@ -117,7 +49,7 @@ Public Class HotelTests
         Assert.Equal("800000.000", Skalar("select grand_total_after from transaksi_head where jenis=7 and idrec=" & nota))
         Assert.Equal("2", Skalar("select count(*) from transaksi_detail where qty=2 and grand_total=400000 and idnota=" & nota))
 
-        PilihNota(daftar, nota)
+        PilihBaris(daftar, nota)
         pesan = Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbEdit.PerformClick(),
                                                    Sub(f)
                                                        For b = 0 To 1
@@ -137,7 +69,7 @@ Public Class HotelTests
         Assert.Equal(CStr(k1), Skalar("select group_concat(idbarang) from transaksi_detail where idnota=" & nota))
         Assert.Equal("2", Skalar("select count(*) from transaksi_detail where selesai_checkin=1 and selesai_checkout=1 and tanggal_checkout is not null and idbarang in (" & k1 & "," & k2 & ")"))
 
-        PilihNota(daftar, nota)
+        PilihBaris(daftar, nota)
         Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbEdit.PerformClick(), Sub(f) f.ToolStripButton2.PerformClick()))
         Dim cetak = Application.OpenForms.OfType(Of ReportViewerForm)().Single()
         Dim doc = DirectCast(cetak.CrystalReportViewer1.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument)
@@ -147,8 +79,8 @@ Public Class HotelTests
     <Fact>
     Public Sub MeterListrikKamarTersimpan()
         Dim k = Kamar("HTL-601")
-        Dim utama = BukaUtama()
-        Dim daftar = BukaDaftar(utama.MeterListrikToolStripMenuItem, utama)
+        Dim utama = BukaUtama(modul:="HOTEL")
+        Dim daftar = BukaDaftar(utama, utama.MeterListrikToolStripMenuItem)
         Dim pesan = Tangkap(Sub() Dalam(Of tambah_meter_listrik)(Sub() daftar.tsbTambah.PerformClick(),
                                                            Sub(m)
                                                                m.cbnamaKamar.SelectedIndex = m.cbnamaKamar.FindStringExact("HTL-601")
@@ -165,7 +97,7 @@ Public Class HotelTests
         Dim masuk = Date.Today.AddDays(200)
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis) values ('HTL-AV',now(),7)")
         Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,tanggal_in,tanggal_out,selesai_checkout) values (" & nota & ",0," & k & ",2,'" & masuk.ToString("yyyy-MM-dd") & "','" & masuk.AddDays(2).ToString("yyyy-MM-dd") & "',0)")
-        Dim utama = BukaUtama()
+        Dim utama = BukaUtama(modul:="HOTEL")
         utama.DaftarAvaibleToolStripMenuItem.PerformClick()
         Dim f = utama.MdiChildren.OfType(Of formAvaibleKamar)().Single()
         Dim kosong = Function(dari As Date, sampai As Date)
@@ -185,8 +117,8 @@ Public Class HotelTests
         Sql("delete from setting where nama like 'kriteria_denda_hotel%'")
         Sql("insert into setting (nama,isi,isi2) values ('kriteria_denda_hotel_1','>;0','50000'),('kriteria_denda_hotel_2','>;2','100000'),('kriteria_denda_hotel_3','>;5','FULL')")
         Try
-            Dim utama = BukaUtama()
-            Dim daftar = BukaDaftar(utama.TransaksiHotelToolStripMenuItem, utama)
+            Dim utama = BukaUtama(modul:="HOTEL")
+            Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
             Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbTambah.PerformClick(),
                                                  Sub(f)
                                                      NotaBaru(f, masuk, masuk.AddDays(1), "HTL-301")
@@ -206,8 +138,8 @@ Public Class HotelTests
     Public Sub HargaMarkUp()
         Dim k = Kamar("HTL-401")
         Dim masuk = Date.Today.AddDays(400)
-        Dim utama = BukaUtama()
-        Dim daftar = BukaDaftar(utama.TransaksiHotelToolStripMenuItem, utama)
+        Dim utama = BukaUtama(modul:="HOTEL")
+        Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
         Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbTambah.PerformClick(),
                                              Sub(f)
                                                  f.cbmarkup.Checked = True
@@ -226,8 +158,8 @@ Public Class HotelTests
         Dim masuk = Date.Today.AddDays(500)
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis) values ('HTL-BT',now(),7)")
         Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,tanggal_in,tanggal_out,selesai_checkout) values (" & nota & ",0," & k & ",2,'" & masuk.ToString("yyyy-MM-dd") & "','" & masuk.AddDays(2).ToString("yyyy-MM-dd") & "',0)")
-        Dim utama = BukaUtama()
-        Dim daftar = BukaDaftar(utama.TransaksiHotelToolStripMenuItem, utama)
+        Dim utama = BukaUtama(modul:="HOTEL")
+        Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
         Dim baris As Integer = -1
         Dim pesan = Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbTambah.PerformClick(),
                                                         Sub(f)

@@ -1,7 +1,7 @@
 ''' <summary>Report lists of master_satuan (jobs 64, 65, 67, 78, 79): opened from the MDIParent1 menu as the admin, their figures checked
 ''' against notes saved through transakiForm (the list's Tambah) and payments saved through the list's Bayar (tambah_trxdana).</summary>
 Public Class LaporanTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private ReadOnly utama As MDIParent1
     Private Shared pelanggan, pemasok, sales, kas As Integer
@@ -15,26 +15,8 @@ Public Class LaporanTests
             kas = Sql("insert into m_satuan (nama_satuan,status,aktif,komisi) values ('LAP BANK',4,1,0)")
             Sql("insert into m_satuan (nama_satuan,status,aktif) values ('LAP GUDANG 2',3,1)")
         End If
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        Do While login.BackgroundWorker1.IsBusy
-            Application.DoEvents()
-        Loop
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        utama = Application.OpenForms.OfType(Of MDIParent1)().Single()
+        utama = BukaUtama()
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Shared Function Sql(q As String) As Integer
-        Return DataExecuteDML(q & ";select last_insert_id();")
-    End Function
 
     ''' <summary>An item with one PCS unit (bought at 4000, sold at 10000) and no stock.</summary>
     Private Shared Function Barang(kode As String) As Integer
@@ -44,58 +26,22 @@ Public Class LaporanTests
         Return id
     End Function
 
-    Private Function BukaDaftar(menu As ToolStripMenuItem) As master_satuan
-        Assert.Empty(Tangkap(Sub() menu.PerformClick()))
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
-
-    ''' <summary>Runs buka; once a form T shows (modal), runs isi on it and closes it if still open. Returns the messages.</summary>
-    Private Shared Function Dalam(Of T As Form)(buka As Action, isi As Action(Of T)) As List(Of String)
-        Dim dijalankan = False
-        Dim salah As Exception = Nothing
-        Dim pesan = Tangkap(Sub()
-                                Using tm As New Timer With {.Interval = 50}
-                                    AddHandler tm.Tick, Sub()
-                                                            Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                                            If f Is Nothing Then Return
-                                                            tm.Stop()
-                                                            dijalankan = True
-                                                            Try
-                                                                isi(f)
-                                                            Catch ex As Exception
-                                                                salah = ex
-                                                            End Try
-                                                            If f.Visible Then f.Close()
-                                                        End Sub
-                                    tm.Start()
-                                    buka()
-                                End Using
-                            End Sub)
-        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
-        Return pesan
-    End Function
-
     ''' <summary>A note from the list's Tambah (salesinvoice or buyinvoice), dated hari days from now: one line kode x qty.</summary>
     Private Sub Nota(menu As ToolStripMenuItem, idSuppCust As Integer, kode As String, qty As Double, hari As Integer)
-        Dim daftar = BukaDaftar(menu)
-        Dim pesan = Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
-                                           Sub(f)
-                                               f.DateTimePicker1.Value = Date.Now.AddDays(hari)
-                                               f.cbKodeCustomer.SelectedValue = idSuppCust
-                                               f.cbKodeSales.SelectedValue = sales
-                                               f.tbkodebarangbarcode.Text = kode
-                                               Tekan(f.tbkodebarangbarcode)
-                                               f.tbqty.Text = qty
-                                               Tekan(f.tbqty)
-                                               f.SimpanDanTutupToolStripMenuItem.PerformClick()
-                                           End Sub)
+        Dim daftar = BukaDaftar(utama, menu)
+        Dim pesan = Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                                         Sub(f)
+                                                             f.DateTimePicker1.Value = Date.Now.AddDays(hari)
+                                                             f.cbKodeCustomer.SelectedValue = idSuppCust
+                                                             f.cbKodeSales.SelectedValue = sales
+                                                             f.tbkodebarangbarcode.Text = kode
+                                                             Tekan(f.tbkodebarangbarcode)
+                                                             f.tbqty.Text = qty
+                                                             Tekan(f.tbqty)
+                                                             f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                                         End Sub))
         Assert.Equal(1, pesan.Count)
         daftar.Close()
-    End Sub
-
-    Private Shared Sub Tekan(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
     End Sub
 
     ''' <summary>Search column + exact text, then Refresh, as the user filters the list; no message may appear.</summary>
@@ -117,7 +63,7 @@ Public Class LaporanTests
         Barang("LAPK1")
         Nota(utama.PembelianToolStripMenuItem1, pemasok, "LAPK1", 10, -2)
         Nota(utama.SalesInvoiceToolStripMenuItem, pelanggan, "LAPK1", 4, 0)
-        Dim kartu = BukaDaftar(utama.KartuStokToolStripMenuItem1)
+        Dim kartu = BukaDaftar(utama, utama.KartuStokToolStripMenuItem1)
         Cari(kartu, "Kode Barang", "LAPK1")
         ' today only: the sale, its awal carried over from the purchase before the range
         Assert.Equal({"JL|10|0|4|6|PCS|NORMAL"}, Baris(kartu, "kode_transaksi", "awal", "masuk", "keluar", "akhir", "satuan", "nama_gudang").Select(Function(s) s.Substring(0, 2) & s.Substring(s.IndexOf("|"))))
@@ -132,7 +78,7 @@ Public Class LaporanTests
         Nota(utama.PembelianToolStripMenuItem1, pemasok, "LAPR1", 10, -3)
         Nota(utama.SalesInvoiceToolStripMenuItem, pelanggan, "LAPR1", 3, 0)
         Sql("insert into kartu_stok (idtransaksi,masuk,keluar,idbarang,waktu,idgudang) values (0,5,0," & a & ",now()-interval 1 day,(select idrec from m_satuan where status=3 and nama_satuan='LAP GUDANG 2'))")
-        Dim rekap = BukaDaftar(utama.RekapStokToolStripMenuItem)
+        Dim rekap = BukaDaftar(utama, utama.RekapStokToolStripMenuItem)
         Cari(rekap, "Kode Barang", "LAPR1")
         Dim kolom = {"nama_gudang", "awal", "masuk", "keluar", "akhir"}
         Assert.Equal({"LAP GUDANG 2|5|0|0|5", "NORMAL|10|0|3|7"}, Baris(rekap, kolom))
@@ -146,26 +92,26 @@ Public Class LaporanTests
         Barang("LAPP1")
         Dim pembeli = Sql("insert into m_supp_cust (kode,nama,status,aktif,level_harga) values ('LAPPIU','LAP PIUTANG',1,1,1)")
         Nota(utama.SalesInvoiceToolStripMenuItem, pembeli, "LAPP1", 2, 0)
-        Dim piutang = BukaDaftar(utama.DaftarPiutangToolStripMenuItem)
+        Dim piutang = BukaDaftar(utama, utama.DaftarPiutangToolStripMenuItem)
         Cari(piutang, "Nama Customer", "LAP PIUTANG")
         Dim kolom = {"kode", "grand_total_after", "total_bayar", "kurangbayar"}
         Assert.Equal({"LAPPIU|20000|0|20000"}, Baris(piutang, kolom))
         Assert.Equal(Format(20000, "#,0.###"), piutang.ToolStripStatusLabel6.Text)
         For Each bayar In {15000, 5000}
             piutang.DataGridView1.CurrentCell = piutang.DataGridView1.Rows(0).Cells("kode_nota")
-            Dim pesan = Dalam(Of tambah_trxdana)(Sub() piutang.tsbBayar.PerformClick(),
-                                                 Sub(f)
-                                                     f.ComboBox1.SelectedValue = kas
-                                                     f.TextBox3.Text = bayar
-                                                     f.btSimpan.PerformClick()
-                                                 End Sub)
+            Dim pesan = Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() piutang.tsbBayar.PerformClick(),
+                                                               Sub(f)
+                                                                   f.ComboBox1.SelectedValue = kas
+                                                                   f.TextBox3.Text = bayar
+                                                                   f.btSimpan.PerformClick()
+                                                               End Sub))
             Assert.Equal(1, pesan.Count)
             If bayar = 15000 Then Assert.Equal({"LAPPIU|20000|15000|5000"}, Baris(piutang, kolom))
         Next
         Assert.Empty(Baris(piutang, kolom))
         Assert.Equal("1", Skalar("select lunas from transaksi_head where id_suppcust=" & pembeli))
 
-        Dim lapKas = BukaDaftar(utama.LaporanKasToolStripMenuItem)
+        Dim lapKas = BukaDaftar(utama, utama.LaporanKasToolStripMenuItem)
         lapKas.cbKasBankFilter.SelectedValue = kas
         Assert.Empty(Tangkap(Sub() lapKas.tsbRefresh.PerformClick()))
         Assert.Equal({"LAP BANK|0|15000|0|15000", "LAP BANK|15000|5000|0|20000"}, Baris(lapKas, "kasbank", "saldo_sebelum", "masuk", "keluar", "akhir"))
@@ -174,7 +120,7 @@ Public Class LaporanTests
     <Fact>
     Public Sub HutangKosongTanpaNotaTerbuka()
         Sql("insert into m_supp_cust (kode,nama,status,aktif) values ('LAPNOL','LAP TANPA HUTANG',2,1)")
-        Dim hutang = BukaDaftar(utama.DaftarHutangToolStripMenuItem)
+        Dim hutang = BukaDaftar(utama, utama.DaftarHutangToolStripMenuItem)
         Cari(hutang, "Nama Supplier", "LAP TANPA HUTANG")
         Assert.Equal(0, hutang.DataGridView1.Rows.Count)
         Assert.Equal("0", hutang.ToolStripStatusLabel6.Text)

@@ -1,61 +1,15 @@
 ''' <summary>Master data jobs (B 9-26, 76, 77, 91, 94): each list opened from the admin's menu as ShowFormSatuan opens it, its dialog driven.</summary>
 Public Class MasterTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private ReadOnly utama As MDIParent1
 
-    ''' <summary>The admin's session set as LoginForm1 sets it (its Load starts the background update check on the shared connection).</summary>
     Public Sub New()
         SiapDatabase()
-        CekJamServer()
-        Using l As New LoginForm1
-            l.LoadPerusahaan()
-        End Using
-        userlogin1 = "admin"
-        passlogin1 = "admin"
-        Assert.True(CekLogin("admin", "admin"))
-        utama = New MDIParent1
-        Assert.Empty(Tangkap(Sub() utama.Show()))
+        Dim pesan As List(Of String) = Nothing
+        utama = BukaUtama(pesan:=pesan)
+        Assert.Empty(pesan)
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Function Buka(menu As String) As master_satuan
-        Dim item = CType(GetType(MDIParent1).GetProperty(menu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(utama), ToolStripMenuItem)
-        Assert.Empty(Tangkap(Sub() item.PerformClick()))
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
-
-    ''' <summary>Runs act; the first dialog T that opens meanwhile gets isi (fill, Simpan) and is closed if still open, then disposed
-    ''' (a closed dialog left to the finalizer makes Mono's Form.Dispose touch its owner on the finalizer thread). Returns the message texts.</summary>
-    Private Function Dialog(Of T As Form)(isi As Action(Of T), act As Action, Optional jawab As DialogResult = DialogResult.None) As List(Of String)
-        Dim dialognya As T = Nothing
-        Dim salah As Exception = Nothing
-        Dim pesan As List(Of String)
-        Using tm As New Timer With {.Interval = 20}
-            AddHandler tm.Tick, Sub()
-                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                    If dialognya IsNot Nothing OrElse f Is Nothing Then Return
-                                    dialognya = f
-                                    Try
-                                        isi(f)
-                                    Catch ex As Exception
-                                        salah = ex
-                                    End Try
-                                    If f.Visible Then f.Close()
-                                End Sub
-            tm.Start()
-            pesan = Tangkap(act, jawab)
-        End Using
-        Assert.True(dialognya IsNot Nothing, GetType(T).Name & " not opened")
-        dialognya.Dispose()
-        If salah IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, salah)
-        Return pesan
-    End Function
 
     Private Function Kolom(daftar As master_satuan, nama As String) As List(Of String)
         Return daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) antiNullString(r.Cells(nama).Value).ToString).ToList()
@@ -68,16 +22,6 @@ Public Class MasterTests
     Private Function Hapus(daftar As master_satuan) As List(Of String)
         Return Tangkap(Sub() daftar.tsbHapus.PerformClick(), DialogResult.Yes)
     End Function
-
-    ''' <summary>An INSERT run through the program's DataExecuteDML; returns the new idrec.</summary>
-    Private Function Baru(sql As String) As Integer
-        Return DataExecuteDML(sql & ";select last_insert_id();")
-    End Function
-
-    ''' <summary>The user presses Enter in a text box.</summary>
-    Private Sub Enter(tb As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tb, {New KeyEventArgs(Keys.Enter)})
-    End Sub
 
     ' jobs 13-17, 19, 20, 22, 23, 25, 94: lists of m_satuan rows with the tambah_satuan dialog
     <Theory>
@@ -94,23 +38,25 @@ Public Class MasterTests
     <InlineData("SumberKamarToolStripMenuItem", 17)>
     Public Sub DaftarSatuanTambahEditHapus(menu As String, status As Integer)
         Dim nama = "T" & status & "_BARU"
-        Dim daftar = Buka(menu)
-        Dialog(Of tambah_satuan)(Sub(f)
-                                     f.TextBox1.Text = nama
-                                     f.TextBox2.Text = "K" & status
-                                     f.btSimpan.PerformClick()
-                                 End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim daftar = BukaDaftar(utama, menu)
+        Tangkap(Sub() Dalam(Of tambah_satuan)(Sub() daftar.tsbTambah.PerformClick(),
+                                              Sub(f)
+                                                  f.TextBox1.Text = nama
+                                                  f.TextBox2.Text = "K" & status
+                                                  f.btSimpan.PerformClick()
+                                              End Sub))
         Dim id = Skalar("select idrec from m_satuan where status=" & status & " and nama_satuan='" & nama & "'")
         Assert.NotEqual("", id)
         Assert.Contains(nama, Kolom(daftar, "nama_satuan"))
 
         Dim dimuat As String = ""
         Pilih(daftar, "nama_satuan", nama)
-        Dialog(Of tambah_satuan)(Sub(f)
-                                     dimuat = f.TextBox1.Text
-                                     f.TextBox2.Text = "UBAH" & status
-                                     f.btSimpan.PerformClick()
-                                 End Sub, Sub() daftar.tsbEdit.PerformClick())
+        Tangkap(Sub() Dalam(Of tambah_satuan)(Sub() daftar.tsbEdit.PerformClick(),
+                                              Sub(f)
+                                                  dimuat = f.TextBox1.Text
+                                                  f.TextBox2.Text = "UBAH" & status
+                                                  f.btSimpan.PerformClick()
+                                              End Sub))
         Assert.Equal(nama, dimuat)
         Assert.Equal("UBAH" & status, Skalar("select keterangan from m_satuan where idrec=" & id))
 
@@ -122,9 +68,9 @@ Public Class MasterTests
 
     <Fact>
     Public Sub SatuanYangDipakaiBarangTidakDihapus()
-        Dim id = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('DIPAKAI_T',1,1,now())")
-        Baru("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan) values (0," & id & ",1,1)")
-        Dim daftar = Buka("SatuanToolStripMenuItem")
+        Dim id = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('DIPAKAI_T',1,1,now())")
+        Sql("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan) values (0," & id & ",1,1)")
+        Dim daftar = BukaDaftar(utama, "SatuanToolStripMenuItem")
         Pilih(daftar, "nama_satuan", "DIPAKAI_T")
         Assert.Equal({"Ada Data Barang yang menggunakan satuan ini"}, Hapus(daftar))
         Assert.Equal("1", Skalar("select count(*) from m_satuan where idrec=" & id))
@@ -132,8 +78,8 @@ Public Class MasterTests
 
     <Fact>
     Public Sub GudangNormalTidakDihapusDanDefaultPindah()
-        Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('GUDANG2_T',3,1,now())")
-        Dim daftar = Buka("GudangToolStripMenuItem")
+        Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('GUDANG2_T',3,1,now())")
+        Dim daftar = BukaDaftar(utama, "GudangToolStripMenuItem")
         Assert.True(daftar.tsbDefault.Available)
         Pilih(daftar, "nama_satuan", "NORMAL")
         Assert.Empty(Hapus(daftar))
@@ -149,12 +95,13 @@ Public Class MasterTests
 
     <Fact>
     Public Sub KasBankDenganChargeDanSaldo()
-        Dim daftar = Buka("KasBankToolStripMenuItem")
-        Dialog(Of tambah_satuan)(Sub(f)
-                                     f.TextBox1.Text = "BANK_T"
-                                     f.TextBox3.Text = "2.5"
-                                     f.btSimpan.PerformClick()
-                                 End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim daftar = BukaDaftar(utama, "KasBankToolStripMenuItem")
+        Tangkap(Sub() Dalam(Of tambah_satuan)(Sub() daftar.tsbTambah.PerformClick(),
+                                              Sub(f)
+                                                  f.TextBox1.Text = "BANK_T"
+                                                  f.TextBox3.Text = "2.5"
+                                                  f.btSimpan.PerformClick()
+                                              End Sub))
         Dim id = Skalar("select idrec from m_satuan where status=4 and nama_satuan='BANK_T'")
         Assert.Equal("2.500", Skalar("select komisi from m_satuan where idrec=" & id))
         DataExecuteDML("insert into transaksi_uang (status,nominal,idkasbank,waktu) values (1,100000," & id & ",now()),(2,30000," & id & ",now()),(3,5000," & id & ",now())")
@@ -165,10 +112,10 @@ Public Class MasterTests
 
     <Fact>
     Public Sub SettingReportDefaultHanyaUntukKodenya()
-        Dim a = Baru("insert into m_satuan (nama_satuan,keterangan,status,aktif,default_pakai,waktu_input) values ('\\report\\a_t.rpt','laporan_t',15,1,1,now())")
-        Dim b = Baru("insert into m_satuan (nama_satuan,keterangan,status,aktif,default_pakai,waktu_input) values ('\\report\\b_t.rpt','laporan_t',15,1,0,now())")
+        Dim a = Sql("insert into m_satuan (nama_satuan,keterangan,status,aktif,default_pakai,waktu_input) values ('\\report\\a_t.rpt','laporan_t',15,1,1,now())")
+        Dim b = Sql("insert into m_satuan (nama_satuan,keterangan,status,aktif,default_pakai,waktu_input) values ('\\report\\b_t.rpt','laporan_t',15,1,0,now())")
         Dim lain = Skalar("select count(*) from m_satuan where status=15 and default_pakai=1 and keterangan<>'laporan_t'")
-        Dim daftar = Buka("SettingReportToolStripMenuItem")
+        Dim daftar = BukaDaftar(utama, "SettingReportToolStripMenuItem")
         Pilih(daftar, "nama_satuan", "\report\b_t.rpt")
         Assert.Equal({"Default Report di Rubah ke \report\b_t.rpt"}, Tangkap(Sub() daftar.tsbDefault.PerformClick()))
         Assert.Equal("0", Skalar("select default_pakai from m_satuan where idrec=" & a))
@@ -185,29 +132,31 @@ Public Class MasterTests
     Public Sub DaftarSuppCustTambahEditHapus(menu As String, status As Integer)
         Dim jenis As Integer = 0
         If status = 4 Then
-            Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('AAA_JENIS_T',6,1,now())")
-            jenis = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('JENIS_T',6,1,now())")
+            Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('AAA_JENIS_T',6,1,now())")
+            jenis = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('JENIS_T',6,1,now())")
             Modul_Expedisi = True
         End If
         Try
             Dim kode = "SC" & status & "_T"
-            Dim daftar = Buka(menu)
-            Dialog(Of tambah_customer)(Sub(f)
-                                           f.tbkode.Text = kode
-                                           f.tbnama.Text = "NAMA " & status
-                                           f.tbkota.Text = "KOTA " & status
-                                           If jenis > 0 Then f.ComboBox2.SelectedValue = jenis
-                                           f.btSimpan.PerformClick()
-                                       End Sub, Sub() daftar.tsbTambah.PerformClick())
+            Dim daftar = BukaDaftar(utama, menu)
+            Tangkap(Sub() Dalam(Of tambah_customer)(Sub() daftar.tsbTambah.PerformClick(),
+                                                    Sub(f)
+                                                        f.tbkode.Text = kode
+                                                        f.tbnama.Text = "NAMA " & status
+                                                        f.tbkota.Text = "KOTA " & status
+                                                        If jenis > 0 Then f.ComboBox2.SelectedValue = jenis
+                                                        f.btSimpan.PerformClick()
+                                                    End Sub))
             Dim id = Skalar("select idrec from m_supp_cust where status=" & status & " and kode='" & kode & "'")
             Assert.Equal("KOTA " & status, Skalar("select kota from m_supp_cust where idrec=" & id))
             Assert.Contains(kode, Kolom(daftar, "kode"))
 
             Pilih(daftar, "kode", kode)
-            Dialog(Of tambah_customer)(Sub(f)
-                                           f.tbnama.Text = "UBAH " & status
-                                           f.btSimpan.PerformClick()
-                                       End Sub, Sub() daftar.tsbEdit.PerformClick())
+            Tangkap(Sub() Dalam(Of tambah_customer)(Sub() daftar.tsbEdit.PerformClick(),
+                                                    Sub(f)
+                                                        f.tbnama.Text = "UBAH " & status
+                                                        f.btSimpan.PerformClick()
+                                                    End Sub))
             Assert.Equal("UBAH " & status, Skalar("select nama from m_supp_cust where idrec=" & id))
             Assert.Contains("UBAH " & status, Kolom(daftar, "nama"))
             If jenis > 0 Then
@@ -225,9 +174,9 @@ Public Class MasterTests
 
     <Fact>
     Public Sub CustomerDenganTransaksiTidakDihapus()
-        Dim id = Baru("insert into m_supp_cust (kode,nama,status,aktif,waktu_input) values ('DIPAKAI_T','CUST DIPAKAI',1,1,now())")
-        Baru("insert into transaksi_head (kode_nota,jenis,id_suppcust,waktu) values ('JL_T',1," & id & ",now())")
-        Dim daftar = Buka("CustomerToolStripMenuItem")
+        Dim id = Sql("insert into m_supp_cust (kode,nama,status,aktif,waktu_input) values ('DIPAKAI_T','CUST DIPAKAI',1,1,now())")
+        Sql("insert into transaksi_head (kode_nota,jenis,id_suppcust,waktu) values ('JL_T',1," & id & ",now())")
+        Dim daftar = BukaDaftar(utama, "CustomerToolStripMenuItem")
         Pilih(daftar, "kode", "DIPAKAI_T")
         Dim pesan = Hapus(daftar)
         Assert.Single(pesan)
@@ -238,22 +187,23 @@ Public Class MasterTests
     ' job 12
     <Fact>
     Public Sub BarangTambahEditDanHapusDitolakBilaDipakai()
-        Dim daftar = Buka("ItemBarangJasaToolStripMenuItem")
-        Dim pesan = Dialog(Of tambah_barang)(Sub(f)
-                                     f.tbkode.Text = "BRG_T"
-                                     f.tbnama.Text = "BARANG T"
-                                     ' the unit row goes into the grid's table; rebinding shows it (Mono's grid binds its new row through AddNew)
-                                     Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
-                                     f.dgv_satuanDetil.DataSource = Nothing
-                                     Dim r = satuan.NewRow
-                                     r("nama_satuan") = "PCS"
-                                     r("qty_satuan") = 1
-                                     r("harga_beli") = 1000
-                                     r("harga_jual") = 1500
-                                     satuan.Rows.Add(r)
-                                     f.dgv_satuanDetil.DataSource = satuan
-                                     f.btSimpan.PerformClick()
-                                 End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbTambah.PerformClick(),
+                                                          Sub(f)
+                                                              f.tbkode.Text = "BRG_T"
+                                                              f.tbnama.Text = "BARANG T"
+                                                              ' the unit row goes into the grid's table; rebinding shows it (Mono's grid binds its new row through AddNew)
+                                                              Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
+                                                              f.dgv_satuanDetil.DataSource = Nothing
+                                                              Dim r = satuan.NewRow
+                                                              r("nama_satuan") = "PCS"
+                                                              r("qty_satuan") = 1
+                                                              r("harga_beli") = 1000
+                                                              r("harga_jual") = 1500
+                                                              satuan.Rows.Add(r)
+                                                              f.dgv_satuanDetil.DataSource = satuan
+                                                              f.btSimpan.PerformClick()
+                                                          End Sub))
         Assert.Equal({"Barang Tersimpan"}, pesan)
         Dim id = Skalar("select idrec from m_barang where kodebarang='BRG_T'")
         Assert.Equal("1500.000", Skalar("select harga_jual from m_barang_detail where urutan=1 and idrec_barang=" & id))
@@ -261,14 +211,15 @@ Public Class MasterTests
         Assert.Equal("PCS", daftar.DataGridView1.CurrentRow.Cells("satuan").Value)
         Assert.Equal(1500.0, CDbl(daftar.DataGridView1.CurrentRow.Cells("harga_jual").Value))
 
-        Dialog(Of tambah_barang)(Sub(f)
-                                     f.tbnama.Text = "BARANG UBAH"
-                                     f.btSimpan.PerformClick()
-                                 End Sub, Sub() daftar.tsbEdit.PerformClick())
+        Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbEdit.PerformClick(),
+                                              Sub(f)
+                                                  f.tbnama.Text = "BARANG UBAH"
+                                                  f.btSimpan.PerformClick()
+                                              End Sub))
         Assert.Equal("BARANG UBAH", Skalar("select nama_barang from m_barang where idrec=" & id))
         Assert.Equal("1", Skalar("select count(*) from m_barang_detail where idrec_barang=" & id))
 
-        Baru("insert into transaksi_detail (idnota,idbarang,qty) values (0," & id & ",1)")
+        Sql("insert into transaksi_detail (idnota,idbarang,qty) values (0," & id & ",1)")
         Pilih(daftar, "kodebarang", "BRG_T")
         Assert.StartsWith("Tidak dapat menghapus data ini !", Hapus(daftar).Single())
         DataExecuteDML("delete from transaksi_detail where idbarang=" & id)
@@ -281,11 +232,11 @@ Public Class MasterTests
     ' job 12, list branches: stock per unit (Tampilkan Rinci Satuan) and the barang/jasa filter
     <Fact>
     Public Sub BarangRinciSatuanDanSaringJasa()
-        Dim id = Baru("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('RINCI_T','RINCI T',1,1,now())")
-        Dim dus = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('DUS_T',1,1,now())")
+        Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('RINCI_T','RINCI T',1,1,now())")
+        Dim dus = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('DUS_T',1,1,now())")
         DataExecuteDML("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_jual) values (" & id & ",(select idrec from m_satuan where status=1 and nama_satuan='PCS'),1,1,100),(" & id & "," & dus & ",2,12,1100)")
         DataExecuteDML("insert into kartu_stok (idbarang,idgudang,waktu,masuk) values (" & id & ",(select idrec from m_satuan where status=3 and nama_satuan='NORMAL'),now(),24)")
-        Dim daftar = Buka("ItemBarangJasaToolStripMenuItem")
+        Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
         daftar.ToolStripComboBox1.Text = "Kode"
         daftar.ToolStripTextBox1.Text = "RINCI_T"
         Tangkap(Sub() daftar.loadnya1(1))
@@ -307,15 +258,16 @@ Public Class MasterTests
     ' job 21
     <Fact>
     Public Sub KsgTambahDenganFasilitasDanHapus()
-        Dim model = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('MODEL_T',5,1,now())")
-        Dim daftar = Buka("KartuServisGratisKSGToolStripMenuItem")
-        Dialog(Of tambah_ksg)(Sub(f)
-                                  f.TextBox1.Text = "KSG_T"
-                                  f.ComboBox1.SelectedValue = model
-                                  f.TextBox3.Text = "50000"
-                                  f.TextBox4.Lines = {"OLI", "SERVIS"}
-                                  f.btSimpan.PerformClick()
-                              End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim model = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('MODEL_T',5,1,now())")
+        Dim daftar = BukaDaftar(utama, "KartuServisGratisKSGToolStripMenuItem")
+        Tangkap(Sub() Dalam(Of tambah_ksg)(Sub() daftar.tsbTambah.PerformClick(),
+                                           Sub(f)
+                                               f.TextBox1.Text = "KSG_T"
+                                               f.ComboBox1.SelectedValue = model
+                                               f.TextBox3.Text = "50000"
+                                               f.TextBox4.Lines = {"OLI", "SERVIS"}
+                                               f.btSimpan.PerformClick()
+                                           End Sub))
         Dim id = Skalar("select idrec from m_satuan where status=9 and nama_satuan='KSG_T'")
         Pilih(daftar, "nama_satuan", "KSG_T")
         Assert.Equal("OLI, SERVIS", daftar.DataGridView1.CurrentRow.Cells("fasilitas").Value)
@@ -327,13 +279,14 @@ Public Class MasterTests
     ' job 24
     <Fact>
     Public Sub KamarHotelDenganHargaSumberDanHapus()
-        Dim sumber = Baru("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('SUMBER_KT',17,1,now())")
-        Dim daftar = Buka("KamarHotelToolStripMenuItem")
-        Dialog(Of tambah_kamar)(Sub(f)
-                                    f.TextBox1.Text = "KAMAR_T"
-                                    CType(f.dgvSumberKamar.DataSource, DataTable).Select("idsumber=" & sumber)(0)("hargamalam") = 250000
-                                    f.btSimpan.PerformClick()
-                                End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim sumber = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('SUMBER_KT',17,1,now())")
+        Dim daftar = BukaDaftar(utama, "KamarHotelToolStripMenuItem")
+        Tangkap(Sub() Dalam(Of tambah_kamar)(Sub() daftar.tsbTambah.PerformClick(),
+                                             Sub(f)
+                                                 f.TextBox1.Text = "KAMAR_T"
+                                                 CType(f.dgvSumberKamar.DataSource, DataTable).Select("idsumber=" & sumber)(0)("hargamalam") = 250000
+                                                 f.btSimpan.PerformClick()
+                                             End Sub))
         Dim id = Skalar("select idrec from m_satuan where status=16 and nama_satuan='KAMAR_T'")
         Assert.Equal("250000.000", Skalar("select harga1 from m_satuan_detail where idsatuan=" & id & " and idsumber=" & sumber))
         Assert.Contains("KAMAR_T", Kolom(daftar, "nama_satuan"))
@@ -346,24 +299,26 @@ Public Class MasterTests
     ' job 76
     <Fact>
     Public Sub ExpiredTambahEditHapus()
-        Dim id = Baru("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('EXP_T','EXP T',1,1,now())")
+        Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('EXP_T','EXP T',1,1,now())")
         DataExecuteDML("insert into kartu_stok (idbarang,idgudang,waktu,masuk) values (" & id & ",1,now(),10)")
-        Dim daftar = Buka("ExpiredKadaluarsaToolStripMenuItem")
-        Dim pesan = Dialog(Of tambah_expired)(Sub(f)
-                                                  f.tbkodebarangbarcode.Text = "EXP_T"
-                                                  Enter(f.tbkodebarangbarcode)
-                                                  f.tbQty.Text = "4"
-                                                  f.DateTimePicker2.Value = Date.Today.AddMonths(1)
-                                                  f.btSimpan.PerformClick()
-                                              End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim daftar = BukaDaftar(utama, "ExpiredKadaluarsaToolStripMenuItem")
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_expired)(Sub() daftar.tsbTambah.PerformClick(),
+                                                           Sub(f)
+                                                               f.tbkodebarangbarcode.Text = "EXP_T"
+                                                               Tekan(f.tbkodebarangbarcode)
+                                                               f.tbQty.Text = "4"
+                                                               f.DateTimePicker2.Value = Date.Today.AddMonths(1)
+                                                               f.btSimpan.PerformClick()
+                                                           End Sub))
         Assert.Equal({"Expired Barang Tersimpan"}, pesan)
         Dim exp = Skalar("select idrec from m_expired_serialnumber where idbarang=" & id)
         Assert.Equal("4.000", Skalar("select qty from m_expired_serialnumber where idrec=" & exp))
         Pilih(daftar, "kode_barang", "EXP_T")
-        Dialog(Of tambah_expired)(Sub(f)
-                                      f.tbQty.Text = "3"
-                                      f.btSimpan.PerformClick()
-                                  End Sub, Sub() daftar.tsbEdit.PerformClick())
+        Tangkap(Sub() Dalam(Of tambah_expired)(Sub() daftar.tsbEdit.PerformClick(),
+                                               Sub(f)
+                                                   f.tbQty.Text = "3"
+                                                   f.btSimpan.PerformClick()
+                                               End Sub))
         Assert.Equal("3.000", Skalar("select qty from m_expired_serialnumber where idrec=" & exp))
         Pilih(daftar, "kode_barang", "EXP_T")
         Hapus(daftar)
@@ -373,17 +328,18 @@ Public Class MasterTests
     ' job 77: continuous entry, a second equal SN refused, the list shows the saved SN
     <Fact>
     Public Sub SerialNumberBeruntunDanGandaDitolak()
-        Dim id = Baru("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('SN_BRG_T','SN T',1,1,now())")
-        Dim daftar = Buka("SerialNumberIMEIToolStripMenuItem")
-        Dim pesan = Dialog(Of tambah_expired)(Sub(f)
-                                                  f.tbKodeBarang_SNIMEI.Text = "SN_BRG_T"
-                                                  Enter(f.tbKodeBarang_SNIMEI)
-                                                  f.tbSN1.Text = "SN_T1"
-                                                  f.btSimpan.PerformClick()
-                                                  f.tbSN1.Text = "SN_T1"
-                                                  f.btSimpan.PerformClick()
-                                                  f.btTutup.PerformClick()
-                                              End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('SN_BRG_T','SN T',1,1,now())")
+        Dim daftar = BukaDaftar(utama, "SerialNumberIMEIToolStripMenuItem")
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_expired)(Sub() daftar.tsbTambah.PerformClick(),
+                                                           Sub(f)
+                                                               f.tbKodeBarang_SNIMEI.Text = "SN_BRG_T"
+                                                               Tekan(f.tbKodeBarang_SNIMEI)
+                                                               f.tbSN1.Text = "SN_T1"
+                                                               f.btSimpan.PerformClick()
+                                                               f.tbSN1.Text = "SN_T1"
+                                                               f.btSimpan.PerformClick()
+                                                               f.btTutup.PerformClick()
+                                                           End Sub))
         Assert.Equal({"Data SN 1 Sudah ada, Isi dengan SN yang lain"}, pesan)
         Assert.Equal("1", Skalar("select count(*) from m_expired_serialnumber where idbarang=" & id & " and sn_imei1='SN_T1'"))
         Assert.Contains("SN_T1", Kolom(daftar, "sn_imei1"))
@@ -392,28 +348,30 @@ Public Class MasterTests
     ' job 91
     <Fact>
     Public Sub UserTambahEditDanHapusDitolakBilaAdaTransaksi()
-        Dim daftar = Buka("DaftarUserToolStripMenuItem")
-        Dialog(Of gantiPassword)(Sub(f)
-                                     f.tb1.Text = "USER_T"
-                                     f.tb3.Text = "rahasia"
-                                     f.tb4.Text = "KASIR"
-                                     f.Button1.PerformClick()
-                                 End Sub, Sub() daftar.tsbTambah.PerformClick())
+        Dim daftar = BukaDaftar(utama, "DaftarUserToolStripMenuItem")
+        Tangkap(Sub() Dalam(Of gantiPassword)(Sub() daftar.tsbTambah.PerformClick(),
+                                              Sub(f)
+                                                  f.tb1.Text = "USER_T"
+                                                  f.tb3.Text = "rahasia"
+                                                  f.tb4.Text = "KASIR"
+                                                  f.Button1.PerformClick()
+                                              End Sub))
         Dim id = Skalar("select idrec from login where username9='USER_T'")
         Assert.Equal(Encrypt("rahasia"), Skalar("select password9 from login where idrec=" & id))
         Assert.Contains("USER_T", Kolom(daftar, "username9"))
 
         Dim sandi As String = ""
         Pilih(daftar, "username9", "USER_T")
-        Dialog(Of gantiPassword)(Sub(f)
-                                     sandi = f.tb3.Text
-                                     f.tb4.Text = "GUDANG"
-                                     f.Button1.PerformClick()
-                                 End Sub, Sub() daftar.tsbEdit.PerformClick())
+        Tangkap(Sub() Dalam(Of gantiPassword)(Sub() daftar.tsbEdit.PerformClick(),
+                                              Sub(f)
+                                                  sandi = f.tb3.Text
+                                                  f.tb4.Text = "GUDANG"
+                                                  f.Button1.PerformClick()
+                                              End Sub))
         Assert.Equal("rahasia", sandi)
         Assert.Equal("GUDANG", Skalar("select keterangan from login where idrec=" & id))
 
-        Dim nota = Baru("insert into transaksi_head (kode_nota,jenis,kode_user,waktu) values ('USR_T',1," & id & ",now())")
+        Dim nota = Sql("insert into transaksi_head (kode_nota,jenis,kode_user,waktu) values ('USR_T',1," & id & ",now())")
         Pilih(daftar, "username9", "USER_T")
         Assert.Equal({"User Account tidak dapat dihapus karena ada transaksi yang dibuat oleh user ini"}, Hapus(daftar))
         DataExecuteDML("delete from transaksi_head where idrec=" & nota)
@@ -426,12 +384,12 @@ Public Class MasterTests
     <Fact>
     Public Sub DaftarCariUrutDanHalaman()
         For i = 1 To 5
-            Baru("insert into m_satuan (nama_satuan,keterangan,status,aktif,waktu_input) values ('HAL_T" & i & "','HALAMAN_T',1,1,now())")
+            Sql("insert into m_satuan (nama_satuan,keterangan,status,aktif,waktu_input) values ('HAL_T" & i & "','HALAMAN_T',1,1,now())")
         Next
         Dim simpan = PaginasiData
         PaginasiData = 2
         Try
-            Dim daftar = Buka("SatuanToolStripMenuItem")
+            Dim daftar = BukaDaftar(utama, "SatuanToolStripMenuItem")
             daftar.ToolStripComboBox1.Text = "Keterangan"
             daftar.rbSama.Checked = True
             daftar.ToolStripTextBox1.Text = "HALAMAN_T"

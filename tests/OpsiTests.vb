@@ -3,59 +3,19 @@ Public Class OpsiTests
         SiapDatabase()
     End Sub
 
-    ''' <summary>Masuk lewat LoginForm1; jendela utama sisa tes yang gagal dibuang dulu.</summary>
-    Private Function Masuk(user As String, pass As String) As MDIParent1
-        For Each sisa In Application.OpenForms.OfType(Of MDIParent1)().ToList()
-            sisa.Dispose()
-        Next
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        Do While login.BackgroundWorker1.IsBusy
-            Application.DoEvents()
-        Loop
-        login.UsernameTextBox.Text = user
-        login.PasswordTextBox.Text = pass
-        Tangkap(Sub() login.OK.PerformClick())
-        login.Dispose()
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Function
-
     Private Function UserBaru(nama As String, pass As String) As String
         Return Skalar("insert into login (username9,password9,aktif,waktu_input) values ('" & nama & "','" & Encrypt(pass) & "',1,NOW());select LAST_INSERT_ID();")
     End Function
 
-    ''' <summary>buka membuka dialog modal T; isi dijalankan sekali begitu dialog tampil; dialog yang masih terbuka sesudahnya ditutup lalu dibuang. Pesan yang muncul dikembalikan.</summary>
-    Private Function DiDialog(Of T As Form)(buka As Action, isi As Action(Of T)) As List(Of String)
-        Dim dialog As T = Nothing
-        Using tunggu As New Timer With {.Interval = 50}
-            AddHandler tunggu.Tick, Sub()
-                                        dialog = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                        If dialog Is Nothing Then Return
-                                        tunggu.Stop()
-                                        isi(dialog)
-                                        If dialog.Visible Then dialog.Close()
-                                    End Sub
-            tunggu.Start()
-            Dim pesan = Tangkap(buka)
-            dialog?.Dispose()
-            Return pesan
-        End Using
-    End Function
-
-    Private Function DaftarUser(utama As MDIParent1) As master_satuan
-        Tangkap(Sub() utama.DaftarUserToolStripMenuItem.PerformClick())
-        Return utama.MdiChildren.OfType(Of master_satuan)().Single()
-    End Function
-
     <Fact>
     Public Sub OpsiDariMenuDisimpanDanDibacaJendelaBarang()
-        Dim utama = Masuk("admin", "admin")
+        Dim utama = BukaUtama()
         Try
-            Dim pesan = DiDialog(Of opsion)(Sub() utama.OptionsToolStripMenuItem.PerformClick(),
-                                            Sub(f)
-                                                f.tbnamahjual5.Text = "OPT GROSIR"
-                                                f.btSimpan.PerformClick()
-                                            End Sub)
+            Dim pesan = Tangkap(Sub() Dalam(Of opsion)(Sub() utama.OptionsToolStripMenuItem.PerformClick(),
+                                                       Sub(f)
+                                                           f.tbnamahjual5.Text = "OPT GROSIR"
+                                                           f.btSimpan.PerformClick()
+                                                       End Sub))
             Assert.Equal({"Opsi tersimpan"}, pesan)
             Assert.Equal("OPT GROSIR", Skalar("select group_concat(isi) from setting where nama='nama_hargajual5' and isi2='UTAMA'"))
             Assert.Equal("TOKO CONTOH", Skalar("select group_concat(isi) from setting where nama='NAMA_PERUSAHAAN' and isi2='UTAMA'"))
@@ -72,15 +32,15 @@ Public Class OpsiTests
 
     <Fact>
     Public Sub UserBaruDariDaftarUserBisaLogin()
-        Dim utama = Masuk("admin", "admin")
-        Dim daftar = DaftarUser(utama)
-        Dim pesan = DiDialog(Of gantiPassword)(Sub() daftar.tsbTambah.PerformClick(),
-                                               Sub(f)
-                                                   f.tb1.Text = "opt_baru"
-                                                   f.tb3.Text = "pw-baru"
-                                                   f.tb4.Text = "KASIR OPT"
-                                                   f.Button1.PerformClick()
-                                               End Sub)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.DaftarUserToolStripMenuItem)
+        Dim pesan = Tangkap(Sub() Dalam(Of gantiPassword)(Sub() daftar.tsbTambah.PerformClick(),
+                                                          Sub(f)
+                                                              f.tb1.Text = "opt_baru"
+                                                              f.tb3.Text = "pw-baru"
+                                                              f.tb4.Text = "KASIR OPT"
+                                                              f.Button1.PerformClick()
+                                                          End Sub))
         Assert.Equal({"Tambah User Account Sukses"}, pesan)
         Assert.Equal("KASIR OPT", Skalar("select keterangan from login where username9='opt_baru' and aktif=1"))
         Assert.True(CekLogin("opt_baru", "pw-baru"))
@@ -91,8 +51,8 @@ Public Class OpsiTests
     Public Sub UserDenganTransaksiTidakBisaDihapus()
         Dim id = UserBaru("opt_trx", "x")
         Skalar("insert into transaksi_head (kode_nota,waktu,jenis,kode_user,waktu_input) values ('OPT-TRX',NOW(),1," & id & ",NOW())")
-        Dim utama = Masuk("admin", "admin")
-        Dim daftar = DaftarUser(utama)
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, utama.DaftarUserToolStripMenuItem)
         daftar.DataGridView1.CurrentCell = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("username9").Value) = "opt_trx").Cells("username9")
         Dim pesan = Tangkap(Sub() daftar.tsbHapus.PerformClick())
         Assert.Equal({"User Account tidak dapat dihapus karena ada transaksi yang dibuat oleh user ini"}, pesan)
@@ -103,7 +63,7 @@ Public Class OpsiTests
     <Fact>
     Public Sub AksesTersimpanMenentukanMenuDanOpsiUserSetelahLogin()
         Dim id = UserBaru("opt_kasir", "kasir")
-        Dim utama = Masuk("admin", "admin")
+        Dim utama = BukaUtama()
         Assert.False(Umum_Var_disable_edit_harga)
         Tangkap(Sub() utama.ManagemenAksesToolStripMenuItem.PerformClick())
         Dim akses = utama.MdiChildren.OfType(Of ManagementAkses)().Single()
@@ -120,7 +80,7 @@ Public Class OpsiTests
         Assert.Equal({"Profile Management Akses Tersimpan"}, Tangkap(Sub() akses.btSimpan.PerformClick()))
         utama.Dispose()
 
-        utama = Masuk("opt_kasir", "kasir")
+        utama = BukaUtama("opt_kasir", "kasir")
         Assert.True(utama.MasterToolStripMenuItem.Visible)
         Assert.True(utama.CustomerToolStripMenuItem.Available)
         Assert.False(utama.SupplierToolStripMenuItem.Available)
@@ -132,23 +92,23 @@ Public Class OpsiTests
         Dim daftar = utama.MdiChildren.OfType(Of master_satuan)().Single()
         Assert.True(daftar.tsbTambah.Available)
         Assert.False(daftar.tsbHapus.Available)
-        Masuk("admin", "admin").Dispose()
+        BukaUtama().Dispose()
         Assert.False(Umum_Var_gudang_tampil)
     End Sub
 
     <Fact>
     Public Sub GantiPasswordMenolakPasswordLamaSalahLaluMenyimpan()
         UserBaru("opt_ganti", "lama1")
-        Dim utama = Masuk("opt_ganti", "lama1")
-        Dim pesan = DiDialog(Of gantiPassword)(Sub() utama.GantiPasswordToolStripMenuItem.PerformClick(),
-                                               Sub(f)
-                                                   f.tb3.Text = "salah"
-                                                   f.tb4.Text = "baru1"
-                                                   f.tb5.Text = "baru1"
-                                                   f.Button1.PerformClick()
-                                                   f.tb3.Text = "lama1"
-                                                   f.Button1.PerformClick()
-                                               End Sub)
+        Dim utama = BukaUtama("opt_ganti", "lama1")
+        Dim pesan = Tangkap(Sub() Dalam(Of gantiPassword)(Sub() utama.GantiPasswordToolStripMenuItem.PerformClick(),
+                                                          Sub(f)
+                                                              f.tb3.Text = "salah"
+                                                              f.tb4.Text = "baru1"
+                                                              f.tb5.Text = "baru1"
+                                                              f.Button1.PerformClick()
+                                                              f.tb3.Text = "lama1"
+                                                              f.Button1.PerformClick()
+                                                          End Sub))
         Assert.Equal({"Password lama salah", "Perubahan password sukses dilakukan"}, pesan)
         Assert.Equal(Encrypt("baru1"), Skalar("select password9 from login where username9='opt_ganti'"))
         utama.Dispose()

@@ -1,26 +1,12 @@
 ''' <summary>Transaksi &gt; POS and POS (Tanpa Harga), as the admin: the window as TampilkanPOS opens it, paid through bayarPOS.</summary>
 Public Class PosTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private ReadOnly utama As MDIParent1
 
     Public Sub New()
         SiapDatabase()
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        Do While login.BackgroundWorker1.IsBusy
-            Application.DoEvents()
-        Loop
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        utama = Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
+        utama = BukaUtama()
     End Sub
 
     ''' <summary>An item of the test's own: one PCS unit at harga (bought at half), opening stock 10.</summary>
@@ -29,39 +15,6 @@ Public Class PosTests
         Skalar("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual,harga_jual2,harga_jual3,harga_jual4,harga_jual5,barcode) values (" & id & ",(select idrec from m_satuan where nama_satuan='PCS' and status=1),1,1," & harga / 2 & "," & harga & "," & harga & "," & harga & "," & harga & "," & harga & ",'" & kode & "');" &
                "insert into kartu_stok (idtransaksi,awal,masuk,keluar,akhir,idbarang,waktu,idgudang) values (0,0,10,0,0," & id & ",now()-interval 1 day,(select idrec from m_satuan where status=3 and default_pakai=1));select 1;")
         Return id
-    End Function
-
-    ''' <summary>Raises KeyDown on the control as a key press would (on the form itself: its KeyPreview F-keys).</summary>
-    Private Shared Sub Tekan(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    ''' <summary>Runs pemicu; once a (modal) form T shows meanwhile, aksi runs on it and the form is closed if still open.
-    ''' Message boxes are answered with jawab and closed; their texts are returned.</summary>
-    Private Shared Function SaatTerbuka(Of T As Form)(pemicu As Action, aksi As Action(Of T), Optional jawab As DialogResult = DialogResult.No) As List(Of String)
-        Dim dijalankan = False
-        Dim salah As Exception = Nothing
-        Dim pesan = Tangkap(Sub()
-                                Using w As New Timer With {.Interval = 50}
-                                    AddHandler w.Tick, Sub()
-                                                           Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                                           If f Is Nothing Then Return
-                                                           w.Stop()
-                                                           dijalankan = True
-                                                           Try
-                                                               aksi(f)
-                                                           Catch ex As Exception
-                                                               salah = ex
-                                                           End Try
-                                                           If f.Visible Then f.Close()
-                                                       End Sub
-                                    w.Start()
-                                    pemicu()
-                                End Using
-                            End Sub, jawab)
-        If salah IsNot Nothing Then Throw New Exception("in " & GetType(T).Name, salah)
-        Assert.True(dijalankan, GetType(T).Name & " not opened")
-        Return pesan
     End Function
 
     Private Function BukaPOS(Optional tanpaHarga As Boolean = False) As pos
@@ -85,10 +38,10 @@ Public Class PosTests
 
     ''' <summary>F10, then in bayarPOS the cash typed into the default account's row and Simpan; the print question is answered No.</summary>
     Private Shared Function Bayar(p As pos, tunai As Double) As List(Of String)
-        Return SaatTerbuka(Of bayarPOS)(Sub() Tekan(p, Keys.F10), Sub(f)
-                                                                      KetikSel(f.DataGridView1, "nominal", tunai)
-                                                                      f.btSimpan.PerformClick()
-                                                                  End Sub)
+        Return Tangkap(Sub() Dalam(Of bayarPOS)(Sub() Tekan(p, Keys.F10), Sub(f)
+                                                                              KetikSel(f.DataGridView1, "nominal", tunai)
+                                                                              f.btSimpan.PerformClick()
+                                                                          End Sub), DialogResult.No)
     End Function
 
     ''' <summary>Types nilai into the first row's cell kolom and leaves it, as the user does.</summary>
@@ -183,10 +136,10 @@ Public Class PosTests
         Assert.Equal("0", Skalar("select count(*) from kartu_stok where idtransaksi=" & tunda))
         Assert.Equal(0, p.DataGridView1.Rows.Count)
 
-        SaatTerbuka(Of cariItem)(Sub() Tekan(p, Keys.F6), Sub(f)
-                                                              f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("kode_nota")
-                                                              f.btSimpan.PerformClick()
-                                                          End Sub)
+        Tangkap(Sub() Dalam(Of cariItem)(Sub() Tekan(p, Keys.F6), Sub(f)
+                                                                      f.DataGridView1.CurrentCell = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("kode_nota")
+                                                                      f.btSimpan.PerformClick()
+                                                                  End Sub), DialogResult.No)
         Assert.Equal(1, p.DataGridView1.Rows.Count)
         Assert.Equal("POST1 2 8000", p.DataGridView1.Rows(0).Cells("kodebarang").Value & " " & p.DataGridView1.Rows(0).Cells("qty").Value & " " & p.DataGridView1.Rows(0).Cells("total").Value)
         Assert.Equal("0", Skalar("select count(*) from transaksi_head where idrec=" & tunda))
@@ -205,20 +158,20 @@ Public Class PosTests
         Dim kode = Skalar("select kode_nota from transaksi_head where idrec=" & jual)
         Assert.Equal("8.000", Skalar("select sum(masuk)-sum(keluar) from kartu_stok where idbarang=" & a))
 
-        SaatTerbuka(Of transakiForm)(Sub() p.btRetur.PerformClick(),
-                                     Sub(f)
-                                         Assert.Equal("salesretur", f.DariMana)
-                                         f.cbKodeCustomer.SelectedValue = p.cbKodeCust.SelectedValue
-                                         f.cbKodeSales.SelectedValue = p.cbKodeSales.SelectedValue
-                                         SaatTerbuka(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
-                                                                  Sub(c)
-                                                                      c.btCari.PerformClick()
-                                                                      c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("chkPilih").Value = True
-                                                                      c.btSimpan.PerformClick()
-                                                                  End Sub)
-                                         KetikSel(f.DataGridView1, "qty", 2)
-                                         f.SimpanDanTutupToolStripMenuItem.PerformClick()
-                                     End Sub)
+        Tangkap(Sub() Dalam(Of transakiForm)(Sub() p.btRetur.PerformClick(),
+                                             Sub(f)
+                                                 Assert.Equal("salesretur", f.DariMana)
+                                                 f.cbKodeCustomer.SelectedValue = p.cbKodeCust.SelectedValue
+                                                 f.cbKodeSales.SelectedValue = p.cbKodeSales.SelectedValue
+                                                 Tangkap(Sub() Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
+                                                                                  Sub(c)
+                                                                                      c.btCari.PerformClick()
+                                                                                      c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = kode).Cells("chkPilih").Value = True
+                                                                                      c.btSimpan.PerformClick()
+                                                                                  End Sub), DialogResult.No)
+                                                 KetikSel(f.DataGridView1, "qty", 2)
+                                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                             End Sub), DialogResult.No)
         Dim retur = Skalar("select idnota from transaksi_detail where idnota_retur=" & jual)
         Assert.Equal("5", Skalar("select jenis from transaksi_head where idrec=" & retur))
         Assert.Equal("2.000", Skalar("select masuk from kartu_stok where idtransaksi=" & retur))

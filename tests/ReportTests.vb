@@ -4,16 +4,6 @@ Public Class ReportTests
         SiapDatabase()
     End Sub
 
-    Private Function BukaUtama() As MDIParent1
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        login.Dispose()
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Function
-
     ''' <summary>A sales note in the shape the save code writes: an item line (2 x 10000, cost 7000, commission 500)
     ''' and a service line (15000, commission 1500); grand total 35000.</summary>
     Private Function Nota(kode As String, waktu As String, Optional kolom As String = "", Optional nilai As String = "") As String

@@ -3,14 +3,6 @@ Public Class ToolsTests
         SiapDatabase()
     End Sub
 
-    ''' <summary>What LoginForm1's OK does for admin (CekLogin, then MDIParent1), without LoginForm1's background update check.</summary>
-    Private Function BukaUtama() As MDIParent1
-        Assert.True(CekLogin("admin", "admin"))
-        Dim utama As New MDIParent1
-        Tangkap(Sub() utama.Show())
-        Return utama
-    End Function
-
     Private Function BarangBaru(kode As String, minStok As Integer) As String
         Dim id = Skalar("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,min_stok,waktu_input) values ('" & kode & "','" & kode & "',1,1," & minStok & ",NOW());select LAST_INSERT_ID();")
         Skalar("insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual) values (" & id & ",(select idrec from m_satuan where status=1 and nama_satuan='PCS'),1,1,700,1000)")

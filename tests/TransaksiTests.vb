@@ -1,9 +1,8 @@
 ''' <summary>Sales, purchase and stock documents (jobs 27-33, 55, 74, 75): transakiForm as its list opens it
 ''' (master_satuan with DariMana set, Tambah; Edit = PanggilTransaksi of the row), the admin logged in.</summary>
 Public Class TransaksiTests
-    Implements IDisposable
+    Inherits TesJendela
 
-    Private ReadOnly login As LoginForm1
     Private ReadOnly utama As MDIParent1
     Private Shared pelanggan, pemasok, sales As Integer
 
@@ -14,26 +13,8 @@ Public Class TransaksiTests
             pemasok = Sql("insert into m_supp_cust (kode,nama,alamat,status,aktif) values ('TRXS','TRX PEMASOK','JL PASOK',2,1)")
             sales = CInt(Skalar("select idrec from m_supp_cust where kode='SALES' and status=3"))
         End If
-        login = New LoginForm1
-        Tangkap(Sub() login.Show())
-        Do While login.BackgroundWorker1.IsBusy
-            Application.DoEvents()
-        Loop
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        utama = Application.OpenForms.OfType(Of MDIParent1)().Single()
+        utama = BukaUtama()
     End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
-
-    Private Shared Function Sql(q As String) As Integer
-        Return DataExecuteDML(q & ";select last_insert_id();")
-    End Function
 
     ''' <summary>An item with one PCS unit (buy hbeli, sell hjual) and stok in the default warehouse since yesterday.</summary>
     Private Shared Function Barang(kode As String, hbeli As Double, hjual As Double, stok As Double) As Integer
@@ -52,47 +33,11 @@ Public Class TransaksiTests
         Return CInt(Skalar("select ifnull(max(idnota),0) from transaksi_detail where idbarang=" & idBarang))
     End Function
 
-    Private Function BukaDaftar(menu As ToolStripMenuItem) As master_satuan
-        Tangkap(Sub() menu.PerformClick())
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
-
-    ''' <summary>Runs buka; once a form T shows (modal), runs isi on it and closes it if still open. Returns the messages.</summary>
-    Private Shared Function Dalam(Of T As Form)(buka As Action, isi As Action(Of T)) As List(Of String)
-        Dim dijalankan = False
-        Dim salah As Exception = Nothing
-        Dim pesan = Tangkap(Sub()
-                                Using tm As New Timer With {.Interval = 50}
-                                    AddHandler tm.Tick, Sub()
-                                                            Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                                            If f Is Nothing Then Return
-                                                            tm.Stop()
-                                                            dijalankan = True
-                                                            Try
-                                                                isi(f)
-                                                            Catch ex As Exception
-                                                                salah = ex
-                                                            End Try
-                                                            If f.Visible Then f.Close()
-                                                        End Sub
-                                    tm.Start()
-                                    buka()
-                                End Using
-                            End Sub)
-        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-        Assert.True(dijalankan, GetType(T).Name & " tidak terbuka")
-        Return pesan
-    End Function
-
     ''' <summary>A new note from the list's Tambah, filled by isi.</summary>
     Private Function NotaBaru(menu As ToolStripMenuItem, isi As Action(Of transakiForm)) As List(Of String)
-        Dim daftar = BukaDaftar(menu)
-        Return Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(), isi)
+        Dim daftar = BukaDaftar(utama, menu)
+        Return Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(), isi))
     End Function
-
-    Private Shared Sub Tekan(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
 
     ''' <summary>Types the code, Enter, the quantity, Enter: one line, as the user adds it.</summary>
     Private Shared Sub Ketik(f As transakiForm, kode As String, qty As Double)
@@ -100,13 +45,6 @@ Public Class TransaksiTests
         Tekan(f.tbkodebarangbarcode, Keys.Enter)
         f.tbqty.Text = qty
         Tekan(f.tbqty, Keys.Enter)
-    End Sub
-
-    ''' <summary>Types nilai into a grid cell and leaves it, as the user does.</summary>
-    Private Shared Sub Isi(dgv As DataGridView, baris As Integer, kolom As String, nilai As Object)
-        dgv.CurrentCell = dgv.Rows(baris).Cells(kolom)
-        dgv.CurrentCell.Value = nilai
-        GetType(DataGridView).GetMethod("OnCellEndEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(dgv.CurrentCell.ColumnIndex, baris)})
     End Sub
 
     Private Shared Sub Kepala(f As transakiForm, idSuppCust As Integer)
@@ -117,16 +55,16 @@ Public Class TransaksiTests
     <Fact>
     Public Sub JualDuaBarisBukaLagiUbahDanCetak()
         Dim a = Barang("TRXJ1", 4000, 10000, 20), b = Barang("TRXJ2", 1000, 2500, 20)
-        Dim daftar = BukaDaftar(utama.SalesInvoiceToolStripMenuItem)
-        Dim pesan = Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
-                                           Sub(f)
-                                               Kepala(f, pelanggan)
-                                               Assert.Equal("JL TRX", f.tbAlamatCustomer.Text)
-                                               Ketik(f, "TRXJ1", 2)
-                                               Ketik(f, "TRXJ2", 4)
-                                               f.tbdiskonpersen.Text = "10%"
-                                               f.SimpanDanTutupToolStripMenuItem.PerformClick()
-                                           End Sub)
+        Dim daftar = BukaDaftar(utama, utama.SalesInvoiceToolStripMenuItem)
+        Dim pesan = Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                                         Sub(f)
+                                                             Kepala(f, pelanggan)
+                                                             Assert.Equal("JL TRX", f.tbAlamatCustomer.Text)
+                                                             Ketik(f, "TRXJ1", 2)
+                                                             Ketik(f, "TRXJ2", 4)
+                                                             f.tbdiskonpersen.Text = "10%"
+                                                             f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                                         End Sub))
         Dim id = NotaDari(a)
         Assert.Equal(1, pesan.Count)
         Assert.Equal("1|" & pelanggan & "|30000.000|3000.000|27000.000", Skalar("select concat_ws('|',jenis,id_suppcust,total,diskon_persen_nominal,grand_total_after) from transaksi_head where idrec=" & id))
@@ -134,13 +72,13 @@ Public Class TransaksiTests
         Assert.Equal(18, Stok(a))
         Assert.Equal(16, Stok(b))
 
-        pesan = Dalam(Of transakiForm)(Sub() daftar.PanggilTransaksi("salesinvoice", True, id, False),
-                                       Sub(f)
-                                           Assert.Equal(pelanggan, f.cbKodeCustomer.SelectedValue)
-                                           Isi(f.DataGridView1, 0, "qty", 3)
-                                           f.SimpanStandbyToolStripMenuItem.PerformClick()
-                                           f.PreviewNotaJualToolStripMenuItem.PerformClick()
-                                       End Sub)
+        pesan = Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.PanggilTransaksi("salesinvoice", True, id, False),
+                                                     Sub(f)
+                                                         Assert.Equal(pelanggan, f.cbKodeCustomer.SelectedValue)
+                                                         Isi(f.DataGridView1, 0, "qty", 3)
+                                                         f.SimpanStandbyToolStripMenuItem.PerformClick()
+                                                         f.PreviewNotaJualToolStripMenuItem.PerformClick()
+                                                     End Sub))
         Assert.Equal(1, pesan.Count)
         Assert.Equal("40000.000|36000.000", Skalar("select concat_ws('|',total,grand_total_after) from transaksi_head where idrec=" & id))
         Assert.Equal("2", Skalar("select count(*) from transaksi_detail where idnota=" & id))
@@ -179,12 +117,12 @@ Public Class TransaksiTests
         Dim pesan = NotaBaru(utama.SalesReturToolStripMenuItem,
                              Sub(f)
                                  Kepala(f, pelanggan)
-                                 Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
-                                                    Sub(c)
-                                                        c.btCari.PerformClick()
-                                                        c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = "JLTRXR").Cells("chkPilih").Value = True
-                                                        c.btSimpan.PerformClick()
-                                                    End Sub)
+                                 Tangkap(Sub() Dalam(Of cariItem)(Sub() f.ToolStripButton1.PerformClick(),
+                                                                  Sub(c)
+                                                                      c.btCari.PerformClick()
+                                                                      c.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_nota").Value) = "JLTRXR").Cells("chkPilih").Value = True
+                                                                      c.btSimpan.PerformClick()
+                                                                  End Sub))
                                  Isi(f.DataGridView1, 0, "qty", 5)
                                  Assert.Equal(3.0, CDbl(f.DataGridView1.Rows(0).Cells("qty").Value))
                                  f.SimpanDanTutupToolStripMenuItem.PerformClick()
@@ -262,23 +200,23 @@ Public Class TransaksiTests
         Dim biaya = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('TRX SOLAR',7,1)")
         Modul_Expedisi = True
         Try
-            Dim daftar = BukaDaftar(utama.SalesInvoiceToolStripMenuItem)
-            Dim pesan = Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
-                                               Sub(f)
-                                                   Kepala(f, pelanggan)
-                                                   Ketik(f, "TRXE1", 1)
-                                                   Isi(f.DataGridView1, 0, "armada", armada)
-                                                   Isi(f.DataGridView1, 0, "sopir", sopir)
-                                                   f.SimpanStandbyToolStripMenuItem.PerformClick()
-                                                   Dalam(Of tambah_trxbiaya_expedisi)(Sub() f.tsbTambahBiaya.PerformClick(),
-                                                                                      Sub(b)
-                                                                                          b.cbNamaBiaya.SelectedValue = biaya
-                                                                                          b.TextBox3.Text = 150000
-                                                                                          b.btSimpan.PerformClick()
-                                                                                      End Sub)
-                                                   Assert.Equal("150,000", f.tbTotalBiaya.Text)
-                                                   f.SimpanDanTutupToolStripMenuItem.PerformClick()
-                                               End Sub)
+            Dim daftar = BukaDaftar(utama, utama.SalesInvoiceToolStripMenuItem)
+            Dim pesan = Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                                             Sub(f)
+                                                                 Kepala(f, pelanggan)
+                                                                 Ketik(f, "TRXE1", 1)
+                                                                 Isi(f.DataGridView1, 0, "armada", armada)
+                                                                 Isi(f.DataGridView1, 0, "sopir", sopir)
+                                                                 f.SimpanStandbyToolStripMenuItem.PerformClick()
+                                                                 Tangkap(Sub() Dalam(Of tambah_trxbiaya_expedisi)(Sub() f.tsbTambahBiaya.PerformClick(),
+                                                                                                                  Sub(b)
+                                                                                                                      b.cbNamaBiaya.SelectedValue = biaya
+                                                                                                                      b.TextBox3.Text = 150000
+                                                                                                                      b.btSimpan.PerformClick()
+                                                                                                                  End Sub))
+                                                                 Assert.Equal("150,000", f.tbTotalBiaya.Text)
+                                                                 f.SimpanDanTutupToolStripMenuItem.PerformClick()
+                                                             End Sub))
             Dim id = NotaDari(a)
             Assert.Equal(3, pesan.Count) ' Harap isi Sopir (armada entered first), then two saves
             Assert.Equal(armada & "|" & sopir, Skalar("select concat_ws('|',id_petugas1,id_petugas2) from transaksi_detail where idnota=" & id))
