@@ -21,6 +21,8 @@ Partial Public Class master_satuan
                 Return False
         End Select
 
+        ' Mono formats cells while loadnya1 unbinds the grid, when the columns are already gone.
+        If Not DataGridView1.Columns.Contains("lunas") OrElse Not DataGridView1.Columns.Contains("kode_nota") Then Return False
         Dim tipeKolom = DataGridView1.Columns("lunas").GetType
         ' Exit Function returns False, the Boolean default, so nothing is merged when lunas is a
         ' checkbox column.
