@@ -108,6 +108,8 @@ Public Class MasterTests
         Tangkap(Sub() daftar.tsbRefresh.PerformClick())
         Pilih(daftar, "nama_satuan", "BANK_T")
         Assert.Equal(75000.0, CDbl(daftar.DataGridView1.CurrentRow.Cells("total").Value))
+        ' the dialog's hidden Pakai box saves a new kas bank as default too: CASH stays the one default for the other tests
+        DataExecuteDML("update m_satuan set default_pakai=0 where idrec=" & id)
     End Sub
 
     <Fact>
