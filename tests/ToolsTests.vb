@@ -112,4 +112,27 @@ Public Class ToolsTests
         Assert.False(IO.File.Exists(file))
         utama.Dispose()
     End Sub
+    <Fact>
+    Public Sub ExportDaftarDibacaKembaliSelDemiSel()
+        Dim daftar = BukaDaftar(BukaUtama(), "SatuanToolStripMenuItem")
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "frm_export.xlsx")
+        TulisExcel(daftar.DataGridView1, file)
+        Dim kolom = daftar.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Where(Function(k) k.Visible).OrderBy(Function(k) k.DisplayIndex).ToList()
+        Using fs As New IO.FileStream(file, IO.FileMode.Open)
+            Dim sheet = New NPOI.XSSF.UserModel.XSSFWorkbook(fs).GetSheetAt(0)
+            For c = 0 To kolom.Count - 1
+                Assert.Equal(kolom(c).HeaderText, sheet.GetRow(0).GetCell(c).ToString())
+                For r = 0 To daftar.DataGridView1.Rows.Count - 1
+                    Dim sel = daftar.DataGridView1.Rows(r).Cells(kolom(c).Index)
+                    Dim xl = sheet.GetRow(r + 1).GetCell(c)
+                    If xl.CellType = NPOI.SS.UserModel.CellType.Numeric Then
+                        Assert.Equal(Convert.ToDouble(sel.Value), xl.NumericCellValue)
+                    Else
+                        Assert.Equal(Convert.ToString(sel.FormattedValue), xl.StringCellValue)
+                    End If
+                Next
+            Next
+        End Using
+        daftar.MdiParent.Dispose()
+    End Sub
 End Class
