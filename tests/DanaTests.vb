@@ -52,7 +52,7 @@ Public Class DanaTests
         Assert.StartsWith("TD", kode)
         Assert.Equal("CASH/DNA JENIS/DNA PEGAWAI", Skalar("select concat(k.nama_satuan,'/',j.nama_satuan,'/',p.nama) from transaksi_uang t join m_satuan k on k.idrec=t.idkasbank join m_satuan j on j.idrec=t.idbiaya join m_supp_cust p on p.idrec=t.id_pegawai" &
                                                            " where t.kode_trx='" & kode & "' and t.status=1 and t.nominal=100000 and t.keterangan='DNA TERIMA'"))
-        Assert.Equal(1, daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) CStr(r.Cells("kode_trx").Value) = kode))
+        Assert.Equal(1, daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Count(Function(r) Convert.ToString(r.Cells("kode_trx").Value) = kode))
     End Sub
 
     <Fact>

@@ -7,6 +7,10 @@ Public Module Kit
     ''' <summary>Once per run: a fresh database from the shipped schema, written to ip.dll as a plain line, read by the program.</summary>
     Public Sub SiapDatabase()
         If siap Then Return
+        ' each main window's ping worker (BWPing) loops for the life of the process: with a login per test the pool
+        ' must start a thread at once for each, or every later background worker waits longer than the one before
+        Threading.ThreadPool.SetMaxThreads(1000, 1000)
+        Threading.ThreadPool.SetMinThreads(500, 4)
         Dim root = If(Environment.GetEnvironmentVariable("ZENVOVEL_ROOT"), IO.Path.GetFullPath(IO.Path.Combine(Folder, "../../../..")))
         Dim p = Process.Start(New ProcessStartInfo("bash", "scripts/db.sh fresh zenvovel_test") With {.WorkingDirectory = root, .UseShellExecute = False})
         p.WaitForExit()

@@ -98,17 +98,17 @@ Public Class MasterTests
         Dim daftar = BukaDaftar(utama, "KasBankToolStripMenuItem")
         Tangkap(Sub() Dalam(Of tambah_satuan)(Sub() daftar.tsbTambah.PerformClick(),
                                               Sub(f)
-                                                  f.TextBox1.Text = "BANK_T"
+                                                  f.TextBox1.Text = "KAS_T"
                                                   f.TextBox3.Text = "2.5"
                                                   f.btSimpan.PerformClick()
                                               End Sub))
-        Dim id = Skalar("select idrec from m_satuan where status=4 and nama_satuan='BANK_T'")
+        Dim id = Skalar("select idrec from m_satuan where status=4 and nama_satuan='KAS_T'")
         Assert.Equal("2.500", Skalar("select komisi from m_satuan where idrec=" & id))
         DataExecuteDML("insert into transaksi_uang (status,nominal,idkasbank,waktu) values (1,100000," & id & ",now()),(2,30000," & id & ",now()),(3,5000," & id & ",now())")
         Tangkap(Sub() daftar.tsbRefresh.PerformClick())
-        Pilih(daftar, "nama_satuan", "BANK_T")
+        Pilih(daftar, "nama_satuan", "KAS_T")
         Assert.Equal(75000.0, CDbl(daftar.DataGridView1.CurrentRow.Cells("total").Value))
-        ' the dialog's hidden Pakai box saves a new kas bank as default too: CASH stays the one default for the other tests
+        ' the dialog's hidden Pakai box saves a new kas bank as default too: CASH stays the one default and, sorting first, the one the forms pick for the other tests
         DataExecuteDML("update m_satuan set default_pakai=0 where idrec=" & id)
     End Sub
 
