@@ -127,4 +127,104 @@ Public Class LaporanTests
         Assert.Equal("0", hutang.tslCountData.Text)
     End Sub
 
+    ' jobs 83, 84, 85: sales and purchase history lines and the cashier's day (notes, turnover, cost, profit), on a day of their own
+    <Fact>
+    Public Sub HistoriJualBeliDanOmzetKasirDariNota()
+        Barang("LAPH1")
+        Nota(utama.PembelianToolStripMenuItem1, pemasok, "LAPH1", 10, -41)
+        Nota(utama.SalesInvoiceToolStripMenuItem, pelanggan, "LAPH1", 3, -40)
+        For Each h In {New With {.menu = utama.DaftarHistoryPenjualanToolStripMenuItem, .isi = "JUAL|LAP PELANGGAN|3|10000|30000"},
+                       New With {.menu = utama.DaftarHisotryPembelianToolStripMenuItem, .isi = "BELI|LAP PEMASOK|10|4000|40000"}}
+            Dim histori = BukaDaftar(utama, h.menu)
+            histori.cbWaktu.Checked = False
+            Cari(histori, "Kode Barang", "LAPH1")
+            Assert.Equal({h.isi}, Baris(histori, "darimana", "nama_customer", "qty", "harga", "grand_total"))
+        Next
+        Dim omzet = BukaDaftar(utama, utama.DaftarOmzetKasirToolStripMenuItem)
+        omzet.DateTimePicker1.Value = Date.Now.AddDays(-40)
+        omzet.DateTimePicker2.Value = Date.Now.AddDays(-40)
+        Cari(omzet, "Username", "admin")
+        Assert.Equal({"admin|1|30000|12000|18000", "TOTAL|1|30000|12000|18000"}, Baris(omzet, "username9", "count_nota", "total_nota", "modal", "laba"))
+    End Sub
+
+    ' jobs 80, 81, 86: stock under its minimum, over its maximum, sold this year, never sold or bought
+    <Fact>
+    Public Sub StokMinOverFastMovingDanTidakTerjual()
+        Sql("update m_barang set min_stok=5 where idrec=" & Barang("LAPM1"))
+        Sql("update m_barang set max_stok=2 where idrec=" & Barang("LAPM2"))
+        Nota(utama.PembelianToolStripMenuItem1, pemasok, "LAPM1", 3, -1)
+        Nota(utama.PembelianToolStripMenuItem1, pemasok, "LAPM2", 10, -1)
+        Nota(utama.SalesInvoiceToolStripMenuItem, pelanggan, "LAPM2", 4, 0)
+        Dim daftar = Function(menu As ToolStripMenuItem, kode As String)
+                         Dim d = BukaDaftar(utama, menu)
+                         Cari(d, "Kode Barang", kode)
+                         Return d
+                     End Function
+        Assert.Equal({"LAPM1|5|3"}, Baris(daftar(utama.DaftarMinStokToolStripMenuItem, "LAPM1"), "kode", "min_stok", "stok_total"))
+        Assert.Empty(Baris(daftar(utama.DaftarMinStokToolStripMenuItem, "LAPM2"), "kode"))
+        Assert.Equal({"LAPM2|2|6"}, Baris(daftar(utama.DaftarOverStokToolStripMenuItem, "LAPM2"), "kode", "max_stok", "stok_total"))
+        Assert.Equal({"LAPM2|4"}, Baris(daftar(utama.DaftarFastMovingToolStripMenuItem, "LAPM2"), "kode", "totaljual"))
+        Assert.Equal({"LAPM1"}, Baris(daftar(utama.DaftarBarangTidakTerjualToolStripMenuItem, "LAPM1"), "kode"))
+        Assert.Empty(Baris(daftar(utama.DaftarBarangTidakTerjualToolStripMenuItem, "LAPM2"), "kode"))
+        Assert.Empty(Baris(daftar(utama.DaftarBarangTidakTerbeliToolStripMenuItem, "LAPM1"), "kode"))
+    End Sub
+
+    ' jobs 82, 87, 89, 56, 57: what is left of an expiry batch, birthdays, the next service of a plate's last visit, STNK/KIR due within three months
+    <Fact>
+    Public Sub ExpiredUlangTahunServisDanJatuhTempoArmada()
+        Dim id = Barang("LAPE1")
+        Sql("insert into m_expired_serialnumber (idbarang,qty,manufaktur_date,expired_date,waktu_input) values (" & id & ",5,'2026-01-01','2027-06-30',now()),(" & id & ",-2,'2026-01-01','2027-06-30',now())")
+        Dim expired = BukaDaftar(utama, utama.DaftarExpiredToolStripMenuItem)
+        expired.cbWaktu.Checked = False
+        Cari(expired, "Kode Barang", "LAPE1")
+        Assert.Equal({"LAPE1|3"}, Baris(expired, "kode_barang", "qty"))
+
+        Sql("insert into m_supp_cust (kode,nama,status,aktif,tgl_lahir) values ('LAPU1','LAP ULTAH',1,1,'1990-05-17')")
+        Dim ultah = BukaDaftar(utama, utama.DaftarUlangTahunToolStripMenuItem)
+        Cari(ultah, "Kode Customer", "LAPU1")
+        Assert.Equal(#5/17/1990#, CDate(ultah.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single().Cells("tgl_lahir").Value))
+
+        Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,plat_nomer,km_sekarang,waktu_input) values ('LAPSV1','2026-01-05',1," & pelanggan & ",'B 9 LAP',1000,now()),('LAPSV2','2026-03-10',1," & pelanggan & ",'B 9 LAP',1500,now())")
+        Dim servis = BukaDaftar(utama, utama.DaftarRutinServisToolStripMenuItem)
+        Cari(servis, "Plat Nomer", "B 9 LAP")
+        Dim terakhir = servis.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single()
+        Assert.Equal(3500.0, CDbl(terakhir.Cells("km_mendatang").Value))
+        Assert.Equal(#5/10/2026#, CDate(terakhir.Cells("waktu_mendatang").Value))
+
+        Dim tanggal = Date.Today.AddMonths(1)
+        Sql("insert into m_supp_cust (kode,nama,kota,status,aktif,tanggal_masuk,tanggal_keluar) values " &
+            "('LAPA1','LAP ARMADA 1','B 1 LAP',4,1,'" & tanggal.AddYears(-1).ToString("yyyy-MM-dd") & "','" & tanggal.AddMonths(-6).ToString("yyyy-MM-dd") & "')," &
+            "('LAPA2','LAP ARMADA 2','B 2 LAP',4,1,'" & tanggal.AddMonths(-6).ToString("yyyy-MM-dd") & "','" & tanggal.AddMonths(-12).ToString("yyyy-MM-dd") & "')")
+        For Each menu In {utama.STNKToolStripMenuItem, utama.KIRToolStripMenuItem}
+            Dim warning = BukaDaftar(utama, menu)
+            warning.cbWaktu.Checked = True
+            Cari(warning, "Nama", "LAP ARMADA 1")
+            Assert.Equal(tanggal, CDate(warning.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single().Cells("waktu").Value))
+            Cari(warning, "Nama", "LAP ARMADA 2")
+            Assert.Equal(0, warning.DataGridView1.Rows.Count)
+        Next
+    End Sub
+
+    ' jobs 69, 52: the ledger's column per kas bank with its running balance; the rooms occupied on the chosen day with what is still owed
+    <Fact>
+    Public Sub BukuBesarKasDanTamuInap()
+        Dim bb = Sql("insert into m_satuan (nama_satuan,status,aktif,komisi) values ('LAP BB',4,1,0)")
+        Sql("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,idkasbank,waktu_input,keterangan) values ('LAPBB1',now()-interval 1 minute,1,100000," & bb & ",now(),'LAP MASUK'),('LAPBB2',now(),2,30000," & bb & ",now(),'LAP KELUAR')")
+        Dim buku = BukaDaftar(utama, utama.LapBukuBesarMenuitem)
+        buku.cbKasBankFilter.SelectedValue = bb
+        Assert.Empty(Tangkap(Sub() buku.tsbRefresh.PerformClick()))
+        Assert.Equal({"LAPBB1|100000|100000", "LAPBB2|-30000|70000"}, Baris(buku, "kode_trx", "LAP BB", "saldo"))
+
+        Dim kamar = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('LAP KAMAR',16,1)")
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,waktu_input) values ('LAPHTL',now(),7," & pelanggan & ",500000,now())")
+        Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,tanggal_in,tanggal_out) values (" & nota & ",1," & kamar & ",2,250000,500000,curdate()-interval 1 day,curdate()+interval 1 day)")
+        Sql("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,idkasbank,waktu_input,id_reftrx) values ('LAPHTL1',now(),1,200000," & bb & ",now()," & nota & ")")
+        Dim tamu = BukaDaftar(BukaUtama(modul:="MODUL HOTEL"), "BukuBesarTamuInapToolStripMenuItem")
+        Cari(tamu, "Nama Kamar", "LAP KAMAR")
+        Assert.Equal({"LAP KAMAR|2|500000|200000|300000"}, Baris(tamu, "nama_kamar", "hari", "total", "totalterima", "kurangbayar"))
+        tamu.DateTimePicker1.Value = Date.Now.AddDays(3)
+        Assert.Empty(Tangkap(Sub() tamu.tsbRefresh.PerformClick()))
+        Assert.Equal(0, tamu.DataGridView1.Rows.Count)
+    End Sub
+
 End Class

@@ -36,4 +36,38 @@ Public Class LoginTests
         Assert.Empty(Application.OpenForms.OfType(Of MDIParent1)())
         login.Dispose()
     End Sub
+
+    ' jobs 3, 4: the login's database settings: a wrong port refused, the right one connects, the version check, the settings saved encoded to ip.dll
+    <Fact>
+    Public Sub SettingDatabaseDiujiVersiDicekDanDisimpan()
+        Dim login = BukaLogin()
+        Dim pesan = Tangkap(Sub() Dalam(Of setting_database)(Sub() login.btConfigDB.PerformClick(),
+                                                             Sub(f)
+                                                                 Assert.Equal(Port, f.tbportdb.Text)
+                                                                 f.tbportdb.Text = "1"
+                                                                 f.btTestKoneksi.PerformClick()
+                                                                 f.tbportdb.Text = Port
+                                                                 f.btTestKoneksi.PerformClick()
+                                                                 f.Button1.PerformClick()
+                                                                 f.btSimpan.PerformClick()
+                                                             End Sub))
+        Assert.StartsWith("Database Error:", pesan(0))
+        Assert.Equal({"Koneksi Gagal! Pastikan Setting benar", "Koneksi Sukses!", "Sudah Versi Terbaru", "Data Setting disimpan"}, pesan.Skip(1))
+        Assert.Equal("34", Skalar("select isi from setting where nama='VERSI_SEKARANG'"))
+        Dim baris = IO.File.ReadAllText(IO.Path.Combine(Folder, "ip.dll")).Trim()
+        Assert.DoesNotContain(";", baris)
+        Assert.Equal("127.0.0.1;zenvovel;zenvovel;zenvovel_test;" & Port & ";1;", Decrypt(baris))
+        login.Dispose()
+    End Sub
+
+    ' job 8: File > Exit closes the main window and brings the login back
+    <Fact>
+    Public Sub KeluarMenutupMenuUtamaDanMembukaLogin()
+        Dim utama = BukaUtama()
+        Tangkap(Sub() utama.ExitToolStripMenuItem.PerformClick())
+        Assert.True(utama.IsDisposed)
+        Dim login = Application.OpenForms.OfType(Of LoginForm1)().Single()
+        Assert.True(login.Visible)
+        login.Dispose()
+    End Sub
 End Class

@@ -135,4 +135,48 @@ Public Class ToolsTests
         End Using
         daftar.MdiParent.Dispose()
     End Sub
+
+    ' jobs 95, 99, 102: About shows the company and the database version; Update Apps finds the database current; Status Bar and Close All
+    <Fact>
+    Public Sub TentangUpdateDanJendela()
+        Dim utama = BukaUtama()
+        Dalam(Of AboutBox1)(Sub() utama.AboutToolStripMenuItem.PerformClick(),
+                            Sub(f)
+                                Assert.Equal(NamaPerusahaan, f.lbPerusahaan.Text)
+                                Assert.EndsWith("(Database v.34)", f.lbVersi.Text)
+                            End Sub)
+        Assert.Equal({"Sudah Versi Terbaru"}, Tangkap(Sub() utama.UpdateVersiToolStripMenuItem.PerformClick()))
+        utama.StatusBarToolStripMenuItem.PerformClick()
+        Assert.False(utama.StatusStrip.Visible)
+        BukaDaftar(utama, "SatuanToolStripMenuItem")
+        BukaDaftar(utama, "GudangToolStripMenuItem")
+        Assert.NotEmpty(utama.MdiChildren)
+        utama.CloseAllToolStripMenuItem.PerformClick()
+        Assert.Empty(utama.MdiChildren)
+        utama.Dispose()
+    End Sub
+
+    ' job 101: the customer lookup of a sales invoice makes a new customer through Buat Baru and then finds it
+    <Fact>
+    Public Sub CariCustomerBuatBaruLaluDitemukan()
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, "SalesInvoiceToolStripMenuItem")
+        Dim ditemukan = -1
+        Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
+                                             Sub(f) Dalam(Of cariItem)(Sub() f.btCariSupCust.PerformClick(),
+                                                                       Sub(c)
+                                                                           Dalam(Of tambah_customer)(Sub() c.btBuatBaru.PerformClick(),
+                                                                                                     Sub(t)
+                                                                                                         t.tbkode.Text = "FRM-CARI"
+                                                                                                         t.tbnama.Text = "FRM CARI BARU"
+                                                                                                         t.btSimpan.PerformClick()
+                                                                                                     End Sub)
+                                                                           c.TextBox1.Text = "FRM CARI BARU"
+                                                                           c.btCari.PerformClick()
+                                                                           ditemukan = c.DataGridView1.Rows.Count
+                                                                       End Sub)))
+        Assert.Equal("1", Skalar("select count(*) from m_supp_cust where status=1 and kode='FRM-CARI' and nama='FRM CARI BARU'"))
+        Assert.Equal(1, ditemukan)
+        utama.Dispose()
+    End Sub
 End Class
