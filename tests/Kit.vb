@@ -76,14 +76,14 @@ Public Module Kit
         Return BukaDaftar(utama, CType(GetType(MDIParent1).GetProperty(menu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(utama), ToolStripMenuItem))
     End Function
 
-    ''' <summary>Runs buka; once a form of type T shows (modal), runs isi on it, closes it if still open and disposes it
+    ''' <summary>Runs buka; once a form of type T (that cocok accepts) shows (modal), runs isi on it, closes it if still open and disposes it
     ''' (a closed dialog left to the finalizer makes Mono's Form.Dispose touch its owner on the finalizer thread).</summary>
-    Public Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T))
+    Public Sub Dalam(Of T As Form)(buka As Action, isi As Action(Of T), Optional cocok As Func(Of T, Boolean) = Nothing)
         Dim dibuka As T = Nothing
         Dim salah As Exception = Nothing
         Using tm As New Timer With {.Interval = 50}
             AddHandler tm.Tick, Sub()
-                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                    Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (cocok Is Nothing OrElse cocok(x)))
                                     If f Is Nothing Then Return
                                     tm.Stop()
                                     dibuka = f

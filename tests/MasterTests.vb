@@ -244,6 +244,14 @@ Public Class MasterTests
         Tangkap(Sub() daftar.loadnya1(1))
         Assert.Equal({"PCS"}, Kolom(daftar, "satuan"))
         Assert.Equal(24.0, CDbl(daftar.DataGridView1.Rows(0).Cells("stok").Value))
+        ' job 35 on the item list: Lihat Stok Satuan (stock per warehouse) and Lihat IMEI/SN (the item's serial numbers)
+        Dalam(Of tambah_barang)(Sub() daftar.LihatStokSatuanToolStripMenuItem.PerformClick(),
+                                Sub(f) Assert.Equal("NORMAL|24", String.Join("|", f.DataGridView1.Rows(0).Cells("nama_gudang").Value, CDbl(f.DataGridView1.Rows(0).Cells("stok").Value))))
+        DataExecuteDML("insert into m_expired_serialnumber (idbarang,qty,sn_imei1,sn_aktif,waktu_input) values (" & id & ",1,'SN_RINCI_T',1,now())")
+        Dim sn As New List(Of String)
+        Dalam(Of master_satuan)(Sub() daftar.LihatIMEISNToolStripMenuItem.PerformClick(),
+                                Sub(f) sn = Kolom(f, "sn_imei1"), Function(f) f.DariMana = "serialnumber_imei")
+        Assert.Equal({"SN_RINCI_T"}, sn)
 
         daftar.cbSatuanMerger.Checked = True
         Tangkap(Sub() daftar.loadnya1(1))

@@ -190,4 +190,45 @@ Public Class PosTests
         Assert.Equal("0.000 0.000", Skalar("select concat(harga,' ',hbeli) from transaksi_detail where idnota=" & nota))
         Assert.Equal("3.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
     End Sub
+
+    ' job 40: Delete removes the chosen line after the question, F12 clears the note
+    <Fact>
+    Public Sub HapusBarisLaluBersihkanNota()
+        Barang("POSH1", 10000)
+        Barang("POSH2", 2500)
+        Dim p = BukaPOS()
+        Scan(p, "POSH1", 1)
+        Scan(p, "POSH2", 2)
+        p.DataGridView1.CurrentCell = p.DataGridView1.Rows(0).Cells("nama_barang")
+        Assert.Equal({"Yakin BARANG POSH1 Data Dihapus?"}, Tangkap(Sub() Tekan(p, Keys.Delete), DialogResult.Yes))
+        Assert.Equal("BARANG POSH2", Assert.Single(p.DataGridView1.Rows.Cast(Of DataGridViewRow)()).Cells("nama_barang").Value)
+        Assert.Equal("5,000", p.LabelNominalAtas.Text)
+        Tangkap(Sub() Tekan(p, Keys.F12), DialogResult.No)
+        Assert.Equal(1, p.DataGridView1.Rows.Count)
+        Tangkap(Sub() Tekan(p, Keys.F12), DialogResult.Yes)
+        Assert.Equal(0, p.DataGridView1.Rows.Count)
+    End Sub
+
+    ' job 43: F9 reprints the last sale only with the cashier's password
+    <Fact>
+    Public Sub CetakUlangHanyaDenganPassword()
+        Dim a = Barang("POSU1", 10000)
+        Dim p = BukaPOS()
+        Scan(p, "POSU1", 1)
+        Bayar(p, 10000)
+        Dim kode = Skalar("select kode_nota from transaksi_head where idrec=" & NotaDari(a))
+        Dim cetak = IO.Path.Combine(IO.Path.GetTempPath(), "CR_StrukPOS_GENERAL_print.txt")
+        IO.File.Delete(cetak)
+        Dim pesan = Tangkap(Sub() Dalam(Of formTanyaPrint)(Sub() Tekan(p, Keys.F9),
+                                                           Sub(f)
+                                                               Assert.Equal(kode, f.tbNota.Text)
+                                                               f.TbPassword.Text = "salah"
+                                                               f.btStruk_Nota.PerformClick()
+                                                               Assert.False(IO.File.Exists(cetak))
+                                                               f.TbPassword.Text = "admin"
+                                                               f.btStruk_Nota.PerformClick()
+                                                           End Sub))
+        Assert.Equal({"Verifikasi Password Salah"}, pesan)
+        Assert.Contains(vbTab & kode & vbTab, IO.File.ReadAllText(cetak))
+    End Sub
 End Class
