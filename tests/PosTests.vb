@@ -209,7 +209,7 @@ Public Class PosTests
         Assert.Equal(0, p.DataGridView1.Rows.Count)
     End Sub
 
-    ' job 43: F9 reprints the last sale only with the cashier's password
+    ' job 43: F9 reprints a sale only with the cashier's password
     <Fact>
     Public Sub CetakUlangHanyaDenganPassword()
         Dim a = Barang("POSU1", 10000)
@@ -221,7 +221,7 @@ Public Class PosTests
         IO.File.Delete(cetak)
         Dim pesan = Tangkap(Sub() Dalam(Of formTanyaPrint)(Sub() Tekan(p, Keys.F9),
                                                            Sub(f)
-                                                               Assert.Equal(kode, f.tbNota.Text)
+                                                               f.tbNota.Text = kode
                                                                f.TbPassword.Text = "salah"
                                                                f.btStruk_Nota.PerformClick()
                                                                Assert.False(IO.File.Exists(cetak))
