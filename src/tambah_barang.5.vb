@@ -23,7 +23,7 @@ Partial Public Class tambah_barang
         For i = 0 To dgv_satuanDetil.Rows.Count - 2
             ' A non-numeric or negative quantity becomes 0. The price and profit cells below are
             ' only checked for being numeric, so negative values pass.
-            If (Not IsNumeric(dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value) Or dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value < 0) Then
+            If (Not IsNumeric(dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value) OrElse dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value < 0) Then
                 dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value = 0
             End If
 

@@ -231,6 +231,26 @@ Public Class MasterTests
         Assert.DoesNotContain("BRG_T", Kolom(daftar, "kodebarang"))
     End Sub
 
+    ' job 12: a unit row whose quantity is left empty is saved as 0 (the check reads the quantity only when it is a number)
+    <Fact>
+    Public Sub BarangSatuanTanpaQtyDisimpanNol()
+        Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
+        Dim pesan = Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbTambah.PerformClick(),
+                                                          Sub(f)
+                                                              f.tbkode.Text = "BRG_NOL"
+                                                              f.tbnama.Text = "BARANG NOL"
+                                                              Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
+                                                              f.dgv_satuanDetil.DataSource = Nothing
+                                                              Dim r = satuan.NewRow
+                                                              r("nama_satuan") = "PCS"
+                                                              satuan.Rows.Add(r)
+                                                              f.dgv_satuanDetil.DataSource = satuan
+                                                              f.btSimpan.PerformClick()
+                                                          End Sub))
+        Assert.Equal({"Barang Tersimpan"}, pesan)
+        Assert.Equal("0.000", Skalar("select d.qty_satuan from m_barang_detail d join m_barang b on b.idrec=d.idrec_barang where b.kodebarang='BRG_NOL'"))
+    End Sub
+
     ' job 12, list branches: stock per unit (Tampilkan Rinci Satuan) and the barang/jasa filter
     <Fact>
     Public Sub BarangRinciSatuanDanSaringJasa()
