@@ -1,7 +1,7 @@
 ''' <summary>Transaction lists of master_satuan (jobs 27-32, 34-36, 46, 48, 51, 60-63, 71, 74, 75): each opened from the admin's menu,
 ''' its rows read, its buttons and right-click items used as the user does.</summary>
 Public Class DaftarTransaksiTests
-    Implements IDisposable
+    Inherits TesJendela
 
     Private Shared pelanggan, kas As Integer
 
@@ -13,37 +13,9 @@ Public Class DaftarTransaksiTests
         kas = CInt(Skalar("select idrec from m_satuan where status=4 and nama_satuan='CASH'"))
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Dispose()
-        Next
-    End Sub
 
-    Private Shared Function Sql(q As String) As Integer
-        Return DataExecuteDML(q & ";select last_insert_id();")
-    End Function
 
-    ''' <summary>Logs in as admin, the hotel module switched on for that login only when asked.</summary>
-    Private Shared Function BukaUtama(hotel As Boolean) As MDIParent1
-        Sql("update daftar_menu set aktif=" & If(hotel, 1, 0) & " where nama='HOTEL' and keterangan='MODUL'")
-        Dim login As New LoginForm1
-        Tangkap(Sub() login.Show())
-        Do While login.BackgroundWorker1.IsBusy
-            Application.DoEvents()
-        Loop
-        login.UsernameTextBox.Text = "admin"
-        login.PasswordTextBox.Text = "admin"
-        Tangkap(Sub() login.OK.PerformClick())
-        Sql("update daftar_menu set aktif=0 where nama='HOTEL' and keterangan='MODUL'")
-        Return Application.OpenForms.OfType(Of MDIParent1)().Single()
-    End Function
 
-    ''' <summary>The menu item's click (ShowFormSatuan); the list must open without any message.</summary>
-    Private Shared Function Buka(utama As MDIParent1, menu As String) As master_satuan
-        Dim item = CType(GetType(MDIParent1).GetProperty(menu, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(utama), ToolStripMenuItem)
-        Assert.Empty(Tangkap(Sub() item.PerformClick()))
-        Return utama.MdiChildren.OfType(Of master_satuan)().Last()
-    End Function
 
     Private Shared Function Baris(daftar As master_satuan, id As Integer) As DataGridViewRow
         Return daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().FirstOrDefault(Function(r) CInt(r.Cells("idrec").Value) = id)
@@ -56,32 +28,6 @@ Public Class DaftarTransaksiTests
         GetType(Control).GetMethod("OnMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(daftar.DataGridView1, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
 
-    ''' <summary>Runs buka; once a visible form T (that cocok accepts) shows, runs isi on it and closes it if still open. Returns the messages.</summary>
-    Private Shared Function Dalam(Of T As Form)(buka As Action, isi As Action(Of T), Optional cocok As Func(Of T, Boolean) = Nothing) As List(Of String)
-        Dim dibuka As T = Nothing
-        Dim salah As Exception = Nothing
-        Dim pesan = Tangkap(Sub()
-                                Using tm As New Timer With {.Interval = 50}
-                                    AddHandler tm.Tick, Sub()
-                                                            Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name <> "MessageBoxForm" AndAlso (cocok Is Nothing OrElse cocok(x)))
-                                                            If f Is Nothing Then Return
-                                                            tm.Stop()
-                                                            dibuka = f
-                                                            Try
-                                                                isi(f)
-                                                            Catch ex As Exception
-                                                                salah = ex
-                                                            End Try
-                                                            If f.Visible Then f.Close()
-                                                        End Sub
-                                    tm.Start()
-                                    buka()
-                                End Using
-                            End Sub)
-        If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
-        Assert.True(dibuka IsNot Nothing, GetType(T).Name & " tidak terbuka")
-        Return pesan
-    End Function
 
     ''' <summary>A sales note of qty of item brg: head, detail, stock card and the FIFO cut of its expiry batches, as the save writes them.</summary>
     Private Shared Function NotaJual(kode As String, brg As Integer, qty As Double) As Integer
@@ -109,11 +55,11 @@ Public Class DaftarTransaksiTests
     <InlineData("JurnalUmumToolStripMenuItem", False, "tambah_jurnal", "transaksi_jurnal (tipe,kode_jurnal,keterangan,waktu,tot_debit,tot_kredit,waktu_input) values (1,'JUDT','DT JURNAL',now(),0,0,now())")>
     Public Sub DaftarMemuatBarisDanLihatMembukaDokumennya(menu As String, hotel As Boolean, dokumen As String, isi As String)
         Dim id = Sql("insert into " & isi)
-        Dim daftar = Buka(BukaUtama(hotel), menu)
+        Dim daftar = BukaDaftar(BukaUtama(modul:=If(hotel, "HOTEL", Nothing)), menu)
         Assert.NotNull(Baris(daftar, id))
         Pilih(daftar, id)
         Dim dimuat As Object = Nothing
-        Dalam(Of Form)(Sub() daftar.tsbLihat.PerformClick(), Sub(f) dimuat = f.GetType().GetField("idEdit").GetValue(f), Function(f) f.GetType().Name = dokumen)
+        Tangkap(Sub() Dalam(Of Form)(Sub() daftar.tsbLihat.PerformClick(), Sub(f) dimuat = f.GetType().GetField("idEdit").GetValue(f), Function(f) f.GetType().Name = dokumen))
         Assert.Equal(id, CInt(dimuat))
     End Sub
 
@@ -128,8 +74,8 @@ Public Class DaftarTransaksiTests
         Dim sisa = "select concat_ws('|',(select sum(masuk)-sum(keluar) from kartu_stok where idbarang=" & brg & "),(select sum(qty) from m_expired_serialnumber where idbarang=" & brg & "))"
         Assert.Equal("5.000|5.000", Skalar(sisa))
 
-        Dim utama = BukaUtama(False)
-        Dim daftar = Buka(utama, "SalesInvoiceToolStripMenuItem")
+        Dim utama = BukaUtama()
+        Dim daftar = BukaDaftar(utama, "SalesInvoiceToolStripMenuItem")
         Pilih(daftar, a)
         Assert.Equal("Data Nota Jual Telah Dihapus", Tangkap(Sub() daftar.tsbHapus.PerformClick(), DialogResult.Yes).Last())
         Assert.Equal("8.000|8.000", Skalar(sisa))
@@ -137,15 +83,15 @@ Public Class DaftarTransaksiTests
         Assert.Null(Baris(daftar, a))
 
         ' the item's right-click Lihat Mutasi Stok: its stock card keeps the opening row and note B only
-        Dim barang = Buka(utama, "ItemBarangJasaToolStripMenuItem")
+        Dim barang = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
         barang.ToolStripComboBox1.Text = "Kode"
         barang.ToolStripTextBox1.Text = "DTHAPUS"
         Tangkap(Sub() barang.tsbRefresh.PerformClick())
         Pilih(barang, brg)
         Dim kartu As New List(Of String)
-        Dalam(Of master_satuan)(Sub() barang.LihatMutasiStokToolStripMenuItem.PerformClick(),
+        Tangkap(Sub() Dalam(Of master_satuan)(Sub() barang.LihatMutasiStokToolStripMenuItem.PerformClick(),
                                 Sub(f) kartu = f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("kode_transaksi").Value)).ToList(),
-                                Function(f) f.DariMana = "kartustok")
+                                Function(f) f.DariMana = "kartustok"))
         Assert.Equal({"", "JLDT-HAPUS-B"}, kartu.OrderBy(Function(k) k))
     End Sub
 
@@ -155,15 +101,15 @@ Public Class DaftarTransaksiTests
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,kode_user,waktu_input) values ('JLDT-BAYAR',now(),1," & pelanggan & ",100000,100000,1,now())")
         Sql("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,idkasbank,id_reftrx,keterangan,jangan_jumlah) values ('TDDT-B1',now(),1,150000," & kas & "," & nota & ",'',0)" &
             ",('BDDT-B2',now(),2,100000," & kas & "," & nota & ",'KEMBALIAN POS',0),('TDDT-B3',now(),1,5000," & kas & "," & nota & ",'(CHARGE)',1)")
-        Dim daftar = Buka(BukaUtama(False), "SalesInvoiceToolStripMenuItem")
+        Dim daftar = BukaDaftar(BukaUtama(), "SalesInvoiceToolStripMenuItem")
         Dim bayar = Sub(nominal As String)
                         Pilih(daftar, nota)
-                        Assert.Equal({"Terima Dana Tersimpan"}, Dalam(Of tambah_trxdana)(Sub() daftar.tsbBayar.PerformClick(),
+                        Assert.Equal({"Terima Dana Tersimpan"}, Tangkap(Sub() Dalam(Of tambah_trxdana)(Sub() daftar.tsbBayar.PerformClick(),
                                                                                        Sub(f)
                                                                                            f.ComboBox1.SelectedValue = kas
                                                                                            f.TextBox3.Text = nominal
                                                                                            f.btSimpan.PerformClick()
-                                                                                       End Sub))
+                                                                                       End Sub)))
                     End Sub
         Assert.Equal(50000.0, CDbl(Baris(daftar, nota).Cells("kurangbayar").Value))
         bayar("20000")
@@ -176,8 +122,8 @@ Public Class DaftarTransaksiTests
         Assert.Equal({"Nota ini sudah Lunas"}, Tangkap(Sub() daftar.tsbBayar.PerformClick()))
 
         Dim jumlah As Integer
-        Dalam(Of Form)(Sub() daftar.LihatDetilPembayaranToolStripMenuItem.PerformClick(), Sub(f) jumlah = f.Controls.OfType(Of DataGridView)().Single().Rows.Count,
-                       Function(f) f.Text = "Pembayaran Penjualan JLDT-BAYAR")
+        Tangkap(Sub() Dalam(Of Form)(Sub() daftar.LihatDetilPembayaranToolStripMenuItem.PerformClick(), Sub(f) jumlah = f.Controls.OfType(Of DataGridView)().Single().Rows.Count,
+                       Function(f) f.Text = "Pembayaran Penjualan JLDT-BAYAR"))
         Assert.Equal(5, jumlah)
     End Sub
 
@@ -186,7 +132,7 @@ Public Class DaftarTransaksiTests
     Public Sub TerimaDanaSimpanCheckDanLihatNotaYangDibayar()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,kode_user,waktu_input) values ('JLDT-CEK',now(),1," & pelanggan & ",1000,1,now())")
         Dim uang = Sql("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,idkasbank,id_reftrx,waktu_input) values ('TDDT-CEK',now(),1,1000," & kas & "," & nota & ",now())")
-        Dim daftar = Buka(BukaUtama(False), "PenerimaanDanaToolStripMenuItem1")
+        Dim daftar = BukaDaftar(BukaUtama(), "PenerimaanDanaToolStripMenuItem1")
         Assert.True(daftar.tsbDefault.Available)
         Assert.Equal("JLDT-CEK|DT PELANGGAN", Baris(daftar, uang).Cells("kode_nota").Value & "|" & Baris(daftar, uang).Cells("nama_customer").Value)
         Pilih(daftar, uang, "check_manual")
@@ -198,7 +144,7 @@ Public Class DaftarTransaksiTests
 
         Pilih(daftar, uang)
         Dim dibuka As Integer
-        Dalam(Of transakiForm)(Sub() daftar.LihatNotaToolStripMenuItem.PerformClick(), Sub(f) dibuka = f.idEdit)
+        Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.LihatNotaToolStripMenuItem.PerformClick(), Sub(f) dibuka = f.idEdit))
         Assert.Equal(nota, dibuka)
     End Sub
 
@@ -208,7 +154,7 @@ Public Class DaftarTransaksiTests
         Dim kamar = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('DT-KAMAR',16,1)")
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,kode_user,waktu_input) values ('JHDT-OUT',now(),7," & pelanggan & ",200000,1,now())")
         Dim detil = Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,tanggal_in,tanggal_out,selesai_checkin,selesai_checkout) values (" & nota & ",1," & kamar & ",1,200000,200000,curdate()-interval 2 day,curdate()-interval 1 day,1,0)")
-        Dim daftar = Buka(BukaUtama(True), "DaftarBelumCheckoutToolStripMenuItem")
+        Dim daftar = BukaDaftar(BukaUtama(modul:="HOTEL"), "DaftarBelumCheckoutToolStripMenuItem")
         Assert.Equal("DT-KAMAR|DT PELANGGAN|200000", Baris(daftar, detil).Cells("nama_kamar").Value & "|" & Baris(daftar, detil).Cells("nama_customer").Value & "|" & CDbl(Baris(daftar, detil).Cells("kurangbayar").Value))
         Pilih(daftar, detil)
         Assert.StartsWith("Data Kamar Sudah Checkout dan di SET KE TANGGAL OUT", Tangkap(Sub() daftar.tsbLihat.PerformClick()).Single())
@@ -220,7 +166,7 @@ Public Class DaftarTransaksiTests
     <Fact>
     Public Sub AbsensiDicentangTersimpanPerHari()
         Dim petugas = Sql("insert into m_supp_cust (kode,nama,status,aktif) values ('DTABS','DT PETUGAS',3,1)")
-        Dim daftar = Buka(BukaUtama(False), "AbsensiToolStripMenuItem")
+        Dim daftar = BukaDaftar(BukaUtama(), "AbsensiToolStripMenuItem")
         daftar.DateTimePicker1.Value = New Date(2032, 2, 3)
         daftar.DateTimePicker2.Value = New Date(2032, 2, 4)
         Assert.Empty(Tangkap(Sub() daftar.tsbRefresh.PerformClick()))

@@ -219,7 +219,7 @@ Public Class LaporanTests
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,waktu_input) values ('LAPHTL',now(),7," & pelanggan & ",500000,now())")
         Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total,tanggal_in,tanggal_out) values (" & nota & ",1," & kamar & ",2,250000,500000,curdate()-interval 1 day,curdate()+interval 1 day)")
         Sql("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,idkasbank,waktu_input,id_reftrx) values ('LAPHTL1',now(),1,200000," & bb & ",now()," & nota & ")")
-        Dim tamu = BukaDaftar(BukaUtama(modul:="MODUL HOTEL"), "BukuBesarTamuInapToolStripMenuItem")
+        Dim tamu = BukaDaftar(BukaUtama(modul:="HOTEL"), "BukuBesarTamuInapToolStripMenuItem")
         Cari(tamu, "Nama Kamar", "LAP KAMAR")
         Assert.Equal({"LAP KAMAR|2|500000|200000|300000"}, Baris(tamu, "nama_kamar", "hari", "total", "totalterima", "kurangbayar"))
         tamu.DateTimePicker1.Value = Date.Now.AddDays(3)

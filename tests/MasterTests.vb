@@ -15,6 +15,24 @@ Public Class MasterTests
         Return daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) antiNullString(r.Cells(nama).Value).ToString).ToList()
     End Function
 
+    ''' <summary>The list's Tambah: a new item kode with one PCS unit row (isi fills the rest of the row), saved; returns the messages.</summary>
+    Private Function TambahBarang(daftar As master_satuan, kode As String, isi As Action(Of DataRow)) As List(Of String)
+        Return Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbTambah.PerformClick(),
+                                                     Sub(f)
+                                                         f.tbkode.Text = kode
+                                                         f.tbnama.Text = "BARANG " & kode
+                                                         ' the unit row goes into the grid's table; rebinding shows it (Mono's grid binds its new row through AddNew)
+                                                         Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
+                                                         f.dgv_satuanDetil.DataSource = Nothing
+                                                         Dim r = satuan.NewRow
+                                                         r("nama_satuan") = "PCS"
+                                                         isi(r)
+                                                         satuan.Rows.Add(r)
+                                                         f.dgv_satuanDetil.DataSource = satuan
+                                                         f.btSimpan.PerformClick()
+                                                     End Sub))
+    End Function
+
     Private Sub Pilih(daftar As master_satuan, nama As String, nilai As String)
         daftar.DataGridView1.CurrentCell = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) antiNullString(r.Cells(nama).Value).ToString = nilai).Cells(nama)
     End Sub
@@ -190,22 +208,11 @@ Public Class MasterTests
     <Fact>
     Public Sub BarangTambahEditDanHapusDitolakBilaDipakai()
         Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
-        Dim pesan = Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbTambah.PerformClick(),
-                                                          Sub(f)
-                                                              f.tbkode.Text = "BRG_T"
-                                                              f.tbnama.Text = "BARANG T"
-                                                              ' the unit row goes into the grid's table; rebinding shows it (Mono's grid binds its new row through AddNew)
-                                                              Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
-                                                              f.dgv_satuanDetil.DataSource = Nothing
-                                                              Dim r = satuan.NewRow
-                                                              r("nama_satuan") = "PCS"
-                                                              r("qty_satuan") = 1
-                                                              r("harga_beli") = 1000
-                                                              r("harga_jual") = 1500
-                                                              satuan.Rows.Add(r)
-                                                              f.dgv_satuanDetil.DataSource = satuan
-                                                              f.btSimpan.PerformClick()
-                                                          End Sub))
+        Dim pesan = TambahBarang(daftar, "BRG_T", Sub(r)
+                                                      r("qty_satuan") = 1
+                                                      r("harga_beli") = 1000
+                                                      r("harga_jual") = 1500
+                                                  End Sub)
         Assert.Equal({"Barang Tersimpan"}, pesan)
         Dim id = Skalar("select idrec from m_barang where kodebarang='BRG_T'")
         Assert.Equal("1500.000", Skalar("select harga_jual from m_barang_detail where urutan=1 and idrec_barang=" & id))
@@ -235,18 +242,7 @@ Public Class MasterTests
     <Fact>
     Public Sub BarangSatuanTanpaQtyDisimpanNol()
         Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
-        Dim pesan = Tangkap(Sub() Dalam(Of tambah_barang)(Sub() daftar.tsbTambah.PerformClick(),
-                                                          Sub(f)
-                                                              f.tbkode.Text = "BRG_NOL"
-                                                              f.tbnama.Text = "BARANG NOL"
-                                                              Dim satuan = CType(f.dgv_satuanDetil.DataSource, DataTable)
-                                                              f.dgv_satuanDetil.DataSource = Nothing
-                                                              Dim r = satuan.NewRow
-                                                              r("nama_satuan") = "PCS"
-                                                              satuan.Rows.Add(r)
-                                                              f.dgv_satuanDetil.DataSource = satuan
-                                                              f.btSimpan.PerformClick()
-                                                          End Sub))
+        Dim pesan = TambahBarang(daftar, "BRG_NOL", Sub(r) r("qty_satuan") = DBNull.Value)
         Assert.Equal({"Barang Tersimpan"}, pesan)
         Assert.Equal("0.000", Skalar("select d.qty_satuan from m_barang_detail d join m_barang b on b.idrec=d.idrec_barang where b.kodebarang='BRG_NOL'"))
     End Sub
