@@ -90,6 +90,9 @@ Module module_fungsi
         dgv.AlternatingRowsDefaultCellStyle.BackColor = Color.AliceBlue
         dgv.BackgroundColor = Color.White
         dgv.AllowUserToResizeRows = False
+        'baris baru setinggi teks fontnya (baris bawaan 22 px memuat font bawaan 13 px); lebih rendah, Mono tidak menggambar teksnya
+        Dim hurufBaris As Font = If(dgv.RowsDefaultCellStyle.Font, If(dgv.DefaultCellStyle.Font, dgv.Font))
+        dgv.RowTemplate.Height = Math.Max(dgv.RowTemplate.Height, hurufBaris.Height + 9)
     End Sub
 
     Public Sub AturDGVNamadanIndex_Regen(ByVal dgv As DataGridView, ByVal kolom As String, ByVal header As String, ByVal urutanTampil As Integer, ByVal formatnya As String, ByVal bacaSaja As Boolean, ByVal ukuran As DataGridViewAutoSizeColumnMode, ByVal posisi As DataGridViewContentAlignment)
