@@ -9,6 +9,12 @@ Public Class dashboard_form
         LoadDashboard()
     End Sub
 
+    ''' <summary>File &gt; Dashboard menampilkan dasbor yang sudah terbuka: angkanya dibaca lagi.</summary>
+    Public Shadows Sub Show()
+        If Visible Then LoadDashboard()
+        MyBase.Show()
+    End Sub
+
     Sub LoadDashboard()
         Dim str As String = ""
         str &= "SELECT (SELECT COUNT(idrec) FROM transaksi_head WHERE jenis=1 AND DATE(waktu)=CURDATE()) AS jumlah_nota"

@@ -177,9 +177,8 @@ Partial Public Class lap_labarugi
     End Sub
 
     Private Sub Button4_Click_1(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        Darimana = "abensi_petugas_checkbox"
         Dim formpilih As New master_satuan
-        formpilih.DariMana = Darimana
+        formpilih.DariMana = "abensi_petugas_checkbox"
         formpilih.DateTimePicker1.Value = DateTimePicker1.Value()
         formpilih.DateTimePicker2.Value = DateTimePicker2.Value()
         formpilih.ToolStripComboBox1.Text = "Nama"

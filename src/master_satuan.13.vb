@@ -14,7 +14,7 @@ Partial Public Class master_satuan
                 ' awal = saldo barang (dalam lingkup gudang yang disaring) sebelum baris ini
                 Dim awal As String = "(select ifnull(sum(p.masuk-p.keluar),0) from kartu_stok p where p.idbarang=k.idbarang" & SaringGudang("p.idgudang") &
                     " and (p.waktu<k.waktu or (p.waktu=k.waktu and p.idrec<k.idrec)))"
-                Return Laporan("select k.idrec,k.idtransaksi as id_reftrx,k.idbarang,k.idgudang,k.waktu,b.kodebarang as kode_barang,b.nama_barang,ifnull(transaksi_head.kode_nota,'') as kode_transaksi," &
+                Return Laporan("select k.idrec,k.idtransaksi as id_reftrx,k.idbarang,k.idgudang,k.waktu,b.kodebarang as kode_barang,b.nama_barang,ifnull(transaksi_head.kode_nota,'') as kode_transaksi,ifnull(transaksi_head.kode_nota,'') as kode_nota," &
                                awal & " as awal,k.masuk,k.keluar," & awal & "+k.masuk-k.keluar as akhir,s.nama_satuan as satuan,g.nama_satuan as nama_gudang" &
                                " from kartu_stok k join m_barang b on b.idrec=k.idbarang left join transaksi_head on transaksi_head.idrec=k.idtransaksi left join m_satuan g on g.idrec=k.idgudang" & satuanKecil,
                                "1" & SaringGudang("k.idgudang"), "Waktu=k.waktu|Kode Barang=b.kodebarang|Nama Barang=b.nama_barang|Barcode=b.barcode|Transaksi=transaksi_head.kode_nota|ID Barang=k.idbarang")
@@ -204,6 +204,8 @@ Partial Public Class master_satuan
     ''' Dipanggil loadnya1 setelah daftar dimuat dan ditampilkan: total kurang bayar/cicilan di status bar (daftar kosong: 0).
     ''' </summary>
     Private Sub OlahHasilDaftar()
+        ' Lihat Nota membaca kode nota kartu stok sebagai kode_nota; grid menampilkannya sebagai Kode Trx
+        If DariMana = "kartustok" Then DataGridView1.Columns("kode_nota").Visible = False
         If DariMana = "daftar_cicilan" Or DariMana = "daftar_piutang" Or DariMana = "daftar_hutang" Then ToolStripStatusLabel6.Text = Format(antiNullNumber(dtMaster.Compute("sum(kurangbayar)", "")), "#,0.###")
     End Sub
 

@@ -253,6 +253,7 @@ Partial Public Class master_satuan
                         Dim tambahestate As New tambah_kamar
                         tambahestate.StatusEdit = True
                         tambahestate.idEdit = idCust
+                        tambahestate.isLihat = apakahLihat
                         If apakahLihat Then
                             tambahestate.btSimpan.Enabled = False
                         End If
@@ -288,6 +289,7 @@ Partial Public Class master_satuan
                         tmb.StatusEdit = True
                         tmb.Darimana = DariMana
                         tmb.idEdit = idCust
+                        tmb.isLihat = apakahLihat
                         If apakahLihat Then
                             tmb.btSimpan.Enabled = False
                         End If

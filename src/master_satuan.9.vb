@@ -390,8 +390,7 @@ Partial Public Class master_satuan
     End Sub
     Private Sub tsbPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
 
-        ' DariMana stays changed after the preview, so every later check on this form sees the
-        ' hotel variant.
+        ' DariMana stays changed after the preview until loadnya1 lists the history again.
         If DariMana = "history_jual_detail" And Modul_Hotel = True Then
             DariMana = "history_jual_detail_hotel"
         End If

@@ -439,6 +439,7 @@ Module mod_koneksi
 
 
                 Loop
+                str1.Close()
                 If DtDaftarCabangLogin.Rows.Count > 0 Then
                     addressDB = DtDaftarCabangLogin(0)("addressDB")
                     userDB = DtDaftarCabangLogin(0)("userDB")

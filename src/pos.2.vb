@@ -285,6 +285,8 @@ Partial Public Class pos
             harga_beli_variabel = BarisSatuan(0)("harga_beli")
             cbsatuan.Text = BarisSatuan(0)("nama_satuan")
             idsatuan_variabel = CInt(BarisSatuan(0)("idrec_satuan"))
+            qty_satuan_variabel = BarisSatuan(0)("qty_satuan")
+            total_qty_satuan_variabel = BarisSatuan(0)("qty_satuan")
             If tbdiskon.Text = "" Then
                 tbdiskon.Text = 0
             End If

@@ -56,6 +56,10 @@ Partial Public Class pos
             cari.Darimana = "customer"
             cari.ShowDialog()
         End Using
+        If PerluRefresh Then
+            LoadCust(dtCust1, cbNamaCust, cbKodeCust, "salesinvoice")
+            PerluRefresh = False
+        End If
         If CariCustVarPOS <> "" Then cbKodeCust.SelectedValue = CInt(CariCustVarPOS)
         CariCustVarPOS = ""
     End Sub
@@ -66,6 +70,10 @@ Partial Public Class pos
             cari.Darimana = "pegawai"
             cari.ShowDialog()
         End Using
+        If PerluRefresh Then
+            LoadDaftarSales(dtDaftarSales, cbNamaSales, cbKodeSales)
+            PerluRefresh = False
+        End If
         ' The staff search hands back the kode, which is what cbKodeSales shows.
         If cariVarSales <> "" Then cbKodeSales.SelectedIndex = cbKodeSales.FindStringExact(cariVarSales)
         cariVarSales = ""

@@ -74,8 +74,9 @@ Public Class setting_database
         Catch ex As Exception
 
         Finally
-            ' This runs even when encrypting or writing failed, so BukaKoneksi is called whether
-            ' or not the file was saved. The form closes only once SuksesKoneksi is true.
+            ' This runs even when encrypting or writing failed, so the file is read back and
+            ' BukaKoneksi connects with what it holds. The form closes only once SuksesKoneksi is true.
+            BacaIPdll()
             BukaKoneksi()
             If SuksesKoneksi Then
                 Me.Close()

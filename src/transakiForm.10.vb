@@ -349,6 +349,10 @@ Partial Public Class transakiForm
         cari.ApakahReturJual = DariMana = "salesretur"
         cari.ApakahReturBeli = DariMana = "buyretur"
         cari.ShowDialog()
+        If PerluRefresh Then
+            LoadCust(dtCust1, cbNamaCustomer, cbKodeCustomer, DariMana)
+            PerluRefresh = False
+        End If
         If CariCustVarPOS <> "" Then cbKodeCustomer.SelectedValue = CInt(CariCustVarPOS)
         CariCustVarPOS = ""
     End Sub

@@ -102,6 +102,19 @@ Public Module Kit
         If salah IsNot Nothing Then Throw New Exception("di " & GetType(T).Name, salah)
     End Sub
 
+    ''' <summary>In a customer lookup: Buat Baru saves the customer kode/nama, the lookup searches its name and picks the one row found.</summary>
+    Public Sub BuatCustomerLaluPilih(c As cariItem, kode As String, nama As String)
+        Dalam(Of tambah_customer)(Sub() c.btBuatBaru.PerformClick(), Sub(t)
+                                                                     t.tbkode.Text = kode
+                                                                     t.tbnama.Text = nama
+                                                                     t.btSimpan.PerformClick()
+                                                                 End Sub)
+        c.TextBox1.Text = nama
+        c.btCari.PerformClick()
+        Assert.Equal(1, c.DataGridView1.Rows.Count)
+        c.btSimpan.PerformClick()
+    End Sub
+
     ''' <summary>Raises KeyDown on the control as a key press would (on a form itself: its KeyPreview keys).</summary>
     Public Sub Tekan(c As Control, Optional k As Keys = Keys.Enter)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(k)})

@@ -70,6 +70,17 @@ Public Class LaporanTests
         kartu.cbWaktu.Checked = False
         Assert.Empty(Tangkap(Sub() kartu.tsbRefresh.PerformClick()))
         Assert.Equal({"BL|0|10|0|10", "JL|10|0|4|6"}, Baris(kartu, "kode_transaksi", "awal", "masuk", "keluar", "akhir").Select(Function(s) s.Substring(0, 2) & s.Substring(s.IndexOf("|"))))
+        ' right-click Lihat Nota on the sale's row opens that note, read-only
+        Dim jual = kartu.DataGridView1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells("kode_transaksi").Value).StartsWith("JL"))
+        kartu.DataGridView1.CurrentCell = jual.Cells("kode_barang")
+        Dim dibuka = 0, ubah = True
+        Tangkap(Sub() Dalam(Of transakiForm)(Sub() kartu.LihatNotaToolStripMenuItem.PerformClick(), Sub(f)
+                                                                                                     dibuka = f.idEdit
+                                                                                                     ubah = f.ToolStrip1.Enabled
+                                                                                                 End Sub))
+        Assert.Equal(CInt(jual.Cells("id_reftrx").Value), dibuka)
+        Assert.False(ubah)
+        Assert.False(kartu.DataGridView1.Columns("kode_nota").Visible)
     End Sub
 
     <Fact>
@@ -145,6 +156,24 @@ Public Class LaporanTests
         omzet.DateTimePicker2.Value = Date.Now.AddDays(-40)
         Cari(omzet, "Username", "admin")
         Assert.Equal({"admin|1|30000|12000|18000", "TOTAL|1|30000|12000|18000"}, Baris(omzet, "username9", "count_nota", "total_nota", "modal", "laba"))
+    End Sub
+
+    ' the hotel sales history lists again after its Print Preview (which renames the list's key): an empty period shows no rows
+    <Fact>
+    Public Sub HistoriJualHotelDimuatUlangSetelahPrintPreview()
+        Dim kamar = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('LAP KAMAR H',16,1)")
+        Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,waktu_input) values ('LAPHTLH',now()-interval 60 day,7," & pelanggan & ",300000,now())")
+        Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total) values (" & nota & ",1," & kamar & ",1,300000,300000)")
+        Dim histori = BukaDaftar(BukaUtama(modul:="HOTEL"), "DaftarHistoryPenjualanToolStripMenuItem")
+        histori.DateTimePicker1.Value = Date.Now.AddDays(-60)
+        histori.DateTimePicker2.Value = Date.Now.AddDays(-60)
+        Assert.Empty(Tangkap(Sub() histori.tsbRefresh.PerformClick()))
+        Assert.Equal({"LAPHTLH"}, Baris(histori, "kode_nota"))
+        Tangkap(Sub() histori.tsbPrintPreview.PerformClick())
+        histori.DateTimePicker1.Value = Date.Now.AddDays(-62)
+        histori.DateTimePicker2.Value = Date.Now.AddDays(-61)
+        Assert.Empty(Tangkap(Sub() histori.tsbRefresh.PerformClick()))
+        Assert.Equal(0, histori.DataGridView1.Rows.Count)
     End Sub
 
     ' jobs 80, 81, 86: stock under its minimum, over its maximum, sold this year, never sold or bought

@@ -60,6 +60,26 @@ Public Class LoginTests
         login.Dispose()
     End Sub
 
+    ' the settings Simpan saves are the ones it connects with: a wrong port fails and the window stays, the right one closes it
+    <Fact>
+    Public Sub SettingTersimpanDipakaiKoneksi()
+        Dim login = BukaLogin()
+        Dim tetap = False
+        Dim pesan = Tangkap(Sub() Dalam(Of setting_database)(Sub() login.btConfigDB.PerformClick(),
+                                                             Sub(f)
+                                                                 f.tbportdb.Text = "1"
+                                                                 f.btSimpan.PerformClick()
+                                                                 tetap = f.Visible
+                                                                 f.tbportdb.Text = Port
+                                                                 f.btSimpan.PerformClick()
+                                                             End Sub))
+        Assert.True(tetap)
+        Assert.StartsWith("Database Error:", pesan(1))
+        Assert.Equal({"Data Setting disimpan", "Koneksi Gagal! Pastikan Setting benar", "Data Setting disimpan"}, pesan.Where(Function(p, i) i <> 1))
+        Assert.True(SuksesKoneksi)
+        login.Dispose()
+    End Sub
+
     ' job 8: File > Exit closes the main window and brings the login back
     <Fact>
     Public Sub KeluarMenutupMenuUtamaDanMembukaLogin()

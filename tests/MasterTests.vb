@@ -37,6 +37,13 @@ Public Class MasterTests
         daftar.DataGridView1.CurrentCell = daftar.DataGridView1.Rows.Cast(Of DataGridViewRow)().First(Function(r) antiNullString(r.Cells(nama).Value).ToString = nilai).Cells(nama)
     End Sub
 
+    ''' <summary>Lihat on the chosen row opens the dialog T with Simpan disabled.</summary>
+    Private Shared Sub LihatTanpaSimpan(Of T As Form)(daftar As master_satuan)
+        Dim simpan = True
+        Tangkap(Sub() Dalam(Of T)(Sub() daftar.tsbLihat.PerformClick(), Sub(f) simpan = f.Controls.Find("btSimpan", True)(0).Enabled))
+        Assert.False(simpan)
+    End Sub
+
     Private Function Hapus(daftar As master_satuan) As List(Of String)
         Return Tangkap(Sub() daftar.tsbHapus.PerformClick(), DialogResult.Yes)
     End Function
@@ -317,6 +324,7 @@ Public Class MasterTests
         Assert.Equal("250000.000", Skalar("select harga1 from m_satuan_detail where idsatuan=" & id & " and idsumber=" & sumber))
         Assert.Contains("KAMAR_T", Kolom(daftar, "nama_satuan"))
         Pilih(daftar, "nama_satuan", "KAMAR_T")
+        LihatTanpaSimpan(Of tambah_kamar)(daftar)
         Hapus(daftar)
         Assert.Equal("0", Skalar("select count(*) from m_satuan_detail where idsatuan=" & id))
         Assert.DoesNotContain("KAMAR_T", Kolom(daftar, "nama_satuan"))
@@ -347,6 +355,7 @@ Public Class MasterTests
                                                End Sub))
         Assert.Equal("3.000", Skalar("select qty from m_expired_serialnumber where idrec=" & exp))
         Pilih(daftar, "kode_barang", "EXP_T")
+        LihatTanpaSimpan(Of tambah_expired)(daftar)
         Hapus(daftar)
         Assert.Equal("0", Skalar("select count(*) from m_expired_serialnumber where idrec=" & exp))
     End Sub
@@ -369,6 +378,8 @@ Public Class MasterTests
         Assert.Equal({"Data SN 1 Sudah ada, Isi dengan SN yang lain"}, pesan)
         Assert.Equal("1", Skalar("select count(*) from m_expired_serialnumber where idbarang=" & id & " and sn_imei1='SN_T1'"))
         Assert.Contains("SN_T1", Kolom(daftar, "sn_imei1"))
+        Pilih(daftar, "sn_imei1", "SN_T1")
+        LihatTanpaSimpan(Of tambah_expired)(daftar)
     End Sub
 
     ' job 91

@@ -191,6 +191,34 @@ Public Class PosTests
         Assert.Equal("3.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
     End Sub
 
+    ' a unit picked from the unit list: price and the quantity taken off stock both follow it (a BOX of 12)
+    <Fact>
+    Public Sub SatuanDipilihDariDaftarMengurangiStokSatuanItu()
+        Dim a = Barang("POSX1", 1000)
+        Skalar("insert into m_satuan (nama_satuan,status,aktif) values ('BOX',1,1);insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual,harga_jual2,harga_jual3,harga_jual4,harga_jual5,barcode) values (" & a &
+               ",last_insert_id(),2,12,6000,12000,12000,12000,12000,12000,'POSX1B');insert into kartu_stok (idtransaksi,masuk,keluar,idbarang,waktu,idgudang) values (0,40,0," & a & ",now()-interval 1 day,(select idrec from m_satuan where status=3 and default_pakai=1));select 1;")
+        Dim p = BukaPOS()
+        Tangkap(Sub()
+                    p.tbkodebarangbarcode.Text = "POSX1"
+                    Tekan(p.tbkodebarangbarcode, Keys.Enter)
+                    p.cbsatuan.SelectedIndex = p.cbsatuan.Items.IndexOf("BOX")
+                    Tekan(p.tbqty, Keys.Enter)
+                End Sub)
+        Assert.Equal("12,000", p.LabelNominalAtas.Text)
+        Bayar(p, 12000)
+        Dim nota = NotaDari(a)
+        Assert.Equal("12.000", Skalar("select qty_satuan from transaksi_detail where idnota=" & nota))
+        Assert.Equal("12.000", Skalar("select keluar from kartu_stok where idbarang=" & a & " and idtransaksi=" & nota))
+    End Sub
+
+    ' the customer lookup's Buat Baru: the new customer, once chosen, stands in the POS
+    <Fact>
+    Public Sub CustomerBaruDariCariDipilih()
+        Dim p = BukaPOS()
+        Tangkap(Sub() Dalam(Of cariItem)(Sub() p.btCariCustomer.PerformClick(), Sub(c) BuatCustomerLaluPilih(c, "POSCB", "POS CUST BARU")))
+        Assert.Equal("POSCB", p.cbKodeCust.Text)
+    End Sub
+
     ' job 40: Delete removes the chosen line after the question, F12 clears the note
     <Fact>
     Public Sub HapusBarisLaluBersihkanNota()

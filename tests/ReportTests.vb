@@ -190,6 +190,8 @@ Public Class ReportTests
         Dim lap = utama.MdiChildren.OfType(Of lap_labarugi)().Single()
         Periode(lap, #5/17/2013#)
         lap.cbNamaTeknisi.SelectedValue = CInt(tek)
+        ' Lihat Absensi first: the slip's Print Preview still works after it
+        Tangkap(Sub() Dalam(Of master_satuan)(Sub() lap.Button4.PerformClick(), Sub(m) Assert.Equal("abensi_petugas_checkbox", m.DariMana)))
         Tangkap(Sub() lap.Button3.PerformClick())
         Dim lr = utama.MdiChildren.OfType(Of formReport)().Single().ReportViewer1.LocalReport
         Assert.EndsWith("slipgaji_bengkel.rdlc", lr.ReportPath)

@@ -22,6 +22,21 @@ Public Class ToolsTests
         utama.Dispose()
     End Sub
 
+    ' File > Dashboard on the dashboard already open since the login reads the day's figures again
+    <Fact>
+    Public Sub DashboardTerbukaDibacaUlangDariMenu()
+        Dim utama = BukaUtama()
+        Dim dash = utama.MdiChildren.OfType(Of dashboard_form)().Single()
+        Dim nota = CInt(dash.lbJumlahNota.Text)
+        Dim kas = Double.Parse(dash.lbKasMasuk.Text, Globalization.NumberStyles.Any)
+        Skalar("insert into transaksi_head (kode_nota,waktu,jenis,grand_total_after,waktu_input) values ('FRM-DASH2',NOW(),1,5000,NOW())")
+        Skalar("insert into transaksi_uang (kode_trx,waktu,`status`,nominal,waktu_input) values ('FRM-KAS',NOW(),1,7000,NOW())")
+        Tangkap(Sub() utama.DashboardToolStripMenuItem.PerformClick())
+        Assert.Equal(nota + 1, CInt(dash.lbJumlahNota.Text))
+        Assert.Equal(kas + 7000, Double.Parse(dash.lbKasMasuk.Text, Globalization.NumberStyles.Any))
+        utama.Dispose()
+    End Sub
+
     <Fact>
     Public Sub ImportMenyimpanNotaDanMenolakBarangTakDikenal()
         Dim idBarang = BarangBaru("FRM-IMP", 0)
@@ -156,27 +171,19 @@ Public Class ToolsTests
         utama.Dispose()
     End Sub
 
-    ' job 101: the customer lookup of a sales invoice makes a new customer through Buat Baru and then finds it
+    ' job 101: the customer lookup of a sales invoice makes a new customer through Buat Baru, finds it, and the invoice takes it when chosen
     <Fact>
-    Public Sub CariCustomerBuatBaruLaluDitemukan()
+    Public Sub CariCustomerBuatBaruDitemukanDanDipilih()
         Dim utama = BukaUtama()
         Dim daftar = BukaDaftar(utama, "SalesInvoiceToolStripMenuItem")
-        Dim ditemukan = -1
+        Dim dipilih = ""
         Tangkap(Sub() Dalam(Of transakiForm)(Sub() daftar.tsbTambah.PerformClick(),
-                                             Sub(f) Dalam(Of cariItem)(Sub() f.btCariSupCust.PerformClick(),
-                                                                       Sub(c)
-                                                                           Dalam(Of tambah_customer)(Sub() c.btBuatBaru.PerformClick(),
-                                                                                                     Sub(t)
-                                                                                                         t.tbkode.Text = "FRM-CARI"
-                                                                                                         t.tbnama.Text = "FRM CARI BARU"
-                                                                                                         t.btSimpan.PerformClick()
-                                                                                                     End Sub)
-                                                                           c.TextBox1.Text = "FRM CARI BARU"
-                                                                           c.btCari.PerformClick()
-                                                                           ditemukan = c.DataGridView1.Rows.Count
-                                                                       End Sub)))
+                                             Sub(f)
+                                                 Dalam(Of cariItem)(Sub() f.btCariSupCust.PerformClick(), Sub(c) BuatCustomerLaluPilih(c, "FRM-CARI", "FRM CARI BARU"))
+                                                 dipilih = f.cbKodeCustomer.Text & "|" & f.cbNamaCustomer.Text
+                                             End Sub))
         Assert.Equal("1", Skalar("select count(*) from m_supp_cust where status=1 and kode='FRM-CARI' and nama='FRM CARI BARU'"))
-        Assert.Equal(1, ditemukan)
+        Assert.Equal("FRM-CARI|FRM CARI BARU (FRM-CARI)", dipilih)
         utama.Dispose()
     End Sub
 End Class
