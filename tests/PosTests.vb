@@ -25,13 +25,14 @@ Public Class PosTests
         Return p
     End Function
 
-    ''' <summary>Scans the code, types the quantity (and line discount) and presses Enter, as the cashier does.</summary>
-    Private Shared Function Scan(p As pos, kode As String, qty As Double, Optional diskon As String = "", Optional jawab As DialogResult = DialogResult.None) As List(Of String)
+    ''' <summary>Scans the code, types the quantity (and line discount, or picks the unit from the list) and presses Enter, as the cashier does.</summary>
+    Private Shared Function Scan(p As pos, kode As String, qty As Double, Optional diskon As String = "", Optional jawab As DialogResult = DialogResult.None, Optional satuan As String = "") As List(Of String)
         Return Tangkap(Sub()
                            p.tbkodebarangbarcode.Text = kode
                            Tekan(p.tbkodebarangbarcode, Keys.Enter)
                            p.tbqty.Text = qty
                            If diskon <> "" Then p.tbdiskon.Text = diskon
+                           If satuan <> "" Then p.cbsatuan.SelectedIndex = p.cbsatuan.Items.IndexOf(satuan)
                            Tekan(p.tbqty, Keys.Enter)
                        End Sub, jawab)
     End Function
@@ -198,12 +199,7 @@ Public Class PosTests
         Skalar("insert into m_satuan (nama_satuan,status,aktif) values ('BOX',1,1);insert into m_barang_detail (idrec_barang,idrec_satuan,urutan,qty_satuan,harga_beli,harga_jual,harga_jual2,harga_jual3,harga_jual4,harga_jual5,barcode) values (" & a &
                ",last_insert_id(),2,12,6000,12000,12000,12000,12000,12000,'POSX1B');insert into kartu_stok (idtransaksi,masuk,keluar,idbarang,waktu,idgudang) values (0,40,0," & a & ",now()-interval 1 day,(select idrec from m_satuan where status=3 and default_pakai=1));select 1;")
         Dim p = BukaPOS()
-        Tangkap(Sub()
-                    p.tbkodebarangbarcode.Text = "POSX1"
-                    Tekan(p.tbkodebarangbarcode, Keys.Enter)
-                    p.cbsatuan.SelectedIndex = p.cbsatuan.Items.IndexOf("BOX")
-                    Tekan(p.tbqty, Keys.Enter)
-                End Sub)
+        Scan(p, "POSX1", 1, satuan:="BOX")
         Assert.Equal("12,000", p.LabelNominalAtas.Text)
         Bayar(p, 12000)
         Dim nota = NotaDari(a)
