@@ -7,8 +7,6 @@ Partial Public Class master_satuan
     ''' </summary>
     Public Sub loadnya1(Optional ByVal Page As Integer = 1)
         If Page < 1 Or CheckBoxPage.Checked Then Page = 1
-        ' pratinjau cetak menamai riwayat penjualan hotel "history_jual_detail_hotel"; barisnya sama
-        If DariMana = "history_jual_detail_hotel" Then DariMana = "history_jual_detail"
         BuatTableYangperlu()
         Dim queri As String = QueriDaftarMaster()
         If queri = "" Then queri = QueriDaftarTransaksi()

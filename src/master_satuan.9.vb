@@ -390,11 +390,6 @@ Partial Public Class master_satuan
     End Sub
     Private Sub tsbPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbPrintPreview.Click
 
-        ' DariMana stays changed after the preview until loadnya1 lists the history again.
-        If DariMana = "history_jual_detail" And Modul_Hotel = True Then
-            DariMana = "history_jual_detail_hotel"
-        End If
-
         Dim ReportViewerForm1 As New ReportViewerForm
 
 
@@ -402,6 +397,10 @@ Partial Public Class master_satuan
         ' preview.
         ReportViewerForm1.dtReportLuar = dtMaster.Copy
         ReportViewerForm1.DariMana = DariMana
+        ' only the preview takes the hotel report's key; the list keeps its own
+        If DariMana = "history_jual_detail" And Modul_Hotel = True Then
+            ReportViewerForm1.DariMana = "history_jual_detail_hotel"
+        End If
 
         ReportViewerForm1.ParamTanggal1 = DateTimePicker1.Value
         ReportViewerForm1.ParamTanggal2 = DateTimePicker2.Value

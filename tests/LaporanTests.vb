@@ -158,10 +158,11 @@ Public Class LaporanTests
         Assert.Equal({"admin|1|30000|12000|18000", "TOTAL|1|30000|12000|18000"}, Baris(omzet, "username9", "count_nota", "total_nota", "modal", "laba"))
     End Sub
 
-    ' the hotel sales history lists again after its Print Preview (which renames the list's key): an empty period shows no rows
+    ' after its Print Preview the hotel sales history still opens the bill by Lihat Nota and lists again: an empty period shows no rows
     <Fact>
     Public Sub HistoriJualHotelDimuatUlangSetelahPrintPreview()
         Dim kamar = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('LAP KAMAR H',16,1)")
+        Sql("insert into m_satuan (nama_satuan,status,aktif) values ('LAP SUMBER H',17,1)")
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,waktu_input) values ('LAPHTLH',now()-interval 60 day,7," & pelanggan & ",300000,now())")
         Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,harga,grand_total) values (" & nota & ",1," & kamar & ",1,300000,300000)")
         Dim histori = BukaDaftar(BukaUtama(modul:="HOTEL"), "DaftarHistoryPenjualanToolStripMenuItem")
@@ -170,6 +171,12 @@ Public Class LaporanTests
         Assert.Empty(Tangkap(Sub() histori.tsbRefresh.PerformClick()))
         Assert.Equal({"LAPHTLH"}, Baris(histori, "kode_nota"))
         Tangkap(Sub() histori.tsbPrintPreview.PerformClick())
+        Dim pratinjau = Application.OpenForms.OfType(Of ReportViewerForm)().Last()
+        Assert.Equal("history_jual_detail_hotel|1", pratinjau.DariMana & "|" & pratinjau.dtReportLuar.Rows.Count)
+        histori.DataGridView1.CurrentCell = histori.DataGridView1.Rows(0).Cells("kode_nota")
+        Dim dibuka = ""
+        Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() histori.LihatNotaToolStripMenuItem.PerformClick(), Sub(f) dibuka = f.TextBox1.Text))
+        Assert.Equal("LAPHTLH", dibuka)
         histori.DateTimePicker1.Value = Date.Now.AddDays(-62)
         histori.DateTimePicker2.Value = Date.Now.AddDays(-61)
         Assert.Empty(Tangkap(Sub() histori.tsbRefresh.PerformClick()))
