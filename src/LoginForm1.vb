@@ -279,7 +279,7 @@ Public Class LoginForm1
             ' connection settings unchanged.
             KodeCabangLoginPilihan = cbKodePerusahaan.Text
 
-            Dim rowQ() As DataRow = DtDaftarCabangLogin.Select("kodecabang='" & KodeCabangLoginPilihan & "'")
+            Dim rowQ() As DataRow = DtDaftarCabangLogin.Select("kodecabang='" & KodeCabangLoginPilihan.Replace("'", "''") & "'")
             If rowQ.Length > 0 Then
                 addressDB = rowQ(0).Item("addressDB")
                 userDB = rowQ(0).Item("userDB")
