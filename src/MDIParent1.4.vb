@@ -348,6 +348,7 @@ Partial Public Class MDIParent1
             frm.StartPosition = FormStartPosition.CenterScreen
             frm.Show()
         Catch ex As Exception
+            msgboxError(ex.Message)
         End Try
     End Sub
     Private Sub CustomerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CustomerToolStripMenuItem.Click
