@@ -417,11 +417,11 @@ Partial Public Class MDIParent1
     Function Proses_HasilPing()
         Dim HasilKoneksi As String
         Dim myPingReply As System.Net.NetworkInformation.PingReply
-        ' Send sits outside the Try, so its exceptions, such as an unreachable or empty addressDB,
-        ' go to the caller. MyPing must already be assigned here.
-        myPingReply = MyPing.Send(addressDB)
-        ' The Catch only covers reading the reply and reports "0 ms" in that case.
+        ' Send sits inside the Try, so its exceptions, such as an unreachable or empty addressDB,
+        ' are caught here. MyPing must already be assigned here.
+        ' The Catch covers sending and reading the reply and reports "0 ms" in that case.
         Try
+            myPingReply = MyPing.Send(addressDB)
             If myPingReply.Status = System.Net.NetworkInformation.IPStatus.Success Then
                 HasilKoneksi = myPingReply.RoundtripTime.ToString & " ms"
             Else
@@ -435,7 +435,7 @@ Partial Public Class MDIParent1
 
     ''' <summary>
     ''' Runs on a worker thread. The loop starts only if iProgress is 1 when the worker begins, and
-    ''' each pass sets it back to 1, so nothing inside the loop ends it.
+    ''' each pass sets it back to 1, so only a pending cancellation ends it.
     ''' </summary>
     Private Sub BWPing_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWPing.DoWork
         Do While iProgress = 1
@@ -447,6 +447,10 @@ Partial Public Class MDIParent1
             ' Thread.Sleep takes milliseconds, so nilaiDetikCek = 5000 pauses five seconds between
             ' pings.
             System.Threading.Thread.Sleep(nilaiDetikCek)
+            If BWPing.CancellationPending Then
+                e.Cancel = True
+                Exit Do
+            End If
             iProgress = 1
         Loop
     End Sub
