@@ -4,7 +4,7 @@ Partial Public Class MDIParent1
     ''' Each item is yielded after all of its descendants, so nested items come before their parent.
     ''' </summary>
     Private Iterator Function GetItems(ByVal input As ToolStripMenuItem) As IEnumerable(Of ToolStripMenuItem)
-        For Each childItem As ToolStripMenuItem In input.DropDownItems
+        For Each childItem As ToolStripMenuItem In input.DropDownItems.OfType(Of ToolStripMenuItem)()
             If childItem.HasDropDownItems Then
                 For Each item As ToolStripMenuItem In GetItems(childItem)
                     Yield item
