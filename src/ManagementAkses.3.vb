@@ -57,7 +57,7 @@ Partial Public Class ManagementAkses
         LoadTable(SQL, dtLoadManagemenAkses)
         ' A failed load returns before any grid is rebound, and loadPertama stays unchanged.
         If Not SuksesKoneksi Then Exit Sub
-        If dtLoadManagemenAkses.Rows.Count - 1 Then
+        If dtLoadManagemenAkses.Rows.Count > 0 Then
 
             Dim result1() As DataRow = dtLoadManagemenAkses.Select("keterangan='MASTER'")
             ' CopyToDataTable throws InvalidOperationException on an empty row set, so every copy
