@@ -27,12 +27,12 @@ Partial Public Class ManagementAkses
 
         Dim isi As String = ""
         Dim a, a2, a3, a4, a5 As Integer
+        ' The delete of this user's existing rows is always added first, so every later
+        ' insert in the batch follows it.
+        isi = isi + "delete from login_detail WHERE id_user=" & idUser & "; "
         If dgvMaster.Rows.Count > 0 Then
 
 
-            ' The delete of this user's existing rows is added only in this branch, so it runs
-            ' only when dgvMaster has rows. Every later insert in the batch follows it.
-            isi = isi + "delete from login_detail WHERE id_user=" & idUser & "; "
             isi += "INSERT INTO login_detail (id_user,id_daftarmenu,tambah,visible,lihat,edit,simpan,hapus,print) values "
             For a = 0 To dgvMaster.Rows.Count - 1
 
@@ -129,18 +129,9 @@ Partial Public Class ManagementAkses
         ' The DISABLE GUDANG TAMPIL row is written only when the box is checked, so a missing row
         ' stands for off. That is why the IIf below always yields 1.
         If cb_gudang_tampil.Checked Then
-            ' The session flag is updated only when the edited profile belongs to the logged-in
-            ' user, so other users' saves leave the current session unchanged.
-            If userlogin1 = ComboBox1.Text Then
-                Umum_Var_gudang_tampil = True
-            End If
             ' The warehouse list is free text placed inside quotes, so it is escaped before it
             ' goes into the SQL.
             isi += ",(" & idUser & ",(select idrec from daftar_menu where nama='DISABLE GUDANG TAMPIL' and tag='UMUM' limit 0,1)," & IIf(cb_gudang_tampil.Checked = True, 1, 0) & ",'" & MySqlHelper.EscapeString(gudang) & "')"
-        Else
-            If userlogin1 = ComboBox1.Text Then
-                Umum_Var_gudang_tampil = False
-            End If
         End If
 
 
@@ -189,9 +180,10 @@ Partial Public Class ManagementAkses
             a4 = DataExecuteDML(isi, False)
             If a4 > 0 Then
                 msgboxInfo("Profile Management Akses Tersimpan")
-                ' The visible-warehouse list is reloaded only for the logged-in user's own
+                ' The visible-warehouse flag and list are refreshed only for the logged-in user's own
                 ' profile, so this session picks up the change without logging in again.
                 If userlogin1 = ComboBox1.Text Then
+                    Umum_Var_gudang_tampil = cb_gudang_tampil.Checked
                     RefreshVariabel_daftarGudangTampil()
                 End If
 
