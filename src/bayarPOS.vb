@@ -33,10 +33,9 @@ Public Class bayarPOS
         ' "10%" gives 20,000 off, "5000" gives 5,000 off. A cash entry of 200,000 against 180,000
         ' then gives 20,000 change.
         If diskon.Contains("%") Then
-            ' This strips the % from the diskon field itself, and queriSimpanTransaksi passes that
-            ' stripped value to the invoice head.
-            diskon = diskon.Replace("%", "")
-            diskon_nominal = CDbl(diskon)
+            ' The % is stripped only for the calculation; the diskon field keeps it, and
+            ' queriSimpanTransaksi passes that value to the invoice head.
+            diskon_nominal = CDbl(diskon.Replace("%", ""))
             diskon_nominal = diskon_nominal / 100 * TotalTPOS
         Else
             ' An empty or non-numeric discount makes CDbl throw. Both TextChanged callers swallow
@@ -354,6 +353,15 @@ Public Class bayarPOS
 
     End Sub
     Private Sub btSimpan_Click(sender As Object, e As EventArgs) Handles btSimpan.Click
+        If tbdiskon.Text = "" Then tbdiskon.Text = 0
+        diskon = tbdiskon.Text
+        Try
+            HitungKembali()
+        Catch ex As Exception
+            msgboxError("Diskon tidak valid" & vbCrLf & "Harap Isi Diskon Yang benar !")
+            Exit Sub
+        End Try
+
         ' Only Tunai requires the paid amount to cover the grand total. Kredit and Cicilan are
         ' saved with any amount paid.
         If RadioButton1.Checked = True Then

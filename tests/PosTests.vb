@@ -38,8 +38,9 @@ Public Class PosTests
     End Function
 
     ''' <summary>F10, then in bayarPOS the cash typed into the default account's row and Simpan; the print question is answered No.</summary>
-    Private Shared Function Bayar(p As pos, tunai As Double) As List(Of String)
+    Private Shared Function Bayar(p As pos, tunai As Double, Optional diskon As String = "") As List(Of String)
         Return Tangkap(Sub() Dalam(Of bayarPOS)(Sub() Tekan(p, Keys.F10), Sub(f)
+                                                                              If diskon <> "" Then f.tbdiskon.Text = diskon
                                                                               KetikSel(f.DataGridView1, "nominal", tunai)
                                                                               f.btSimpan.PerformClick()
                                                                           End Sub), DialogResult.No)
@@ -92,6 +93,11 @@ Public Class PosTests
         Assert.Equal("9000.000 1000.000", Skalar("select concat(grand_total,' ',diskon_persen_nominal_1) from transaksi_detail where idbarang=" & a))
         Assert.Equal("4000.000 500.000", Skalar("select concat(grand_total,' ',diskon_persen_nominal_1) from transaksi_detail where idbarang=" & b))
         Assert.Equal("13000.000", Skalar("select grand_total_after from transaksi_head where idrec=" & nota))
+
+        ' A 10% on the whole note, typed before the cash, which computes the discount again.
+        Scan(p, "POSA2", 1)
+        Bayar(p, 10000, "10%")
+        Assert.Equal("10% 1000.000 9000.000", Skalar("select concat_ws(' ',diskon_persen,diskon_persen_nominal,grand_total_after) from transaksi_head where idrec=" & NotaDari(a)))
     End Sub
 
     <Fact>
