@@ -95,11 +95,12 @@ Public Class formSplitBill
         totalDenda = 0
         For x = 0 To DataGridView1.Rows.Count - 1
             If DataGridView1.Rows(x).Cells("chkPilih").Value = True Then
-                ' Row x of the grid is read as row x of the table, so the grid must show the table
-                ' in its own order, unsorted and unfiltered.
-                totalnya += dtSplitBill_SplitBill(x)("total")
-                totalMU += antiNullNumber(dtSplitBill_SplitBill(x)("total_m"))
-                totalDenda += antiNullNumber(dtSplitBill_SplitBill(x)("hotel_denda_nominal"))
+                ' Each grid row is read through the table row bound to it, so sorting the grid
+                ' keeps the totals matched to the ticked rows.
+                Dim barisPilih As DataRowView = CType(DataGridView1.Rows(x).DataBoundItem, DataRowView)
+                totalnya += barisPilih("total")
+                totalMU += antiNullNumber(barisPilih("total_m"))
+                totalDenda += antiNullNumber(barisPilih("hotel_denda_nominal"))
                 ' Builds the urutan list with a trailing comma, e.g. rows 3 and 5 give "3,5,";
                 ' empty means nothing is ticked.
                 YangDipilihSplitBill = YangDipilihSplitBill & DataGridView1.Rows(x).Cells("urutan").Value & ","
@@ -145,7 +146,7 @@ Public Class formSplitBill
         queri = ""
         queri &= "insert into `transaksi_head` (kode_nota,waktu,total,diskon_persen,diskon_persen_nominal,grand_total_after"
         queri &= ",kode_user,id_suppcust,waktu_input,jenis,jatuh_tempo,tanggal_jatuh_tempo,keterangan1,is_ppn,id_tipekendaraan,id_petugas,id_jeniskendaraan)"
-        queri &= " values ('" & noNotaJual & "','" & Format(TanggalNota_SplitBill, "yyyy-MM-dd HH:mm:ss") & "',0,0,0," & CDbl(tbGrandTotal_SplitBill.Text)
+        queri &= " values ('" & noNotaJual & "','" & Format(TanggalNota_SplitBill, "yyyy-MM-dd HH:mm:ss") & "',0,0,0," & CDbl(tbGrandTotal_SplitBill.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
         ' If no customer has this kode, the subselect yields NULL for id_suppcust.
         queri &= "," & idlogin & ",(select idrec from m_supp_cust where kode='" & AmanSql(KodeCustomer_splitBill) & "'),'" & Format(JamServer, "yyyy-MM-dd HH:mm:ss") & "'," & TipeTransaksi & ",'0','" & Format(JamServer, "yyyy-MM-dd") & "'"
         queri &= ",'" & AmanSql(Keterangan1_splitBill) & "'," & hasilPajak_splitBill & " ,(select idrec from m_satuan where status=17 and nama_satuan='" & AmanSql(NamaSUmber_SplitBill) & "'),"
