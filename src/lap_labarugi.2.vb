@@ -79,7 +79,7 @@ reloadKSG:
     Public Sub BuatTabelKSG()
         If dtKSG.Columns.Count = 0 Then
             dtKSG.Columns.Add("idrec", GetType(Integer))
-            dtKSG.Columns.Add("waktu", GetType(String))
+            dtKSG.Columns.Add("waktu", GetType(Date))
             dtKSG.Columns.Add("kode_nota", GetType(String))
             dtKSG.Columns.Add("plat_nomer", GetType(String))
             dtKSG.Columns.Add("nama_customer", GetType(String))
@@ -126,12 +126,14 @@ reloadKSG:
             lbJumlahNota.Text = "Jumlah Nota => " & Format(jumlahNotanya, "#,0.###")
             ' Format "#,0.###" groups thousands and drops trailing zeros: 1500000 becomes
             ' "1,500,000" when the culture uses a comma separator.
-            Dim totalKSGnya As Double = dtKSG.Compute("SUM(nominal_ksg)", "")
+            Dim hasilTotal As Object = dtKSG.Compute("SUM(nominal_ksg)", "")
+            Dim totalKSGnya As Double = 0
+            If Not IsDBNull(hasilTotal) Then totalKSGnya = hasilTotal
             lbTotalKSG.Text = "Total KSGG => Rp." & Format(totalKSGnya, "#,0.###")
             Dim totalblm As Double = 0
             ' Compute returns DBNull when every row is paid, because no row matches the filter;
             ' totalblm then stays 0.
-            Dim hasilBelum As Object = dtKSG.Compute("SUM(nominal_ksg)", "lunas<>1")
+            Dim hasilBelum As Object = dtKSG.Compute("SUM(nominal_ksg)", "lunas<>true")
             If Not IsDBNull(hasilBelum) Then totalblm = hasilBelum
             lbTotalBelum.Text = "Total Belum => Rp." & Format(totalblm, "#,0.###")
             DataGridView1.Columns("waktu").HeaderText = "Waktu"
