@@ -246,7 +246,7 @@ Partial Public Class lap_labarugi
                 End If
             End If
         Catch ex As Exception
-
+            msgboxError(ex.Message)
         End Try
     End Sub
 
@@ -264,8 +264,10 @@ Partial Public Class lap_labarugi
         cbNamaTeknisi.DataSource = DConn
         cbNamaTeknisi.ValueMember = "idrec"
         cbNamaTeknisi.DisplayMember = "nama"
-        ' Index 0 needs at least one active technician in the list.
-        cbNamaTeknisi.SelectedIndex = 0
+        ' Index 0 is chosen only when the list holds an active technician.
+        If cbNamaTeknisi.Items.Count > 0 Then
+            cbNamaTeknisi.SelectedIndex = 0
+        End If
     End Sub
 
 
