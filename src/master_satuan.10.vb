@@ -65,6 +65,10 @@ Partial Public Class master_satuan
 
     Private Sub LihatNotaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles LihatNotaToolStripMenuItem.Click
         Dim oke As String = ""
+        If IsNothing(DataGridView1.CurrentRow) Then
+            msgboxError("Tidak ada data yang dipilih")
+            Exit Sub
+        End If
         Dim kode_nota As String
 
         ' VB runs only the first matching Case, so history, piutang and hutang sources never reach
