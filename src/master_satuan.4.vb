@@ -408,6 +408,7 @@ Partial Public Class master_satuan
 
             Case "daftar_servis_mendatang"
 
+                NilaiDisplayIndex = 0
                 AturDGVNamadanIndex("nama_customer", "Nama Customer", PenambahDisplayIndex)
                 AturDGVNamadanIndex("plat_nomer", "Plat Nomer", PenambahDisplayIndex)
                 AturDGVNamadanIndex("waktu", "Waktu Datang Terakhir", PenambahDisplayIndex)
