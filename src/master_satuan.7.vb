@@ -102,7 +102,7 @@ Partial Public Class master_satuan
                 End If
                 ComboBox2.Items.Add("SEMUA")
                 For x As Integer = 0 To dt.Rows.Count - 1
-                    ComboBox2.Items.Add(dt(x).Item(0))
+                    ComboBox2.Items.Add(dt.Rows(x).Item(0))
                 Next
                 ComboBox2.Text = "SEMUA"
                 cbWaktu.Checked = True
