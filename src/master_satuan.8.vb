@@ -117,6 +117,7 @@ Partial Public Class master_satuan
 
         If id = "" Then
             msgboxError("Tidak ada data yang dipilih")
+            Exit Sub
         End If
         q = ""
         Try
@@ -148,7 +149,7 @@ Partial Public Class master_satuan
                     ' execution below are skipped for that row.
                     If DataGridView1.CurrentRow.Cells("nama_satuan").Value = "NORMAL" Then
                         hasil = 0
-                        PesanHapusGagal = "Gudang NORMAL Tidak dapat dihapus"
+                        msgboxError("Gudang NORMAL Tidak dapat dihapus")
                     Else
                         q = QueriDelete("m_satuan", "idrec=" + id)
                     End If

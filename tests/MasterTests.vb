@@ -107,7 +107,7 @@ Public Class MasterTests
         Dim daftar = BukaDaftar(utama, "GudangToolStripMenuItem")
         Assert.True(daftar.tsbDefault.Available)
         Pilih(daftar, "nama_satuan", "NORMAL")
-        Assert.Empty(Hapus(daftar))
+        Assert.Equal({"Gudang NORMAL Tidak dapat dihapus"}, Hapus(daftar))
         Assert.Equal("1", Skalar("select count(*) from m_satuan where status=3 and nama_satuan='NORMAL'"))
 
         Pilih(daftar, "nama_satuan", "GUDANG2_T")
