@@ -215,10 +215,10 @@ Module mod_print
 
             Try
                 ' Prints one collated copy of pages 1 to 99. A print failure is caught and
-                ' dropped, so the caller is not told.
+                ' shown to the user.
                 objRepDOC.PrintToPrinter(1, True, 1, 99)
             Catch ex As Exception
-
+                msgboxError(ex.Message)
             End Try
 
             ' Frees the template after printing. When no template was found, this step is skipped.
