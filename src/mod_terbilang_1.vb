@@ -9,6 +9,7 @@ Module mod_terbilang_1
         Dim dollars As Double = Int(money)
         ' Assigning to an Integer rounds the product rather than truncating it.
         Dim cents As Integer = 100 * (money - dollars)
+        If cents = 100 Then dollars += 1 : cents = 0
 
         ' Get the text for each part.
         Dim dollars_text As String = NumberToString(dollars)
@@ -52,7 +53,7 @@ Module mod_terbilang_1
             num = remainder
 
             ' Convert the bottom three digits into text.
-            num_text = GroupToWords(three_digits) & _
+            If three_digits > 0 Then num_text = GroupToWords(three_digits) & _
                 " " & groupName(group) & " " & num_text
 
             ' Move to the next group.

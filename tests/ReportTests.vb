@@ -93,6 +93,12 @@ Public Class ReportTests
         Assert.Equal(25000.0, CDbl(doc.ParameterValues("p_denda")))
         Assert.StartsWith("Tiga Ratus Dua Puluh Ribu", CStr(doc.ParameterValues("p_terbilang_indo")))
         rv.Dispose()
+
+        ' A whole million has an empty thousands group, which adds no word of its own.
+        rv = New ReportViewerForm With {.DariMana = "transaksihotel", .IdNotaIdRec = CInt(id), .TotalRupiahNota = 1000000}
+        Tangkap(Sub() rv.Show())
+        Assert.StartsWith("Satu Juta Rupiah", CStr(Dokumen(rv).ParameterValues("p_terbilang_indo")))
+        rv.Dispose()
     End Sub
 
     <Fact>
