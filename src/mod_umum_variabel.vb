@@ -75,7 +75,7 @@ Module mod_umum_variabel
         Try
             ms = New System.IO.MemoryStream
             thumb.Save(ms, Drawing.Imaging.ImageFormat.Jpeg)
-            fileBytes = ms.GetBuffer()
+            fileBytes = ms.ToArray()
             ms.Close()
             thumb.Dispose()
         Catch ex As Exception
