@@ -135,7 +135,7 @@ Partial Public Class opsion
         If SuksesKoneksi = False Then Exit Sub
         Dim i As Integer
         i = 0
-        ' The counter restarts on each page, so the first combo of each page keeps the form's own
+        ' The counter restarts on each page. Only the first combo on TabPage3 keeps the form's own
         ' BindingContext.
         For Each dtx As Control In TabPage3.Controls
             If TypeOf dtx Is ComboBox Then
@@ -160,7 +160,7 @@ Partial Public Class opsion
         For Each dtx As Control In TabPage4.Controls
             If TypeOf dtx Is ComboBox Then
                 i = i + 1
-                If i > 1 Then
+                If i > 0 Then
                     CType(dtx, ComboBox).BindingContext = New BindingContext()
                 End If
                 CType(dtx, ComboBox).DataSource = ds
@@ -174,7 +174,7 @@ Partial Public Class opsion
         For Each dtx As Control In TabPage5.Controls
             If TypeOf dtx Is ComboBox Then
                 i = i + 1
-                If i > 1 Then
+                If i > 0 Then
                     CType(dtx, ComboBox).BindingContext = New BindingContext()
                 End If
                 CType(dtx, ComboBox).DataSource = ds
@@ -189,7 +189,7 @@ Partial Public Class opsion
         For Each dtx As Control In TabPage6.Controls
             If TypeOf dtx Is ComboBox Then
                 i = i + 1
-                If i > 1 Then
+                If i > 0 Then
                     CType(dtx, ComboBox).BindingContext = New BindingContext()
                 End If
                 CType(dtx, ComboBox).DataSource = ds
