@@ -62,7 +62,7 @@ Partial Public Class opsion
     Handles DataGridView1.CellClick
 
         ' RowIndex >= 0 keeps clicks on the header row from removing anything.
-        If TypeOf sender.Columns(e.ColumnIndex) Is DataGridViewButtonColumn AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex >= 0 AndAlso e.RowIndex >= 0 AndAlso TypeOf sender.Columns(e.ColumnIndex) Is DataGridViewButtonColumn AndAlso Not DataGridView1.Rows(e.RowIndex).IsNewRow Then
             DataGridView1.Rows.RemoveAt(e.RowIndex)
 
         End If
