@@ -253,7 +253,7 @@ Partial Public Class pos
     End Sub
 
     Sub PilihSatuan()
-        Dim BarisSatuan = dtItem1.Select("nama_satuan='" & cbsatuan.Text & "'")
+        Dim BarisSatuan = dtItem1.Select("nama_satuan='" & cbsatuan.Text.Replace("'", "''") & "'")
 
         ' With no matching unit nothing is changed, and the previous item details stay in place.
         If BarisSatuan.Length > 0 Then
