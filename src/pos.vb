@@ -268,16 +268,19 @@ Partial Public Class pos
             ' Plate history is looked up only when the customer has a plate on record.
             If tbPlatNomer.Text <> "" Then
                 FillHistory()
+            Else
+                TextBox1.Text = 0
+                Label22.Text = ""
             End If
 
             tbNoRangka.Text = antiNullString(dt2(0).Item("no_rangka"))
 
-            idJk = antiNullString(dt2(0).Item("id_jeniskendaraan"))
+            idJk = Val(antiNullString(dt2(0).Item("id_jeniskendaraan")))
             ' Jenis is set before tipe because the tipe list that LoadTipeKendaraan builds is
             ' filtered by the selected jenis.
             cbJenisKendaraan.SelectedValue = idJk
 
-            idTK = antiNullString(dt2(0).Item("id_tipekendaraan"))
+            idTK = Val(antiNullString(dt2(0).Item("id_tipekendaraan")))
             cbTipeKendaraan.SelectedValue = idTK
 
 
