@@ -170,10 +170,12 @@ Partial Public Class pos
             tbdiskonglobal.Text = 0
             tbtotal.Text = Format(HitungTotalTextbox1(tbqty.Text, tbharga.Text, tbdiskon.Text, tbDiscQty.Text, antiNullNumber(tbdiskonglobal.Text)), "#,0.###")
             HasilKomisiVariabel = HitungKomisi(tbtotal.Text, komisiVariabel)
-            ' Appends every loaded unit name. BersihTextbox clears the list, so without it names
-            ' pile up across scans.
+            ' Appends each loaded unit name that is not already listed. BersihTextbox clears the
+            ' list between lines.
             For i As Integer = 0 To dtItem1.Rows.Count - 1
-                cbsatuan.Items.Add(dtItem1(i)("nama_satuan"))
+                If Not cbsatuan.Items.Contains(dtItem1(i)("nama_satuan")) Then
+                    cbsatuan.Items.Add(dtItem1(i)("nama_satuan"))
+                End If
             Next
             tbqty.Focus()
         Else
@@ -229,8 +231,8 @@ Partial Public Class pos
         cbJenisKendaraan.SelectedIndex = -1
 
         cbNamaTeknisi.Text = ""
-        ' cbTipeKendaraan only has its text cleared, while the other two combos also reset
-        ' SelectedIndex.
+        ' cbTipeKendaraan resets SelectedIndex and text, like the other two combos.
+        cbTipeKendaraan.SelectedIndex = -1
         cbTipeKendaraan.Text = ""
         cbJenisKendaraan.Text = ""
         TextBox1.Text = 0 'biaya lain
