@@ -311,6 +311,7 @@ Partial Public Class tambah_barang
             If LihatRinciSatuanStok = True Then
             Else
                 isiDGVSatuan()
+                If SuksesKoneksi = False Then Exit Sub
                 isiDGVPromoDetil()
                 ' Margin columns are shown but not typed into.
                 dgv_satuanDetil.Columns("laba_persen").ReadOnly = True
