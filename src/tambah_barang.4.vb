@@ -91,7 +91,9 @@ Partial Public Class tambah_barang
                     ' right after. An image read straight from a stream needs that stream to stay
                     ' open.
                     MS1 = New IO.MemoryStream(CType(dtFotoMaster(0).Item("foto1"), Byte()))
-                    PictureBox1.Image = New Bitmap(Bitmap.FromStream(MS1))
+                    Using img As Image = Bitmap.FromStream(MS1)
+                        PictureBox1.Image = New Bitmap(img)
+                    End Using
                     MS1.Close()
                 End If
                 ' The flag follows what the picture box holds, not only what came from the
@@ -109,7 +111,9 @@ Partial Public Class tambah_barang
                 If IsDBNull(dtFotoMaster(0).Item("foto2")) Then
                 Else
                     MS2 = New IO.MemoryStream(CType(dtFotoMaster(0).Item("foto2"), Byte()))
-                    PictureBox2.Image = New Bitmap(Bitmap.FromStream(MS2))
+                    Using img As Image = Bitmap.FromStream(MS2)
+                        PictureBox2.Image = New Bitmap(img)
+                    End Using
                     MS2.Close()
                 End If
                 If IsNothing(PictureBox2.Image) = False Then
@@ -123,7 +127,9 @@ Partial Public Class tambah_barang
                 If IsDBNull(dtFotoMaster(0).Item("foto3")) Then
                 Else
                     MS3 = New IO.MemoryStream(CType(dtFotoMaster(0).Item("foto3"), Byte()))
-                    PictureBox3.Image = New Bitmap(Bitmap.FromStream(MS3))
+                    Using img As Image = Bitmap.FromStream(MS3)
+                        PictureBox3.Image = New Bitmap(img)
+                    End Using
                     MS3.Close()
                 End If
                 If IsNothing(PictureBox3.Image) = False Then
@@ -137,7 +143,9 @@ Partial Public Class tambah_barang
                 If IsDBNull(dtFotoMaster(0).Item("foto4")) Then
                 Else
                     MS4 = New IO.MemoryStream(CType(dtFotoMaster(0).Item("foto4"), Byte()))
-                    PictureBox4.Image = New Bitmap(Bitmap.FromStream(MS4))
+                    Using img As Image = Bitmap.FromStream(MS4)
+                        PictureBox4.Image = New Bitmap(img)
+                    End Using
                     MS4.Close()
                 End If
                 If IsNothing(PictureBox4.Image) = False Then
