@@ -128,6 +128,7 @@ Partial Public Class tambah_barang
                     If antiNullNumber(dgvTabelHargaTipe.Rows(z).Cells("harga_jual").Value) = 0 Then
                         dgvTabelHargaTipe.Rows(z).Cells("harga_jual").Value = antiNullNumber(dgvTabelHargaKategori.Rows(y).Cells("harga_jual_kategori").Value)
                         dgvTabelHargaTipe.Rows(z).Cells("komisi_persen").Value = antiNullNumber(dgvTabelHargaKategori.Rows(y).Cells("komisi_persen_kategori").Value)
+                        ada = True
                     End If
                 End If
             Next
@@ -153,6 +154,7 @@ Partial Public Class tambah_barang
                     dgvTabelHargaTipe.Rows(z).Cells("harga_jual").Value = antiNullNumber(dgvTabelHargaKategori.Rows(y).Cells("harga_jual_kategori").Value)
                     dgvTabelHargaTipe.Rows(z).Cells("komisi_persen").Value = antiNullNumber(dgvTabelHargaKategori.Rows(y).Cells("komisi_persen_kategori").Value)
                     dgvTabelHargaTipe.Rows(z).Cells("komisi_rupiah").Value = antiNullNumber(dgvTabelHargaKategori.Rows(y).Cells("komisi_rupiah_kategori").Value)
+                    ada = True
 
                 End If
             Next
@@ -332,7 +334,9 @@ Partial Public Class tambah_barang
     ''' </summary>
     Sub HapusGambar(ByVal pictureboxnya As PictureBox)
         Try
+            Dim gambarLama As Image = pictureboxnya.Image
             pictureboxnya.Image = Nothing
+            If gambarLama IsNot Nothing Then gambarLama.Dispose()
 
         Catch ex As Exception
 
@@ -368,7 +372,9 @@ Partial Public Class tambah_barang
             ' A Bitmap loaded from a path keeps that file locked for as long as the bitmap is
             ' alive.
             foto = New Bitmap(openFiledialognya.FileName) 'setiap ngeload buatkan bitmap dulu
+            Dim fotoLama As Image = PictBox.Image
             PictBox.Image = foto
+            If fotoLama IsNot Nothing Then fotoLama.Dispose()
 
             Select Case fotoKebrapa
                 Case Is = 1
