@@ -10,6 +10,7 @@ Public Class tambah_expired
 
     Dim idBarang As Integer
     Dim dtBarang As New DataTable()
+    Dim adaTersimpan As Boolean
 
     ''' <summary>
     ''' Replacing XXXX acts once, because the placeholder is gone after the first call. Nothing
@@ -100,20 +101,21 @@ Public Class tambah_expired
             Else
                 tbNamaBarang_SNIMEI.Enabled = False
                 tbKodeBarang_SNIMEI.Enabled = False
+                Button1.Enabled = False
             End If
 
 
             Dim sql As String = ""
 
-            ' Here tot_qty_expired sums only this one record (WHERE idrec), so qty_bisa is total
-            ' stock minus this record's own qty. For example, a stock of 70 and a qty of 20 gives
-            ' 50. A NULL total_stok makes the whole difference 0.
+            ' Here tot_qty_expired sums the item's other records (not this one), so qty_bisa is
+            ' total stock minus those records. For example, a stock of 70 with 30 in other
+            ' records gives 40. A NULL total_stok or tot_qty_expired counts as 0.
             sql += "select idbarang,kode_barang,nama_barang,qty,manufaktur_date,expired_date, IFNULL(total_stok,0) AS total_stok"
-            sql += ",  IFNULL(tot_qty_expired,0) AS tot_qty_expired,  IFNULL((total_stok - tot_qty_expired),0) AS qty_bisa  ,sn_imei1,sn_imei2,sn_aktif "
+            sql += ",  IFNULL(tot_qty_expired,0) AS tot_qty_expired,  IFNULL(total_stok,0) - IFNULL(tot_qty_expired,0) AS qty_bisa  ,sn_imei1,sn_imei2,sn_aktif "
             sql += " from (SELECT (SELECT kodebarang FROM m_barang WHERE idrec=m_expired_serialnumber.`idbarang`) AS kode_barang "
             sql += " ,(SELECT nama_barang FROM m_barang WHERE idrec=m_expired_serialnumber.`idbarang`) AS nama_barang"
             sql += " ,idbarang,qty , manufaktur_date,expired_date"
-            sql += " ,SUM(qty) AS tot_qty_expired"
+            sql += " ,(SELECT SUM(qty) FROM m_expired_serialnumber AS lain WHERE lain.idbarang=m_expired_serialnumber.`idbarang` AND lain.idrec<>m_expired_serialnumber.`idrec`) AS tot_qty_expired"
             sql += " ,(SELECT SUM(masuk)-SUM(keluar) FROM `kartu_stok` WHERE idbarang=m_expired_serialnumber.`idbarang`) AS total_stok "
             sql += "  ,sn_imei1,sn_imei2,sn_aktif "
             sql += " FROM m_expired_serialnumber WHERE idrec=" & idEdit & ") as hasilx "
@@ -153,16 +155,34 @@ Public Class tambah_expired
     Sub SimpanData()
         Dim sql As String = ""
         Dim hasil As Integer = 0
+
+        If Not StatusEdit Then
+            Dim kodeDipilih As String = If(Darimana = "expired_kadaluarsa", tbkodebarangbarcode.Text, tbKodeBarang_SNIMEI.Text)
+            Dim isiKode As DataRow() = dtBarang.Select("kodebarang='" & kodeDipilih.Replace("'", "''") & "'")
+            If isiKode.Length = 0 Then
+                msgboxError("Tidak Ada Kode Barang " & kodeDipilih)
+                Exit Sub
+            End If
+            idBarang = isiKode(0).Item("idbarang")
+            If Darimana = "expired_kadaluarsa" Then
+                tbQtyAvaible.Text = isiKode(0).Item("qty_bisa")
+            End If
+        End If
     
 
         If Darimana = "expired_kadaluarsa" Then
-            ' Both boxes must hold numbers, because CDbl raises an exception on empty or
-            ' non-numeric text. For example, with 50 available a Qty of 60 is refused.
-            If CDbl(tbQty.Text) <= CDbl(tbQtyAvaible.Text) Then
+            ' Both boxes must hold numbers; empty or non-numeric text is refused. For example,
+            ' with 50 available a Qty of 60 is refused.
+            Dim qtyIsi As Double
+            Dim qtyAda As Double
+            If Not Double.TryParse(tbQty.Text, qtyIsi) OrElse Not Double.TryParse(tbQtyAvaible.Text, qtyAda) Then
+                msgboxError("Qty harus berupa angka")
+                Exit Sub
+            End If
+            If qtyIsi <= qtyAda Then
 
-                ' This compares the text with 0. It rejects zero available stock even when the
-                ' entered Qty is also 0.
-                If tbQtyAvaible.Text = 0 Then
+                ' The entered Qty must be above 0.
+                If qtyIsi <= 0 Then
                     msgboxError("Qty tidak boleh 0")
                     Exit Sub
                 End If
@@ -187,11 +207,11 @@ Public Class tambah_expired
             ' The duplicate check is scoped to the item's own idbarang, so the same serial may
             ' exist under another item. The <>'' filters keep a blank SN2 from ever counting as a
             ' duplicate.
-            sql2 = "SELECT COUNT(sn_imei1) AS hasil1,0 AS hasil2 FROM m_expired_serialnumber WHERE idbarang=(select idrec from m_barang where kodebarang='" & MySqlHelper.EscapeString(tbKodeBarang_SNIMEI.Text) & "') and sn_imei1='" & MySqlHelper.EscapeString(tbSN1.Text) & "' AND sn_imei1<>''"
+            sql2 = "SELECT COUNT(sn_imei1) AS hasil1,0 AS hasil2 FROM m_expired_serialnumber WHERE idbarang=(select idrec from m_barang where kodebarang='" & MySqlHelper.EscapeString(tbKodeBarang_SNIMEI.Text) & "') and sn_imei1='" & MySqlHelper.EscapeString(tbSN1.Text) & "' AND sn_imei1<>''" & If(StatusEdit, " AND idrec<>" & idEdit, "")
             ' UNION drops identical rows, so when both counts are 0 the result has one row. The
             ' loop reads hasil1 from row 0 and hasil2 from row 1.
             sql2 += "  UNION "
-            sql2 += "SELECT 0 AS hasil1,COUNT(sn_imei2) AS hasil2 FROM m_expired_serialnumber WHERE idbarang=(select idrec from m_barang where kodebarang='" & MySqlHelper.EscapeString(tbKodeBarang_SNIMEI.Text) & "') and sn_imei2='" & MySqlHelper.EscapeString(tbSN2.Text) & "' AND sn_imei2<>''"
+            sql2 += "SELECT 0 AS hasil1,COUNT(sn_imei2) AS hasil2 FROM m_expired_serialnumber WHERE idbarang=(select idrec from m_barang where kodebarang='" & MySqlHelper.EscapeString(tbKodeBarang_SNIMEI.Text) & "') and sn_imei2='" & MySqlHelper.EscapeString(tbSN2.Text) & "' AND sn_imei2<>''" & If(StatusEdit, " AND idrec<>" & idEdit, "")
 
             Dim dt As New DataTable()
 
@@ -238,8 +258,7 @@ Public Class tambah_expired
         Else
             If Darimana = "expired_kadaluarsa" Then
                 sql += "insert into m_expired_serialnumber (idbarang,manufaktur_date,expired_date,qty,waktu_input) values "
-                ' idBarang is set only by the code/name lookups or Cari Item. If none of them has
-                ' run, it stays 0.
+                ' idBarang is taken from the item code at the start of SimpanData.
                 sql += "(" & idBarang & ",'" & Format(DateTimePicker1.Value, "yyyy-MM-dd") & "','" & Format(DateTimePicker2.Value, "yyyy-MM-dd") & "'," & CDbl(tbQty.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ",now());select LAST_INSERT_ID();"
             Else
                 Dim aktif As Integer = 0
@@ -270,6 +289,7 @@ Public Class tambah_expired
             If CheckBox2.Checked Then
                 Label9.Text = PesanSukses
                 Timer1.Start()
+                adaTersimpan = True
                 BersihkanLanjut()
             Else
                 msgboxInfo(PesanSukses)
@@ -294,7 +314,7 @@ Public Class tambah_expired
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btTutup.Click
-        PerluRefresh = False
+        PerluRefresh = adaTersimpan
         Me.Close()
     End Sub
 
