@@ -62,16 +62,24 @@ Public Class tambah_jurnal
     End Sub
     Sub MasukanData()
         Dim nr As DataRow = dtTabelJurnal.NewRow
-        ' urutan is the row count before the add, so rows get 0, 1, 2… It is the key clearData
-        ' uses to delete a row.
-        nr("urutan") = dtTabelJurnal.Rows.Count()
-        ' Text goes into typed columns. Text that cannot convert to Integer or Double throws here,
+        ' urutan is one more than the highest urutan in the table, so it stays unique after rows
+        ' are deleted. It is the key clearData uses to delete a row.
+        Dim urutanBaru As Integer = 0
+        For Each r As DataRow In dtTabelJurnal.Rows
+            If CInt(antiNullNumber(r("urutan"))) >= urutanBaru Then urutanBaru = CInt(antiNullNumber(r("urutan"))) + 1
+        Next
+        nr("urutan") = urutanBaru
+        ' Text goes into typed columns. Text that is not numeric is rejected with a message,
         ' and the row is not added.
-        nr("idrec_akun") = tbidrecjurnal.Text
+        If Not IsNumeric(tbidrecjurnal.Text) OrElse Not IsNumeric(tbDebit.Text) OrElse Not IsNumeric(tbKredit.Text) Then
+            msgboxError("Data Akun atau nilai tidak valid")
+            Exit Sub
+        End If
+        nr("idrec_akun") = CInt(tbidrecjurnal.Text)
         nr("kode_akun") = tbKodeAkun.Text
         nr("nama_akun") = tbNamaAkun.Text
-        nr("debit") = tbDebit.Text
-        nr("kredit") = tbKredit.Text
+        nr("debit") = CDbl(tbDebit.Text)
+        nr("kredit") = CDbl(tbKredit.Text)
         nr("keterangan") = TextBox9.Text
         dtTabelJurnal.Rows.Add(nr)
         HitungTotalDGV()
@@ -174,7 +182,7 @@ Public Class tambah_jurnal
             TextBox2.Text = dt(0).Item("keterangan")
             TextBox1.Text = dt(0).Item("kode_jurnal")
             DateTimePicker1.Value = dt(0).Item("waktu")
-            CekStatusTipe(dt(0).Item("tipe"))
+            ComboBox1.Text = CekStatusTipe(dt(0).Item("tipe"))
             ' DetilLoad
             Dim sqlDetil As String = ""
             ' The aliases match the dtTabelJurnal column names, so the loaded rows fill the
@@ -182,7 +190,7 @@ Public Class tambah_jurnal
             sqlDetil += " SELECT id_akun as idrec_akun"
             sqlDetil += " ,no_urut AS urutan"
             sqlDetil += " ,(SELECT nama_satuan FROM m_satuan WHERE idrec=transaksi_jurnal_detail.`id_akun`) AS nama_akun"
-            sqlDetil += " ,(SELECT nama_satuan FROM m_satuan WHERE idrec=transaksi_jurnal_detail.`id_akun`) AS kode_akun"
+            sqlDetil += " ,(SELECT keterangan FROM m_satuan WHERE idrec=transaksi_jurnal_detail.`id_akun`) AS kode_akun"
             sqlDetil += " ,debit,kredit,keterangan"
             sqlDetil += " FROM `transaksi_jurnal_detail`"
             sqlDetil += " WHERE idrec_jurnal=" & idEdit & " ORDER BY no_urut ASC"
@@ -225,12 +233,11 @@ Public Class tambah_jurnal
     End Function
     Function InsertDetil()
         Dim queri As String = ""
-        ' With no rows this returns an empty string. The caller then runs nothing, so no detail
-        ' lines are deleted or inserted.
+        ' The old detail lines are always deleted. With no rows nothing is inserted.
+        queri += "delete from transaksi_jurnal_detail where idrec_jurnal=" & idEdit & ";"
         If dtTabelJurnal.Rows.Count > 0 Then
             ' Saving replaces every detail line of the journal: the old lines are deleted and the
             ' grid rows are inserted again in one statement batch.
-            queri += "delete from transaksi_jurnal_detail where idrec_jurnal=" & idEdit & ";"
             queri += "insert into `transaksi_jurnal_detail` (idrec_jurnal,id_akun,no_urut,keterangan,debit,kredit)"
             queri += " values "
             For c1 As Integer = 0 To dtTabelJurnal.Rows.Count - 1
@@ -344,10 +351,10 @@ Public Class tambah_jurnal
     Sub PanggilData(ByVal darikode As String, ByVal dariNama As String, Optional ByVal dariIDREC As String = "")
         Dim drc() As DataRow
         If Not (darikode = "") Then
-            drc = dtAkun.Select("kode_akun='" & darikode & "'", "")
+            drc = dtAkun.Select("kode_akun='" & darikode.Replace("'", "''") & "'", "")
         Else
             If Not (dariNama = "") Then
-                drc = dtAkun.Select("nama_akun='" & dariNama & "'", "")
+                drc = dtAkun.Select("nama_akun='" & dariNama.Replace("'", "''") & "'", "")
             Else
                 drc = dtAkun.Select("idrec='" & dariIDREC & "'", "")
             End If
