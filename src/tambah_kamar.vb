@@ -15,6 +15,11 @@ Public Class tambah_kamar
         Return nilai.Replace("\", "\\").Replace("'", "''")
     End Function
 
+    Private Function NilaiHarga(ByVal nilai As Object) As String
+        If nilai Is Nothing OrElse IsDBNull(nilai) OrElse nilai.ToString.Trim = "" Then Return "0"
+        Return nilai.ToString
+    End Function
+
     Public Sub NamaLoad(ByVal darimana1 As String, ByVal Judul As String, ByVal statusKolomNya As Integer)
         If Darimana = darimana1 Then
             Me.Text = Judul
@@ -136,7 +141,7 @@ Public Class tambah_kamar
 
             For j As Integer = 0 To dgvSumberKamar.Rows.Count - 1
                 sqll &= "insert into m_satuan_detail (idsatuan,idsumber,harga1,harga2,harga3) values "
-                sqll &= "(" & idmaster & "," & dgvSumberKamar.Rows(j).Cells("idsumber").Value & "," & dgvSumberKamar.Rows(j).Cells("hargamalam").Value & "," & dgvSumberKamar.Rows(j).Cells("hargaminggu").Value & "," & dgvSumberKamar.Rows(j).Cells("hargabulan").Value & ");"
+                sqll &= "(" & idmaster & "," & dgvSumberKamar.Rows(j).Cells("idsumber").Value & "," & NilaiHarga(dgvSumberKamar.Rows(j).Cells("hargamalam").Value) & "," & NilaiHarga(dgvSumberKamar.Rows(j).Cells("hargaminggu").Value) & "," & NilaiHarga(dgvSumberKamar.Rows(j).Cells("hargabulan").Value) & ");"
             Next
             DataExecuteDML(sqll, False)
             msgboxInfo(PesanSukses)
