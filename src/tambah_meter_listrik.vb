@@ -84,15 +84,27 @@ Public Class tambah_meter_listrik
         Dim pesan As String = ""
         Dim kolome As String
         Dim keteranganAman As String = MySql.Data.MySqlClient.MySqlHelper.EscapeString(tbKeterangan.Text)
+        Dim kwh As Double
+        If Not Double.TryParse(tbKwhMeter.Text, kwh) Then
+            msgboxError(pesanGagal)
+            PerluRefresh = False
+            Return
+        End If
+        Dim kwhAman As String = kwh.ToString(Globalization.CultureInfo.InvariantCulture)
 
         If StatusEdit Then
-            pesan = QueriUpdate("transaksi_head", "keterangan1='" & keteranganAman & "',grand_total_after=" & CStr(CDbl(tbKwhMeter.Text)) _
+            pesan = QueriUpdate("transaksi_head", "keterangan1='" & keteranganAman & "',grand_total_after=" & kwhAman _
                                             & ",id_jeniskendaraan=" & IdKamar & ",waktu='" & Format(dtpNota.Value, "yyyy/MM/dd HH:mm:ss") _
                                             & "',waktu_edit='" & Format(JamServer, "yyyy/MM/dd HH:mm:ss") & "'",
                                             "idrec=" & idEdit)
 
         Else
             ' SelectedValue is the room's idrec because ValueMember is set to it.
+            If cbnamaKamar.SelectedValue Is Nothing Then
+                msgboxError(pesanGagal)
+                PerluRefresh = False
+                Return
+            End If
             IdKamar = cbnamaKamar.SelectedValue
             If Not IsNumeric(tbKwhMeter.Text) Then
                 msgboxError(pesanGagal)
@@ -100,8 +112,8 @@ Public Class tambah_meter_listrik
                 Return
             End If
             kolome = "jenis,id_jeniskendaraan,kode_nota,waktu,keterangan1,grand_total_after,waktu_input,waktu_edit,kode_user"
-            pesan = QueriInsert("transaksi_head", kolome, "8," & IdKamar & ",'" & tbKodeMeter.Text & "','" & Format(dtpNota.Value, "yyyy/MM/dd HH:mm:ss") _
-                                        & "','" & keteranganAman & "'," & tbKwhMeter.Text & ",'" & Format(JamServer, "yyyy/MM/dd HH:mm:ss") _
+            pesan = QueriInsert("transaksi_head", kolome, "8," & IdKamar & ",'" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(tbKodeMeter.Text) & "','" & Format(dtpNota.Value, "yyyy/MM/dd HH:mm:ss") _
+                                        & "','" & keteranganAman & "'," & kwhAman & ",'" & Format(JamServer, "yyyy/MM/dd HH:mm:ss") _
                                         & "','" & Format(JamServer, "yyyy/MM/dd HH:mm:ss") & "'," & idlogin, False)
         End If
         ' PerluRefresh is true only when a row was actually written, which tells the caller
