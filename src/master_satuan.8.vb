@@ -168,9 +168,9 @@ Partial Public Class master_satuan
                     ' deleted in the same batch.
                     q &= "update transaksi_head set lunas=0 where kode_nota='" & nota2 & "';"
                     If DariMana = "terimadana" Then
-                        ' Only for terimadana, status 2 rows whose keterangan contains "AUTO
-                        ' CHARGE " plus this note code are removed as well.
-                        q &= "delete from transaksi_uang where `status`=2 and keterangan like '%AUTO CHARGE " & nota2 & "%';"
+                        ' Only for terimadana, status 2 rows whose keterangan is "AUTO CHARGE "
+                        ' plus this note code are removed as well.
+                        q &= "delete from transaksi_uang where `status`=2 and keterangan='AUTO CHARGE " & nota2 & "';"
                     End If
                 Case "daftar_user"
                     Dim qCek As String = "SELECT COUNT(idrec) FROM `transaksi_head` WHERE kode_user=" & DataGridView1.CurrentRow.Cells("idrec").Value

@@ -118,7 +118,7 @@ Public Class tambah_trxdana
             statusPegawai = 3
             PanelExpedisi.Visible = False
             ' Terima dana never shows the expedisi panel, even when the module is on.
-            Me.Height = Me.Height - PanelExpedisi.Height + LabelInfoPotongan.Height + Panel1.Height
+            Me.Height = Me.Height - If(Modul_Expedisi, PanelExpedisi.Height, 0) + LabelInfoPotongan.Height + Panel1.Height
         End If
 
 
@@ -186,9 +186,9 @@ Public Class tambah_trxdana
                         KuriCariData += ",keterangan,idkasbank,ifnull(idbiaya,0) as idbiaya ,id_reftrx"
                         KuriCariData += ",(SELECT nama_satuan FROM m_satuan WHERE idrec=transaksi_uang.`idkasbank`) AS nama_satuan"
                         KuriCariData += ",(SELECT grand_total_after FROM transaksi_head WHERE idrec=transaksi_uang.`id_reftrx`) AS total_nota"
-                        ' Counts only status 1 rows with jangan_jumlah=0, so the charge rows saved
+                        ' Counts only rows of this form's status with jangan_jumlah=0, so the charge rows saved
                         ' with jangan_jumlah=1 do not count toward what was paid.
-                        KuriCariData += ",(SELECT ifnull(SUM(trau.nominal),0) FROM `transaksi_uang` trau WHERE trau.status=1 AND trau.jangan_jumlah=0 and trau.id_reftrx=transaksi_uang.id_reftrx) as total_bayar"
+                        KuriCariData += ",(SELECT ifnull(SUM(trau.nominal),0) FROM `transaksi_uang` trau WHERE trau.status=" & StatusKolom & " AND trau.jangan_jumlah=0 and trau.id_reftrx=transaksi_uang.id_reftrx) as total_bayar"
                         If Darimana = "bayardana" And Modul_Expedisi = True Then
                             KuriCariData += ",(SELECT nama_barang FROM m_barang WHERE idrec=(SELECT idbarang FROM transaksi_detail WHERE keterangan2=transaksi_uang.`uuid` limit 0,1)) AS nama_item"
                             KuriCariData += ",(SELECT kota FROM m_supp_cust WHERE idrec=(SELECT id_petugas1 FROM transaksi_detail WHERE keterangan2=transaksi_uang.`uuid` limit 0,1)) AS armada"
@@ -276,7 +276,7 @@ Public Class tambah_trxdana
                     isLoadPertamaselesai = True
 
                     'cek juga variabel tabel potongan hanya muncul pada saat kondisi terima dana
-                    If StatusEdit = True And Darimana = "terimadana" Then
+                    If Darimana = "terimadana" Then
                         CekChargeNamaKasbank()
                         HitungCharge()
                     End If
@@ -297,7 +297,7 @@ Public Class tambah_trxdana
     Sub queriInsertDanaAutoPotong()
         If Hasil_ChargeKe_PembayaranDana > 0 Then
             If StatusEdit = True Then
-                queriAutoInsert_PembayaranDana += "delete from transaksi_uang where `status`=2 and keterangan like '%AUTO CHARGE " & AmanSql(KodeNota) & "%';"
+                queriAutoInsert_PembayaranDana += "delete from transaksi_uang where `status`=2 and keterangan='AUTO CHARGE " & AmanSql(KodeNota) & "';"
             End If
             ' The charge row is always a payment, so its code comes from the bayardana sequence
             ' whatever Darimana is.
@@ -307,6 +307,9 @@ Public Class tambah_trxdana
 
         Else
             queriAutoInsert_PembayaranDana = ""
+            If StatusEdit = True And Darimana = "terimadana" Then
+                queriAutoInsert_PembayaranDana += "delete from transaksi_uang where `status`=2 and keterangan='AUTO CHARGE " & AmanSql(KodeNota) & "';"
+            End If
         End If
 
     End Sub
@@ -336,7 +339,7 @@ Public Class tambah_trxdana
 
         Dim idjenis As Integer = 0
 
-        If cbJenis.SelectedValue = Nothing Then
+        If cbJenis.SelectedValue = Nothing OrElse Not CheckBoxBiaya.Checked Then
             idjenis = 0
         Else
             idjenis = cbJenis.SelectedValue
@@ -344,7 +347,7 @@ Public Class tambah_trxdana
 
         Dim idpegawai As Integer = 0
 
-        If cbNamaPegawai.SelectedValue = Nothing Then
+        If cbNamaPegawai.SelectedValue = Nothing OrElse Not checkboxPegawai.Checked Then
             idpegawai = 0
         Else
             idpegawai = cbNamaPegawai.SelectedValue
@@ -511,7 +514,9 @@ Public Class tambah_trxdana
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
-        CekChargeNamaKasbank()
+        If Darimana = "terimadana" Then
+            CekChargeNamaKasbank()
+        End If
 
     End Sub
 
