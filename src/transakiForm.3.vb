@@ -432,12 +432,12 @@ Partial Public Class transakiForm
                 DataGridView1.Columns.Remove("sopir")
             End If
 
-            tipe = DataGridView1.Columns("armada").GetType
+            If DataGridView1.Columns.Contains("armada") Then tipe = DataGridView1.Columns("armada").GetType
             If tipe.Name = "DataGridViewComboBoxColumn" Then
                 DataGridView1.Columns.Remove("armada")
             End If
 
-            tipe = DataGridView1.Columns("sopir").GetType
+            If DataGridView1.Columns.Contains("sopir") Then tipe = DataGridView1.Columns("sopir").GetType
             If tipe.Name = "DataGridViewComboBoxColumn" Then
                 DataGridView1.Columns.Remove("sopir")
             End If
