@@ -61,6 +61,7 @@ Partial Public Class transakiForm
         ' The dialog blocks until it closes. Its results are then read from DTDaftarCariItemRetur,
         ' CariItemVarPOS and dtPilihan_Cari_ItemBarang.
         cariitemform.ShowDialog()
+        cariitemform.Dispose()
 
         ' On return screens a missing invoice-line table always exits, even when item codes were
         ' chosen. Zero lines with codes goes on to add the codes. Zero lines without codes exits.
@@ -101,6 +102,9 @@ lanjutGan:
             tbkodebarangbarcode.Text = CexplodeVariablePOSArray(0)
             PanggilDataPertama(tbkodebarangbarcode.Text, "")
             CariItemVarPOS = ""
+            If (DariMana = "salesretur" Or DariMana = "buyretur") AndAlso Not IsNothing(DTDaftarCariItemRetur) AndAlso DTDaftarCariItemRetur.Rows.Count > 0 Then
+                GoTo lanjutGan2
+            End If
         Else
             CleftCariItemVarPOS = Microsoft.VisualBasic.Right(CariItemVarPOS, 1)
             If CleftCariItemVarPOS = "," Then
@@ -169,7 +173,7 @@ lanjutGan2:
                 End If
             End If
 langsung:
-            ' Any error ends the loop without a message. Rows added before it stay in the grid,
+            ' Any error ends the loop with a message. Rows added before it stay in the grid,
             ' and flow continues at lewati.
             Try
                 For i As Integer = 0 To dtPilihan_Cari_ItemBarang.Rows.Count - 1
@@ -248,6 +252,7 @@ langsung:
                 CariItemVarPOS = ""
                 CariItemUrutanVarPOS = ""
             Catch ex As Exception
+                msgboxError(ex.Message)
             End Try
 lewati:
             CariItemUrutanVarPOS = ""
