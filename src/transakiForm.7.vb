@@ -34,7 +34,7 @@ Partial Public Class transakiForm
 
                 If CBool(DataGridView1.Rows(baris).Cells("update_harga_beli").Value) Then
                     qUPdateDetail = qUPdateDetail & "update m_barang_detail set harga_beli=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("harga").Value)
-                    qUPdateDetail = qUPdateDetail & " ,laba_selisih=" & H_laba_selisih
+                    qUPdateDetail = qUPdateDetail & " ,laba_selisih=" & NilaiAngkaSql(H_laba_selisih)
                     qUPdateDetail = qUPdateDetail & " ,laba_persen=" & H_laba_persentase
                     qUPdateDetail = qUPdateDetail & " where idrec_barang=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("idbarang").Value) & " and idrec_satuan=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("idsatuan").Value) & ";"
                 End If
@@ -46,7 +46,7 @@ Partial Public Class transakiForm
                     qUPdateDetail = qUPdateDetail & " ,harga_jual4=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("harga_jual4").Value)
                     qUPdateDetail = qUPdateDetail & " ,harga_jual5=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("harga_jual5").Value)
 
-                    qUPdateDetail = qUPdateDetail & " ,laba_selisih=" & H_laba_selisih
+                    qUPdateDetail = qUPdateDetail & " ,laba_selisih=" & NilaiAngkaSql(H_laba_selisih)
                     qUPdateDetail = qUPdateDetail & " ,laba_persen=" & H_laba_persentase
                     qUPdateDetail = qUPdateDetail & " where idrec_barang=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("idbarang").Value) & " and idrec_satuan=" & NilaiAngkaSql(DataGridView1.Rows(baris).Cells("idsatuan").Value) & ";"
                 End If
