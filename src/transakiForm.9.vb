@@ -137,7 +137,7 @@ Partial Public Class transakiForm
             querix = querix & " keterangan1='" & MySqlHelper.EscapeString(tbKeteranganNota.Text) & "',total=" & TotalTPOS & ",diskon_persen='" & diskonVar & "',diskon_persen_nominal=" & diskon_nominal & ",grand_total_after=" & NominalAfterDiskon & ""
 
 
-            If DariMana = "salesinvoice" Then
+            If DariMana = "salesinvoice" And Modul_BengkelMotor = True Then
                 querix = querix & " ,plat_nomer='" & MySqlHelper.EscapeString(tbPlatNomer.Text) & "',no_rangka='" & MySqlHelper.EscapeString(tbNoRangka.Text) & "',km_sekarang=" & CDbl(tbKMSekarang.Text) & ",no_mesin='" & MySqlHelper.EscapeString(tbNoMesin.Text) & "'"
                 querix = querix & " ,id_tipekendaraan='" & id_tipekendaraan & "',id_teknisi=" & id_teknisi & ",id_jeniskendaraan=" & id_jeniskendaraan
                 querix = querix & " ,is_ksg='" & IIf(cbKSG.Checked, 1, 0) & "',ksg_ke=" & NumericUpDown1.Value
