@@ -36,12 +36,12 @@ Partial Public Class transakiFormHotel
 
         If kriteri3_terjadi = True Then
             Select Case kriteria3_penghubung
+                Case "<"
+                    If SelisihWaktuVVV < kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
                 Case ">"
                     If SelisihWaktuVVV > kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
-                Case ">"
-                    If SelisihWaktuVVV > kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
-                Case ">="
-                    If SelisihWaktuVVV >= kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
+                Case "<="
+                    If SelisihWaktuVVV <= kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
                 Case ">="
                     If SelisihWaktuVVV >= kriteria3_syaratjam And SelisihWaktuVVV > kriteria2_syaratjam Then GoTo lanjutterjadi3 Else GoTo cekKriteria2
                 Case "="
@@ -60,12 +60,12 @@ lanjutterjadi3:
 cekKriteria2:
         If kriteri2_terjadi = True Then
             Select Case kriteria2_penghubung
+                Case "<"
+                    If SelisihWaktuVVV < kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
                 Case ">"
                     If SelisihWaktuVVV > kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
-                Case ">"
-                    If SelisihWaktuVVV > kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
-                Case ">="
-                    If SelisihWaktuVVV >= kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
+                Case "<="
+                    If SelisihWaktuVVV <= kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
                 Case ">="
                     If SelisihWaktuVVV >= kriteria2_syaratjam And SelisihWaktuVVV > kriteria1_syaratjam Then GoTo lanjutterjadi2 Else GoTo cekKriteria1
                 Case "="
@@ -202,7 +202,7 @@ cekKembali1:
         FormPanggil.ShowDialog()
 
         If DariMana = "salesretur" Or DariMana = "buyretur" Then
-            If IsNothing(DTDaftarCariItemRetur) And IsNothing(CariItemVarPOS) Then Exit Sub
+            If IsNothing(DTDaftarCariItemRetur) And String.IsNullOrEmpty(CariItemVarPOS) Then Exit Sub
 
             If (IsNothing(DTDaftarCariItemRetur) And CariItemVarPOS <> "") Then
                 GoTo lanjut
@@ -270,8 +270,8 @@ lanjutQuery:
                             rowNewPOS("harga_beli") = 0
                             rowNewPOS("komisi") = 0
                             rowNewPOS("hasil_komisi") = 0
-                            rowNewPOS("stok_awal") = 0
-                            rowNewPOS("stok_akhir") = 0
+                            rowNewPOS("stok_awal") = dt(i)("stok_awal")
+                            rowNewPOS("stok_akhir") = dt(i)("stok_akhir")
                         Else
                             rowNewPOS("qty") = 1
                             rowNewPOS("harga") = dt(i)("harga_jual")
@@ -298,7 +298,7 @@ lanjutQuery:
                         dtPOSTransaksi.Rows.Add(rowNewPOS)
                     Next
                 Catch ex As Exception
-
+                    msgboxError(ex.Message)
                 End Try
                 For i As Integer = 0 To DataGridView1.Rows.Count - 1
                     DataGridView1.Rows(i).Cells("gudang").Value = DataGridView1.Rows(i).Cells("nama_gudang").Value
