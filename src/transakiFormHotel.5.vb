@@ -45,6 +45,7 @@ Partial Public Class transakiFormHotel
             fe.queriPendukungPetugas_SplitBill = QueriPendukung_petugas()
             fe.dtPetugas_splitBill = dtPetugas.Copy
             fe.ShowDialog()
+            fe.Dispose()
 
             ' Read after the dialog closes. A non-empty value is a comma-separated list of urutan
             ' values, and each listed row is removed from this nota.
