@@ -183,13 +183,13 @@ Partial Public Class transakiFormHotel
         ' filter used in LoadKamar.
         If NamaKamar <> "" And idKamar = -1 Then
             danga = "(select idrec from m_satuan where nama_satuan='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(NamaKamar) & "' and status=16)"
-            Sqlbrg += " WHERE selesai_checkout=0 and idbarang=" & danga & " and tanggal_in <= '" & Format(tanggal2, "yyyy/MM/dd") & "'"
+            Sqlbrg += " WHERE selesai_checkout=0 and idbarang=" & danga & " and tanggal_in < '" & Format(tanggal2, "yyyy/MM/dd") & "'"
         Else
-            Sqlbrg += " WHERE selesai_checkout=0 and idbarang=" & idKamar & " and tanggal_in <= '" & Format(tanggal2, "yyyy/MM/dd") & "'"
+            Sqlbrg += " WHERE selesai_checkout=0 and idbarang=" & idKamar & " and tanggal_in < '" & Format(tanggal2, "yyyy/MM/dd") & "'"
         End If
 
 
-        ' Two date ranges overlap when the existing check-in is on or before tanggal2 and the
+        ' Two date ranges overlap when the existing check-in is before tanggal2 and the
         ' existing check-out is after tanggal1. For example, a stay from the 10th to the 12th does
         ' not block a request from the 12th to the 14th, because 12 >= 13 is false.
         Sqlbrg += " AND tanggal_out >= ADDDATE('" & Format(tanggal1, "yyyy/MM/dd") & "',1)"

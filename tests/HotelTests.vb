@@ -157,6 +157,8 @@ Public Class HotelTests
         Dim k = Kamar("HTL-501")
         Dim masuk = Date.Today.AddDays(500)
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis) values ('HTL-BT',now(),7)")
+        ' A stay that arrives on the asked out date comes first, and does not clash; the next one does.
+        Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,tanggal_in,tanggal_out,selesai_checkout) values (" & nota & ",1," & k & ",2,'" & masuk.AddDays(3).ToString("yyyy-MM-dd") & "','" & masuk.AddDays(5).ToString("yyyy-MM-dd") & "',0)")
         Sql("insert into transaksi_detail (idnota,urutan,idbarang,qty,tanggal_in,tanggal_out,selesai_checkout) values (" & nota & ",0," & k & ",2,'" & masuk.ToString("yyyy-MM-dd") & "','" & masuk.AddDays(2).ToString("yyyy-MM-dd") & "',0)")
         Dim utama = BukaUtama(modul:="HOTEL")
         Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
