@@ -1,4 +1,4 @@
-''' <summary>Transaction lists of master_satuan (jobs 27-32, 34-36, 46, 48, 51, 60-63, 71, 74, 75): each opened from the admin's menu,
+''' <summary>Transaction lists of master_satuan: each opened from the admin's menu,
 ''' its rows read, its buttons and right-click items used as the user does.</summary>
 Public Class DaftarTransaksiTests
     Inherits TesJendela
@@ -38,7 +38,7 @@ Public Class DaftarTransaksiTests
         Return id
     End Function
 
-    ' list side of jobs 27-32, 46, 51, 60, 61, 71, 74, 75: the saved row is listed and Lihat opens its document
+    ' List side: the saved row is listed and Lihat opens its document
     <Theory>
     <InlineData("SalesOrderToolStripMenuItem", False, "transakiForm", "transaksi_head (kode_nota,waktu,jenis,grand_total_after,kode_user,waktu_input) values ('SODT',now(),10,1000,1,now())")>
     <InlineData("SalesInvoiceToolStripMenuItem", False, "transakiForm", "transaksi_head (kode_nota,waktu,jenis,grand_total_after,kode_user,waktu_input) values ('JLDT',now(),1,1000,1,now())")>
@@ -63,7 +63,7 @@ Public Class DaftarTransaksiTests
         Assert.Equal(id, CInt(dimuat))
     End Sub
 
-    ' job 34 (and 35 Lihat Mutasi Stok)
+    ' Lihat Mutasi Stok
     <Fact>
     Public Sub HapusNotaJualMengembalikanStokDanBatchNotaItuSaja()
         Dim brg = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,komisi) values ('DTHAPUS','BARANG DTHAPUS',1,1,0)")
@@ -95,7 +95,7 @@ Public Class DaftarTransaksiTests
         Assert.Equal({"", "JLDT-HAPUS-B"}, kartu.OrderBy(Function(k) k))
     End Sub
 
-    ' jobs 62 and 35 (Lihat Detil Pembayaran): POS change and charge rows are not payments
+    ' Lihat Detil Pembayaran: POS change and charge rows are not payments
     <Fact>
     Public Sub BayarSebagianBelumLunasBayarSisanyaLunas()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,total,grand_total_after,kode_user,waktu_input) values ('JLDT-BAYAR',now(),1," & pelanggan & ",100000,100000,1,now())")
@@ -127,7 +127,7 @@ Public Class DaftarTransaksiTests
         Assert.Equal(5, jumlah)
     End Sub
 
-    ' jobs 60, 63 and 35 (Lihat Nota)
+    ' Lihat Nota
     <Fact>
     Public Sub TerimaDanaSimpanCheckDanLihatNotaYangDibayar()
         Dim nota = Sql("insert into transaksi_head (kode_nota,waktu,jenis,id_suppcust,grand_total_after,kode_user,waktu_input) values ('JLDT-CEK',now(),1," & pelanggan & ",1000,1,now())")
@@ -148,7 +148,6 @@ Public Class DaftarTransaksiTests
         Assert.Equal(nota, dibuka)
     End Sub
 
-    ' job 48
     <Fact>
     Public Sub CheckoutKamarLewatTanggalKeluar()
         Dim kamar = Sql("insert into m_satuan (nama_satuan,status,aktif) values ('DT-KAMAR',16,1)")
@@ -162,7 +161,6 @@ Public Class DaftarTransaksiTests
         Assert.Null(Baris(daftar, detil))
     End Sub
 
-    ' job 36
     <Fact>
     Public Sub AbsensiDicentangTersimpanPerHari()
         Dim petugas = Sql("insert into m_supp_cust (kode,nama,status,aktif) values ('DTABS','DT PETUGAS',3,1)")

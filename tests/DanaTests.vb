@@ -1,4 +1,4 @@
-''' <summary>Money, journal and expedition windows (jobs 54, 59, 60, 61, 62, 66, 71) as their lists and menu open them.</summary>
+''' <summary>Money, journal and expedition windows as their lists and menu open them.</summary>
 Public Class DanaTests
     Inherits TesJendela
 

@@ -1,4 +1,4 @@
-''' <summary>Hotel module (jobs 46-53): bills, check-in/out, split, print, meter, available rooms, fines, mark-up, clash.</summary>
+''' <summary>Hotel module: bills, check-in/out, split, print, meter, available rooms, fines, mark-up, clash.</summary>
 Public Class HotelTests
     Inherits TesJendela
 

@@ -1,4 +1,4 @@
-''' <summary>Report lists of master_satuan (jobs 64, 65, 67, 78, 79): opened from the MDIParent1 menu as the admin, their figures checked
+''' <summary>Report lists of master_satuan: opened from the MDIParent1 menu as the admin, their figures checked
 ''' against notes saved through transakiForm (the list's Tambah) and payments saved through the list's Bayar (tambah_trxdana).</summary>
 Public Class LaporanTests
     Inherits TesJendela
@@ -138,7 +138,7 @@ Public Class LaporanTests
         Assert.Equal("0", hutang.tslCountData.Text)
     End Sub
 
-    ' jobs 83, 84, 85: sales and purchase history lines and the cashier's day (notes, turnover, cost, profit), on a day of their own
+    ' sales and purchase history lines and the cashier's day (notes, turnover, cost, profit), on a day of their own
     <Fact>
     Public Sub HistoriJualBeliDanOmzetKasirDariNota()
         Barang("LAPH1")
@@ -183,7 +183,7 @@ Public Class LaporanTests
         Assert.Equal(0, histori.DataGridView1.Rows.Count)
     End Sub
 
-    ' jobs 80, 81, 86: stock under its minimum, over its maximum, sold this year, never sold or bought
+    ' stock under its minimum, over its maximum, sold this year, never sold or bought
     <Fact>
     Public Sub StokMinOverFastMovingDanTidakTerjual()
         Sql("update m_barang set min_stok=5 where idrec=" & Barang("LAPM1"))
@@ -205,7 +205,7 @@ Public Class LaporanTests
         Assert.Empty(Baris(daftar(utama.DaftarBarangTidakTerbeliToolStripMenuItem, "LAPM1"), "kode"))
     End Sub
 
-    ' jobs 82, 87, 89, 56, 57: what is left of an expiry batch, birthdays, the next service of a plate's last visit, STNK/KIR due within three months
+    ' what is left of an expiry batch, birthdays, the next service of a plate's last visit, STNK/KIR due within three months
     <Fact>
     Public Sub ExpiredUlangTahunServisDanJatuhTempoArmada()
         Dim id = Barang("LAPE1")
@@ -241,7 +241,7 @@ Public Class LaporanTests
         Next
     End Sub
 
-    ' jobs 69, 52: the ledger's column per kas bank with its running balance; the rooms occupied on the chosen day with what is still owed
+    ' the ledger's column per kas bank with its running balance; the rooms occupied on the chosen day with what is still owed
     <Fact>
     Public Sub BukuBesarKasDanTamuInap()
         Dim bb = Sql("insert into m_satuan (nama_satuan,status,aktif,komisi) values ('LAP BB',4,1,0)")

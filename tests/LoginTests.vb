@@ -37,7 +37,7 @@ Public Class LoginTests
         login.Dispose()
     End Sub
 
-    ' jobs 3, 4: the login's database settings: a wrong port refused, the right one connects, the version check, the settings saved encoded to ip.dll
+    ' the login's database settings: a wrong port refused, the right one connects, the version check, the settings saved encoded to ip.dll
     <Fact>
     Public Sub SettingDatabaseDiujiVersiDicekDanDisimpan()
         Dim login = BukaLogin()
@@ -80,7 +80,7 @@ Public Class LoginTests
         login.Dispose()
     End Sub
 
-    ' job 8: File > Exit closes the main window and brings the login back
+    ' File > Exit closes the main window and brings the login back
     <Fact>
     Public Sub KeluarMenutupMenuUtamaDanMembukaLogin()
         Dim utama = BukaUtama()

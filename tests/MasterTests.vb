@@ -48,7 +48,7 @@ Public Class MasterTests
         Return Tangkap(Sub() daftar.tsbHapus.PerformClick(), DialogResult.Yes)
     End Function
 
-    ' jobs 13-17, 19, 20, 22, 23, 25, 94: lists of m_satuan rows with the tambah_satuan dialog
+    ' lists of m_satuan rows with the tambah_satuan dialog
     <Theory>
     <InlineData("SatuanToolStripMenuItem", 1)>
     <InlineData("JabatanToolStripMenuItem", 2)>
@@ -150,7 +150,7 @@ Public Class MasterTests
         Assert.Equal(lain, Skalar("select count(*) from m_satuan where status=15 and default_pakai=1 and keterangan<>'laporan_t'"))
     End Sub
 
-    ' jobs 9, 10, 11, 26: m_supp_cust lists with the tambah_customer dialog (the fleet with the expedition module, its fleet type kept on edit)
+    ' m_supp_cust lists with the tambah_customer dialog (the fleet with the expedition module, its fleet type kept on edit)
     <Theory>
     <InlineData("CustomerToolStripMenuItem", 1)>
     <InlineData("SupplierToolStripMenuItem", 2)>
@@ -211,7 +211,6 @@ Public Class MasterTests
         Assert.Equal("1", Skalar("select count(*) from m_supp_cust where idrec=" & id))
     End Sub
 
-    ' job 12
     <Fact>
     Public Sub BarangTambahEditDanHapusDitolakBilaDipakai()
         Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
@@ -245,7 +244,7 @@ Public Class MasterTests
         Assert.DoesNotContain("BRG_T", Kolom(daftar, "kodebarang"))
     End Sub
 
-    ' job 12: a unit row whose quantity is left empty is saved as 0 (the check reads the quantity only when it is a number)
+    ' a unit row whose quantity is left empty is saved as 0 (the check reads the quantity only when it is a number)
     <Fact>
     Public Sub BarangSatuanTanpaQtyDisimpanNol()
         Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
@@ -254,7 +253,7 @@ Public Class MasterTests
         Assert.Equal("0.000", Skalar("select d.qty_satuan from m_barang_detail d join m_barang b on b.idrec=d.idrec_barang where b.kodebarang='BRG_NOL'"))
     End Sub
 
-    ' job 12, list branches: stock per unit (Tampilkan Rinci Satuan) and the barang/jasa filter
+    ' List branches: stock per unit (Tampilkan Rinci Satuan) and the barang/jasa filter
     <Fact>
     Public Sub BarangRinciSatuanDanSaringJasa()
         Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('RINCI_T','RINCI T',1,1,now())")
@@ -267,7 +266,7 @@ Public Class MasterTests
         Tangkap(Sub() daftar.loadnya1(1))
         Assert.Equal({"PCS"}, Kolom(daftar, "satuan"))
         Assert.Equal(24.0, CDbl(daftar.DataGridView1.Rows(0).Cells("stok").Value))
-        ' job 35 on the item list: Lihat Stok Satuan (stock per warehouse) and Lihat IMEI/SN (the item's serial numbers)
+        ' On the item list: Lihat Stok Satuan (stock per warehouse) and Lihat IMEI/SN (the item's serial numbers)
         Dalam(Of tambah_barang)(Sub() daftar.LihatStokSatuanToolStripMenuItem.PerformClick(),
                                 Sub(f) Assert.Equal("NORMAL|24", String.Join("|", f.DataGridView1.Rows(0).Cells("nama_gudang").Value, CDbl(f.DataGridView1.Rows(0).Cells("stok").Value))))
         DataExecuteDML("insert into m_expired_serialnumber (idbarang,qty,sn_imei1,sn_aktif,waktu_input) values (" & id & ",1,'SN_RINCI_T',1,now())")
@@ -288,7 +287,6 @@ Public Class MasterTests
         Assert.Equal(0, daftar.DataGridView1.RowCount)
     End Sub
 
-    ' job 21
     <Fact>
     Public Sub KsgTambahDenganFasilitasDanHapus()
         Dim model = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('MODEL_T',5,1,now())")
@@ -309,7 +307,6 @@ Public Class MasterTests
         Assert.Equal("0", Skalar("select count(*) from m_satuan where idrec=" & id & " or id_induk=" & id))
     End Sub
 
-    ' job 24
     <Fact>
     Public Sub KamarHotelDenganHargaSumberDanHapus()
         Dim sumber = Sql("insert into m_satuan (nama_satuan,status,aktif,waktu_input) values ('SUMBER_KT',17,1,now())")
@@ -330,7 +327,6 @@ Public Class MasterTests
         Assert.DoesNotContain("KAMAR_T", Kolom(daftar, "nama_satuan"))
     End Sub
 
-    ' job 76
     <Fact>
     Public Sub ExpiredTambahEditHapus()
         Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('EXP_T','EXP T',1,1,now())")
@@ -360,7 +356,7 @@ Public Class MasterTests
         Assert.Equal("0", Skalar("select count(*) from m_expired_serialnumber where idrec=" & exp))
     End Sub
 
-    ' job 77: continuous entry, a second equal SN refused, the list shows the saved SN
+    ' continuous entry, a second equal SN refused, the list shows the saved SN
     <Fact>
     Public Sub SerialNumberBeruntunDanGandaDitolak()
         Dim id = Sql("insert into m_barang (kodebarang,nama_barang,statusbarangjasa,aktif,waktu_input) values ('SN_BRG_T','SN T',1,1,now())")
@@ -382,7 +378,6 @@ Public Class MasterTests
         LihatTanpaSimpan(Of tambah_expired)(daftar)
     End Sub
 
-    ' job 91
     <Fact>
     Public Sub UserTambahEditDanHapusDitolakBilaAdaTransaksi()
         Dim daftar = BukaDaftar(utama, "DaftarUserToolStripMenuItem")

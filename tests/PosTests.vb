@@ -221,7 +221,7 @@ Public Class PosTests
         Assert.Equal("POSCB", p.cbKodeCust.Text)
     End Sub
 
-    ' job 40: Delete removes the chosen line after the question, F12 clears the note
+    ' Delete removes the chosen line after the question, F12 clears the note
     <Fact>
     Public Sub HapusBarisLaluBersihkanNota()
         Barang("POSH1", 10000)
@@ -239,7 +239,7 @@ Public Class PosTests
         Assert.Equal(0, p.DataGridView1.Rows.Count)
     End Sub
 
-    ' job 43: F9 reprints a sale only with the cashier's password
+    ' F9 reprints a sale only with the cashier's password
     <Fact>
     Public Sub CetakUlangHanyaDenganPassword()
         Dim a = Barang("POSU1", 10000)

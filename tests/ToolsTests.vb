@@ -151,7 +151,7 @@ Public Class ToolsTests
         daftar.MdiParent.Dispose()
     End Sub
 
-    ' jobs 95, 99, 102: About shows the company and the database version; Update Apps finds the database current; Status Bar and Close All
+    ' About shows the company and the database version; Update Apps finds the database current; Status Bar and Close All
     <Fact>
     Public Sub TentangUpdateDanJendela()
         Dim utama = BukaUtama()
@@ -171,7 +171,7 @@ Public Class ToolsTests
         utama.Dispose()
     End Sub
 
-    ' job 101: the customer lookup of a sales invoice makes a new customer through Buat Baru, finds it, and the invoice takes it when chosen
+    ' the customer lookup of a sales invoice makes a new customer through Buat Baru, finds it, and the invoice takes it when chosen
     <Fact>
     Public Sub CariCustomerBuatBaruDitemukanDanDipilih()
         Dim utama = BukaUtama()

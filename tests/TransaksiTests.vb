@@ -1,4 +1,4 @@
-''' <summary>Sales, purchase and stock documents (jobs 27-33, 55, 74, 75): transakiForm as its list opens it
+''' <summary>Sales, purchase and stock documents: transakiForm as its list opens it
 ''' (master_satuan with DariMana set, Tambah; Edit = PanggilTransaksi of the row), the admin logged in.</summary>
 Public Class TransaksiTests
     Inherits TesJendela
