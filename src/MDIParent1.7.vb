@@ -7,7 +7,7 @@ Partial Public Class MDIParent1
     ''' user yang sedang login.
     ''' </summary>
     Private Shared ReadOnly VariabelProtolan As New Dictionary(Of String, Action(Of Boolean)) From {
-        {"cbDisableEditCheckout", Sub(v) Hotel_Var_EditCheckout = v},
+        {"cbDisableEditCheckout", Sub(v) Hotel_Var_DisableEditCheckout = v},
         {"cb_disable_jual_stok_tidak_mencukupi", Sub(v) Umum_Var_disable_jual_stok_tidak_mencukupi = v},
         {"cb_disable_edit_harga", Sub(v) Umum_Var_disable_edit_harga = v},
         {"cb_disable_edit_level_harga", Sub(v) Umum_Var_disable_edit_level_harga = v},

@@ -545,18 +545,18 @@ Partial Public Class ManagementAkses
                         ' holds only when ComboBox1.Text spells the user exactly as userlogin1
                         ' does.
                         If userlogin1 = ComboBox1.Text Then
-                            Hotel_Var_EditCheckout = True
+                            Hotel_Var_DisableEditCheckout = True
                         End If
                     Else
                         cbDisableEditCheckout.Checked = False
                         If userlogin1 = ComboBox1.Text Then
-                            Hotel_Var_EditCheckout = False
+                            Hotel_Var_DisableEditCheckout = False
                         End If
                     End If
                 Else
                     cbDisableEditCheckout.Checked = False
                     If userlogin1 = ComboBox1.Text Then
-                        Hotel_Var_EditCheckout = False
+                        Hotel_Var_DisableEditCheckout = False
                     End If
                 End If
 

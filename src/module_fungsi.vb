@@ -5,7 +5,7 @@ Module module_fungsi
     Public KodeCabangCombo As Integer
     Public KodeCustExpedisi As String
     Public statusReturAwalGlobal As Integer
-    Public Hotel_Var_EditCheckout As Boolean
+    Public Hotel_Var_DisableEditCheckout As Boolean
     'diskon rupiah per satuan dan diskon qty (rupiah) dari HitungTotalTextbox1 terakhir
     Public diskon_variabel As Double
     Public diskon_variabel_qty As Double

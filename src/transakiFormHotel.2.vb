@@ -235,7 +235,7 @@ Partial Public Class transakiFormHotel
         isSelesaiLoadPertama = True
 
         ' ReadOnly takes each setting flag as it is.
-        DataGridView1.Columns("tanggal_checkout").ReadOnly = Hotel_Var_EditCheckout
+        DataGridView1.Columns("tanggal_checkout").ReadOnly = Hotel_Var_DisableEditCheckout
         DataGridView1.Columns("harga").ReadOnly = Umum_Var_disable_edit_harga
     End Sub
     Private Sub DataGridView1_DataBindingComplete(sender As Object, e As System.Windows.Forms.DataGridViewBindingCompleteEventArgs) Handles DataGridView1.DataBindingComplete
