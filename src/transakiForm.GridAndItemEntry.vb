@@ -171,7 +171,7 @@ Partial Public Class transakiForm
 
     ''' <summary>
     ''' Enter in an entry box adds the loaded item as a line, built as the search-dialog lines are
-    ''' (transakiForm.5.vb); on a correction tbqty is the change or, by final stock, the new stock.
+    ''' (transakiForm.ItemSearch.vb); on a correction tbqty is the change or, by final stock, the new stock.
     ''' </summary>
     Private Sub tbqty_KeyDown(sender As Object, e As KeyEventArgs) Handles tbqty.KeyDown, tbharga.KeyDown, tbdiskon.KeyDown, tbDiscQty.KeyDown, tbDiskonGlobal.KeyDown
         If e.KeyData <> Keys.Enter Or idbarang_variabel = 0 Then Exit Sub

@@ -1,4 +1,0 @@
-Partial Class pos
-    Inherits System.Windows.Forms.Form
-
-End Class
