@@ -135,8 +135,8 @@ Partial Public Class opsion
         If SuksesKoneksi = False Then Exit Sub
         Dim i As Integer
         i = 0
-        ' The counter restarts on each page. Only the first combo on TabPage3 keeps the form's own
-        ' BindingContext.
+        ' Only the first combo on TabPage3 keeps the form's own BindingContext; every other combo on
+        ' the four pages gets its own.
         For Each dtx As Control In TabPage3.Controls
             If TypeOf dtx Is ComboBox Then
                 i = i + 1
@@ -156,13 +156,9 @@ Partial Public Class opsion
                 CType(dtx, ComboBox).AutoCompleteSource = AutoCompleteSource.ListItems
             End If
         Next
-        i = 0
         For Each dtx As Control In TabPage4.Controls
             If TypeOf dtx Is ComboBox Then
-                i = i + 1
-                If i > 0 Then
-                    CType(dtx, ComboBox).BindingContext = New BindingContext()
-                End If
+                CType(dtx, ComboBox).BindingContext = New BindingContext()
                 CType(dtx, ComboBox).DataSource = ds
                 CType(dtx, ComboBox).DisplayMember = "nama_satuan"
                 CType(dtx, ComboBox).ValueMember = "idrec"
@@ -170,13 +166,9 @@ Partial Public Class opsion
                 CType(dtx, ComboBox).AutoCompleteSource = AutoCompleteSource.ListItems
             End If
         Next
-        i = 0
         For Each dtx As Control In TabPage5.Controls
             If TypeOf dtx Is ComboBox Then
-                i = i + 1
-                If i > 0 Then
-                    CType(dtx, ComboBox).BindingContext = New BindingContext()
-                End If
+                CType(dtx, ComboBox).BindingContext = New BindingContext()
                 CType(dtx, ComboBox).DataSource = ds
                 CType(dtx, ComboBox).DisplayMember = "nama_satuan"
                 CType(dtx, ComboBox).ValueMember = "idrec"
@@ -185,13 +177,9 @@ Partial Public Class opsion
             End If
         Next
 
-        i = 0
         For Each dtx As Control In TabPage6.Controls
             If TypeOf dtx Is ComboBox Then
-                i = i + 1
-                If i > 0 Then
-                    CType(dtx, ComboBox).BindingContext = New BindingContext()
-                End If
+                CType(dtx, ComboBox).BindingContext = New BindingContext()
                 CType(dtx, ComboBox).DataSource = ds
                 CType(dtx, ComboBox).DisplayMember = "nama_satuan"
                 CType(dtx, ComboBox).ValueMember = "idrec"
