@@ -64,11 +64,8 @@ Public Class tambah_jurnal
         Dim nr As DataRow = dtTabelJurnal.NewRow
         ' urutan is one more than the highest urutan in the table, so it stays unique after rows
         ' are deleted. It is the key clearData uses to delete a row.
-        Dim urutanBaru As Integer = 0
-        For Each r As DataRow In dtTabelJurnal.Rows
-            If CInt(antiNullNumber(r("urutan"))) >= urutanBaru Then urutanBaru = CInt(antiNullNumber(r("urutan"))) + 1
-        Next
-        nr("urutan") = urutanBaru
+        Dim urutanTerakhir As Object = dtTabelJurnal.Compute("MAX(urutan)", "")
+        nr("urutan") = If(IsDBNull(urutanTerakhir), 0, CInt(urutanTerakhir) + 1)
         ' Text goes into typed columns. Text that is not numeric is rejected with a message,
         ' and the row is not added.
         If Not IsNumeric(tbidrecjurnal.Text) OrElse Not IsNumeric(tbDebit.Text) OrElse Not IsNumeric(tbKredit.Text) Then
