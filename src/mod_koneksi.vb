@@ -121,7 +121,7 @@ Module mod_koneksi
         If IsDBNull(kata) = True Then
             Return False
         ElseIf IsDBNull(kata) = False Then
-            Return True
+            Return kata
         End If
 
     End Function
@@ -228,7 +228,7 @@ Module mod_koneksi
 
 
         Using cmd As New MySqlCommand(queri, db_con)
-            Hasil = cmd.ExecuteScalar
+            Hasil = antiNullString(cmd.ExecuteScalar)
         End Using
         db_con.Close()
 
@@ -371,6 +371,7 @@ Module mod_koneksi
                 Dim ItemBaris As DataRow
                 Dim stringLogin As String
                 Dim stringLoginEncrypt() As String
+                Dim adaBarisBaru As Boolean
 
                 Do
                     str2 = str1.ReadLine
@@ -379,9 +380,14 @@ Module mod_koneksi
                         Exit Do
                     End If
                     str3 = str2.Split(";")
+                    ' A plain line (with ";") is a new entry and is encrypted; an encrypted line is kept as it is.
                     If str2.Contains(";") Then
                         fileIp = Encrypt(str2)
-
+                        adaBarisBaru = True
+                    Else
+                        fileIp = str2
+                    End If
+                    If fileIp <> "" Then
                         ReDim Preserve DaftarIp(intCount)
                         DaftarIp(intCount) = fileIp
                         intCount += 1
@@ -390,7 +396,7 @@ Module mod_koneksi
                 If Not IsNothing(str1) Then
                     str1.Close()
                 End If
-                If intCount > 0 Then
+                If adaBarisBaru Then
 
                     If DaftarIp.Count > 0 Then
                         For x As Integer = 0 To DaftarIp.Count - 1

@@ -99,7 +99,7 @@ Module module_update
             If d2.Length > 0 Then
 
                 cStringQuery = "    ALTER TABLE `transaksi_head`   "
-                cStringQuery += "  DROP INDEX `cons_idsuppcust`;"
+                cStringQuery += "  DROP FOREIGN KEY `cons_idsuppcust`;"
                 DataExecuteDML(cStringQuery, False)
             Else
 
@@ -561,15 +561,14 @@ Module module_update
             If Not SuksesKoneksi Then Exit Sub
 
 
-            ' VERSI_SEKARANG is inserted with 1 only when no setting named REVISION exists. The
-            ' check does not look at VERSI_SEKARANG itself.
-            Dim d26() As DataRow = c.Select("nama='REVISION'")
+            ' VERSI_SEKARANG is set to 1: a row holding 0 is updated, and a missing row is inserted.
+            Dim d26() As DataRow = c.Select("nama='VERSI_SEKARANG'")
             If d26.Length > 0 Then
-
+                cStringQuery = "update `setting` set isi='1' where nama='VERSI_SEKARANG';"
             Else
                 cStringQuery = "insert into `setting` (`nama`, `isi`, `isi2`) values('VERSI_SEKARANG','1','UTAMA');"
-                DataExecuteDML(cStringQuery, False)
             End If
+            DataExecuteDML(cStringQuery, False)
             If Not TidakPakaiDialogBox Then msgboxInfo("Update ke Poin 1 dan Sudah Versi Terbaru")
             ' The version 0 path ends here. The numbered steps start from 1 on the next call, not
             ' in this one.
@@ -640,10 +639,11 @@ Module module_update
                 If nVersiAwal <= 3 Then
                     '30 uang
                     Dim datarekap As New DataTable
-                    ' waktu is the checkout time of the detail row named by kode_jurnal.
-                    ' kode_user, idnota and waktu_input come from that detail row's note.
+                    ' waktu is the checkout time of the detail row named by kode_jurnal, else the
+                    ' journal row's own time. kode_user, idnota and waktu_input come from that
+                    ' detail row's note.
                     cStringQuery = "SELECT kode_jurnal , idtrx_ref,tot_kredit,tipe,`uuid`,keterangan"
-                    cStringQuery += ",(select tanggal_checkout from transaksi_detail where idrec=transaksi_jurnal.kode_jurnal)as waktu"
+                    cStringQuery += ",IFNULL((select tanggal_checkout from transaksi_detail where idrec=transaksi_jurnal.kode_jurnal),transaksi_jurnal.waktu)as waktu"
                     cStringQuery += ",(select kode_user from transaksi_head where idrec=(select idnota from transaksi_detail where idrec=transaksi_jurnal.kode_jurnal)) as kode_user"
                     cStringQuery += ",(select idnota from transaksi_detail where idrec=transaksi_jurnal.kode_jurnal) as idnota"
                     cStringQuery += ",(select waktu_input from transaksi_head where idrec=(select idnota from transaksi_detail where idrec=transaksi_jurnal.kode_jurnal)) as waktu_input"
@@ -658,8 +658,7 @@ Module module_update
                         cStringQuery = ""
                         For a As Integer = 0 To datarekap.Rows.Count - 1
                             Dim tgl As Date
-                            ' CDate throws on a null waktu. That stops the loop with some rows
-                            ' already inserted and the journal rows not yet deleted.
+                            ' CDate throws only when the journal row has no time of its own either.
                             tgl = CDate(datarekap(a)("waktu"))
 
 

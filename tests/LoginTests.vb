@@ -80,6 +80,49 @@ Public Class LoginTests
         login.Dispose()
     End Sub
 
+    ' a plain branch line added to an ip.dll already encrypted: the login reads both branches, and the file keeps both, encrypted
+    <Fact>
+    Public Sub IpDllBarisBaruDitambahkanKeBarisTerenkripsi()
+        Dim berkas = IO.Path.Combine(Folder, "ip.dll")
+        Dim lama = IO.File.ReadAllText(berkas)
+        Dim baris = "127.0.0.1;zenvovel;zenvovel;zenvovel_test;" & Port
+        Try
+            IO.File.WriteAllText(berkas, Encrypt(baris & ";1;") & vbNewLine & baris & ";2;")
+            Dim login = BukaLogin()
+            Assert.Equal(2, DtDaftarCabangLogin.Rows.Count)
+            Assert.Equal({baris & ";1;", baris & ";2;"}, IO.File.ReadAllLines(berkas).Select(Function(b) Decrypt(b)))
+            login.Dispose()
+        Finally
+            IO.File.WriteAllText(berkas, lama)
+            BacaIPdll()
+        End Try
+    End Sub
+
+    ' a database at version 0 (its VERSI_SEKARANG row holds 0, the old customer foreign key still there) is brought to 1 by the login's version check
+    <Fact>
+    Public Sub VersiNolDinaikkanKeSatu()
+        Sql("update setting set isi='0' where nama='VERSI_SEKARANG'")
+        Sql("set foreign_key_checks=0;alter table transaksi_head add constraint cons_idsuppcust foreign key (id_suppcust) references m_supp_cust(idrec)")
+        Try
+            Dim login = BukaLogin()
+            Do While login.BackgroundWorker1.IsBusy
+                Application.DoEvents()
+            Loop
+            Assert.Equal("1", Skalar("select group_concat(isi) from setting where nama='VERSI_SEKARANG'"))
+            Assert.Equal("0", Skalar("select count(*) from information_schema.REFERENTIAL_CONSTRAINTS where CONSTRAINT_SCHEMA=database() and constraint_name='cons_idsuppcust'"))
+            login.Dispose()
+        Finally
+            Sql("delete from setting where nama='VERSI_SEKARANG';insert into setting (nama,isi,isi2) values ('VERSI_SEKARANG','34','UTAMA')")
+        End Try
+    End Sub
+
+    ' the connection module's readers: an aggregate over no rows reads as empty text, a 0 flag as False
+    <Fact>
+    Public Sub SkalarNullKosongDanFlagNolFalse()
+        Assert.Equal("", HasilDataScalar("select max(kode_nota) from transaksi_head where idrec<0"))
+        Assert.False(antiNullBoolean(0))
+    End Sub
+
     ' File > Exit closes the main window and brings the login back
     <Fact>
     Public Sub KeluarMenutupMenuUtamaDanMembukaLogin()
