@@ -17,7 +17,7 @@ Public Class ReportViewerForm
     ''' <summary>
     ''' idrec of the transaction_head row printed by the note, invoice and hotel branches. Those
     ''' branches read Rows(0) of the head result, so an id with no row raises an error that the
-    ''' empty Catch swallows.
+    ''' Catch shows.
     ''' </summary>
     Public Property IdNotaIdRec As Integer
     Public Property QueryPrint As String
@@ -342,9 +342,9 @@ Public Class ReportViewerForm
                             End If
 
 
-                            ' Adds the table to a fresh typed DataSet. The report itself receives
-                            ' the table directly on the next line.
-                            ds1.Tables.Add(dtReportLuar)
+                            ' Adds a copy of the table to a fresh typed DataSet, so a rerun can add
+                            ' it again. The report itself receives the table directly on the next line.
+                            ds1.Tables.Add(dtReportLuar.Copy)
 
                             objRepDOCBesar.Database.Tables(namamaster).SetDataSource(dtReportLuar)
                         Else
@@ -659,12 +659,12 @@ Public Class ReportViewerForm
 
                 End Select
 
-                ' Reached only when every step above succeeds. Because the Catch is empty, a
-                ' failure leaves ReportSource unchanged and shows no message.
+                ' Reached only when every step above succeeds. A failure leaves ReportSource
+                ' unchanged, and the Catch shows its message.
                 CrystalReportViewer1.ReportSource = objRepDOCBesar
 
             Catch sqlEx As Exception
-
+                msgboxError(sqlEx.Message)
             End Try
 
         End If

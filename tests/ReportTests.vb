@@ -250,6 +250,9 @@ Public Class ReportTests
         Assert.EndsWith("cr_master_satuan.rpt", doc.FilePath)
         Assert.Equal("Satuan", doc.ParameterValues("PNAMAMENU"))
         Assert.Contains(doc.Database.Tables("m_satuan").DataTable.Rows.Cast(Of DataRow)(), Function(r) CStr(r("nama_satuan")) = "RPT-UNIT")
+        ' run again, the report is built anew from the same list table
+        Assert.Empty(Tangkap(Sub() rv.proses_report()))
+        Assert.NotSame(doc, Dokumen(rv))
         rv.Dispose()
         utama.Dispose()
     End Sub
@@ -262,6 +265,10 @@ Public Class ReportTests
             Assert.Equal({"Report tidak ditemukan"}, Tangkap(Sub() utama.LaporanKasHarianToolStripMenuItem.PerformClick()))
             Dim rv = Application.OpenForms.OfType(Of ReportViewerForm)().Last()
             Assert.Null(rv.CrystalReportViewer1.ReportSource)
+            rv.Dispose()
+            ' a large note for an id with no row: the failed step is shown
+            rv = New ReportViewerForm With {.DariMana = "salesinvoice-besar", .IdNotaIdRec = -1}
+            Assert.Single(Tangkap(Sub() rv.Show()))
             rv.Dispose()
         Finally
             Skalar("update m_satuan set default_pakai=1 where status=15 and keterangan='laporan_kas_harian_normal'")
