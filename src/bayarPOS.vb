@@ -313,6 +313,7 @@ Public Class bayarPOS
                            & UntukCicilan _
                            & QueriPoinnya _
                            , False)
+            If Not SuksesKoneksi Then Exit Sub
 
             msgboxInfo("Payment " & NotaSekarangVar & " Berhasil")
             PaymentSukses = True

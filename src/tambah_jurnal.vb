@@ -286,6 +286,7 @@ Public Class tambah_jurnal
             If Not queriDetil = "" Then
                 DataExecuteDML(queriDetil, False)
             End If
+            If Not SuksesKoneksi Then Exit Sub
 
             msgboxInfo(PesanSukses)
             PerluRefresh = True

@@ -276,6 +276,7 @@ Partial Public Class transakiForm
 
             ' Details, stock card, points and purchase prices are sent as one batch.
             DataExecuteDML(queri & querikartustok & queriPoin & querihargabeli, False)
+            If Not SuksesKoneksi Then Exit Sub
 
             '==== JIKA PAKAI EKSPEDISI
             If Modul_Expedisi = True And (DariMana = "salesinvoice" Or DariMana = "salesretur") Then

@@ -134,9 +134,10 @@ Partial Public Class transakiFormHotel
                     newRow("harga") = dtItem1(0)("harga3")
                 End If
 
-                ' urutan is the grid's row count before this row is added. Deletion later finds
-                ' rows by this value.
-                newRow("urutan") = DataGridView1.Rows.Count
+                ' urutan is one more than the highest urutan in the table, so it stays unique after
+                ' rows are deleted. Deletion later finds rows by this value.
+                Dim urutanTerakhir As Object = dtPOSTransaksi.Compute("MAX(urutan)", "")
+                newRow("urutan") = If(IsDBNull(urutanTerakhir), 0, CInt(urutanTerakhir) + 1)
                 newRow("diskon_persen") = 0
                 newRow("diskon_rupiah") = 0
                 ' The line total starts with no discount. Hari and harga are read back from the
@@ -301,6 +302,7 @@ Partial Public Class transakiFormHotel
                 queriDetil = BuatQueriDetilHotel(dtPOSTransaksi, DataGridView1, UrutanSemuaTanpaSplitBill)
                 queriDetil = queriDetil.Replace("xx11xx", idEdit)
                 DataExecuteDML(queriDetil, False)
+                If Not SuksesKoneksi Then Exit Sub
                 'TEMBAK PROSEDUR
                 cekNotaLunas(idEdit, True)
 
@@ -346,6 +348,7 @@ Partial Public Class transakiFormHotel
                 queriDetil = BuatQueriDetilHotel(dtPOSTransaksi, DataGridView1, UrutanSemuaTanpaSplitBill)
                 queriDetil = queriDetil.Replace("xx11xx", jml)
                 DataExecuteDML(queriDetil, False)
+                If Not SuksesKoneksi Then Exit Sub
 
                 msgboxInfo("Nota " & strKodeNota & " Berhasil disimpan")
                 PerluRefresh = True

@@ -171,4 +171,28 @@ Public Class HotelTests
         Assert.Equal({"Ada Jadwal Kamar ini"}, pesan)
         Assert.Equal(0, baris)
     End Sub
+
+    ' the middle of three rooms deleted, then a fourth added: every row keeps its own urutan
+    <Fact>
+    Public Sub HapusKamarTengahLaluTambahUrutanTetapUnik()
+        For Each nama In {"HTL-701", "HTL-702", "HTL-703", "HTL-704"}
+            Kamar(nama)
+        Next
+        Dim masuk = Date.Today.AddDays(700)
+        Dim utama = BukaUtama(modul:="HOTEL")
+        Dim daftar = BukaDaftar(utama, utama.TransaksiHotelToolStripMenuItem)
+        Dim urutan As New List(Of Integer)
+        Dim pesan = Tangkap(Sub() Dalam(Of transakiFormHotel)(Sub() daftar.tsbTambah.PerformClick(),
+                                                        Sub(f)
+                                                            NotaBaru(f, masuk, masuk.AddDays(1), "HTL-701", "HTL-702", "HTL-703")
+                                                            f.DataGridView1.CurrentCell = f.DataGridView1.Rows(1).Cells("nama_kamar")
+                                                            f.ToolStripButton3.PerformClick()
+                                                            f.tbnamabarang.Text = "HTL-704"
+                                                            Tekan(f.tbnamabarang)
+                                                            urutan.AddRange(f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells("urutan").Value)))
+                                                        End Sub), DialogResult.Yes)
+        Assert.Equal({"Yakin HTL-702 Data Dihapus?"}, pesan)
+        Assert.Equal(3, urutan.Count)
+        Assert.Equal(3, urutan.Distinct().Count())
+    End Sub
 End Class
