@@ -102,9 +102,9 @@ Public Class formTransaksiExpedisi
             Else
                 timeJatuhTempo = Format(DateTimePicker1.Value, "yyyy") & "-" & Format(DateTimePicker1.Value, "MM") & "-" & DateTime.DaysInMonth(DateTimePicker1.Value.Year, DateTimePicker1.Value.Month)
             End If
-            ' waktu uses the picker date, while waktu_input and tanggal_jatuh_tempo use server
-            ' time.
-            sql += "values ('" & nonota & "','" & Format(DateTimePicker1.Value, "yyyy-MM-dd HH:mm:ss") & "'," & CDbl(tbHarga.Text) & ",'" & 0 & "'," & 0 & "," & CDbl(tbHarga.Text) & "," & idlogin & "," & cbKodeCust.SelectedValue & ",'" & Format(JamServer, "yyyy-MM-dd HH:mm:ss") & "'," & 1 & ",'" & "0" & "','" & Format(JamServer, "yyyy-MM-dd") & "','',(SELECT idrec FROM `m_supp_cust` WHERE `default_nota`=1 AND `status`=3 limit 0,1)"  'disini arus diketahuii
+            ' waktu uses the picker date, waktu_input server time, and tanggal_jatuh_tempo the
+            ' half-month date above.
+            sql += "values ('" & nonota & "','" & Format(DateTimePicker1.Value, "yyyy-MM-dd HH:mm:ss") & "'," & CDbl(tbHarga.Text) & ",'" & 0 & "'," & 0 & "," & CDbl(tbHarga.Text) & "," & idlogin & "," & cbKodeCust.SelectedValue & ",'" & Format(JamServer, "yyyy-MM-dd HH:mm:ss") & "'," & 1 & ",'" & "0" & "','" & Format(timeJatuhTempo, "yyyy-MM-dd") & "','',(SELECT idrec FROM `m_supp_cust` WHERE `default_nota`=1 AND `status`=3 limit 0,1)"  'disini arus diketahuii
             If Modul_Cabang Then sql += "," & cbCabang.SelectedValue
             sql += ");"
             sql += "select LAST_INSERT_ID();"

@@ -82,7 +82,7 @@ Public Class DanaTests
         Assert.StartsWith("JL310503", kode)
         Assert.Equal({"Rincian Sukses tersimpan di kode nota " & kode, "Rincian Sukses tersimpan di kode nota " & kode,
                       "Data Armada di Tanggal dan Rute dan Customer dan Armada ini sudah ada, Apakah yakin mau posting ?"}, pesan)
-        Assert.Equal("3000000.000", Skalar("select grand_total_after from transaksi_head where idrec=" & nota))
+        Assert.Equal("3000000.000|2031-05-15", Skalar("select concat_ws('|',grand_total_after,date_format(tanggal_jatuh_tempo,'%Y-%m-%d')) from transaksi_head where idrec=" & nota))
         Assert.Equal("B 1 DNA/DNA SOPIR 1,B 2 DNA/DNA SOPIR 2", Skalar("select group_concat(a.kota,'/',s.nama order by d.idrec) from transaksi_detail d join m_supp_cust a on a.idrec=d.id_petugas1 join m_supp_cust s on s.idrec=d.id_petugas2 where d.idnota=" & nota))
         Assert.Equal("1", Skalar("select count(*) from transaksi_uang u join transaksi_detail d on d.idrec=u.kolom1 and d.keterangan2=u.uuid join m_satuan b on b.idrec=u.idbiaya" &
                                  " where u.status=2 and u.kolom2=30 and u.nominal=250000 and b.nama_satuan='DNA BBM' and u.id_reftrx=" & nota & " and d.id_petugas1=" & Id("m_supp_cust", "kota='B 1 DNA'")))
