@@ -415,7 +415,7 @@ Partial Public Class tambah_barang
                 ' XX11XXX stands in for the item id, which a new item does not have yet. It is
                 ' replaced only after the m_barang statement succeeds, so this text must not occur
                 ' in any cell value.
-                SertaTabelHarga = SertaTabelHarga & "(XX11XXX," & dgvTabelHargaTipe.Rows(i).Cells("idtipe").Value & "," & dgvTabelHargaTipe.Rows(i).Cells("harga_jual").Value & "," & dgvTabelHargaTipe.Rows(i).Cells("komisi_persen").Value & "," & dgvTabelHargaTipe.Rows(i).Cells("komisi_rupiah").Value & ");"
+                SertaTabelHarga = SertaTabelHarga & "(XX11XXX," & dgvTabelHargaTipe.Rows(i).Cells("idtipe").Value & "," & SqlAngka(dgvTabelHargaTipe.Rows(i).Cells("harga_jual").Value) & "," & SqlAngka(dgvTabelHargaTipe.Rows(i).Cells("komisi_persen").Value) & "," & SqlAngka(dgvTabelHargaTipe.Rows(i).Cells("komisi_rupiah").Value) & ");"
             End If
         Next
 
@@ -433,7 +433,7 @@ Partial Public Class tambah_barang
 
             If rbbarang.Checked = False And rbjasa.Checked = True Then
                 SertaTabelHarga = SertaTabelHarga & "insert into m_barang_tabeltipe (idbarang,idtipe,harga_jual,komisi_persen,komisi_rupiah) values "
-                SertaTabelHarga = SertaTabelHarga & "(XX11XXX," & dgvTabelHargaKategori.Rows(i).Cells("idtipe_kategori").Value & "," & dgvTabelHargaKategori.Rows(i).Cells("harga_jual_kategori").Value & "," & dgvTabelHargaKategori.Rows(i).Cells("komisi_persen_kategori").Value & "," & dgvTabelHargaKategori.Rows(i).Cells("komisi_rupiah_kategori").Value & ");"
+                SertaTabelHarga = SertaTabelHarga & "(XX11XXX," & dgvTabelHargaKategori.Rows(i).Cells("idtipe_kategori").Value & "," & SqlAngka(dgvTabelHargaKategori.Rows(i).Cells("harga_jual_kategori").Value) & "," & SqlAngka(dgvTabelHargaKategori.Rows(i).Cells("komisi_persen_kategori").Value) & "," & SqlAngka(dgvTabelHargaKategori.Rows(i).Cells("komisi_rupiah_kategori").Value) & ");"
             End If
         Next
 
@@ -472,10 +472,10 @@ Partial Public Class tambah_barang
 
             ' urutan is the grid position plus one. The unit id is looked up by name in m_satuan
             ' rather than taken from the grid.
-            queriQty = queriQty & " (XX11XXX," & dgv_satuanDetil.Rows(i).Cells("harga_jual").Value & "," & dgv_satuanDetil.Rows(i).Cells("harga_beli").Value & "" &
+            queriQty = queriQty & " (XX11XXX," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_jual").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_beli").Value) & "" &
             ",(select idrec from m_satuan where nama_satuan='" & MySqlHelper.EscapeString(dgv_satuanDetil.Rows(i).Cells("nama_satuan").Value & "") & "')," &
-            (i + 1) & "," & dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value & "," & dgv_satuanDetil.Rows(i).Cells("laba_persen").Value &
-            "," & dgv_satuanDetil.Rows(i).Cells("laba_selisih").Value & "," & dgv_satuanDetil.Rows(i).Cells("harga_jual2").Value & "," & dgv_satuanDetil.Rows(i).Cells("harga_jual3").Value & "," & dgv_satuanDetil.Rows(i).Cells("harga_jual4").Value & "," & dgv_satuanDetil.Rows(i).Cells("harga_jual5").Value &
+            (i + 1) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("qty_satuan").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("laba_persen").Value) &
+            "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("laba_selisih").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_jual2").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_jual3").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_jual4").Value) & "," & SqlAngka(dgv_satuanDetil.Rows(i).Cells("harga_jual5").Value) &
             ",'" & MySqlHelper.EscapeString(dgv_satuanDetil.Rows(i).Cells("barcode").Value & "") & "'" &
             "); "
         Next

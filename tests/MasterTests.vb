@@ -244,13 +244,25 @@ Public Class MasterTests
         Assert.DoesNotContain("BRG_T", Kolom(daftar, "kodebarang"))
     End Sub
 
-    ' a unit row whose quantity is left empty is saved as 0 (the check reads the quantity only when it is a number)
+    ' a unit row whose quantity is left empty is saved as 0 (the check reads the quantity only when it is a number);
+    ' a fractional price and profit, typed where the decimal mark is a comma, keep their value
     <Fact>
     Public Sub BarangSatuanTanpaQtyDisimpanNol()
         Dim daftar = BukaDaftar(utama, "ItemBarangJasaToolStripMenuItem")
-        Dim pesan = TambahBarang(daftar, "BRG_NOL", Sub(r) r("qty_satuan") = DBNull.Value)
+        Dim budaya = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("id-ID")
+        Dim pesan As List(Of String)
+        Try
+            pesan = TambahBarang(daftar, "BRG_NOL", Sub(r)
+                                                        r("qty_satuan") = DBNull.Value
+                                                        r("harga_jual") = 1500.5
+                                                        r("laba_persen") = 12.5
+                                                    End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = budaya
+        End Try
         Assert.Equal({"Barang Tersimpan"}, pesan)
-        Assert.Equal("0.000", Skalar("select d.qty_satuan from m_barang_detail d join m_barang b on b.idrec=d.idrec_barang where b.kodebarang='BRG_NOL'"))
+        Assert.Equal("0.000|1500.500|12.500", Skalar("select concat_ws('|',d.qty_satuan,d.harga_jual,d.laba_persen) from m_barang_detail d join m_barang b on b.idrec=d.idrec_barang where b.kodebarang='BRG_NOL'"))
     End Sub
 
     ' List branches: stock per unit (Tampilkan Rinci Satuan) and the barang/jasa filter
