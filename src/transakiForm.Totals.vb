@@ -175,9 +175,6 @@ Partial Public Class transakiForm
                     ' Available stock is in the smallest unit, so it is divided back into this
                     ' row's unit: 30 available with qty_satuan 12 gives qty 2.5.
                     DataGridView1.CurrentRow.Cells("qty").Value = jumlah_stok_tersedia / DataGridView1.CurrentRow.Cells("qty_satuan").Value
-                    ' Leaving here skips the line total, discount, commission and footer totals
-                    ' for this edit.
-                    Exit Sub
                 End If
                 DataGridView1.CurrentRow.Cells("total_qty_satuan").Value = DataGridView1.CurrentRow.Cells("qty").Value * DataGridView1.CurrentRow.Cells("qty_satuan").Value
             End If

@@ -88,6 +88,27 @@ Public Class TransaksiTests
         Assert.Equal(2, doc.Database.Tables("pos_bengkel_detail_item").DataTable.Rows.Count)
     End Sub
 
+    ' with sales beyond stock refused: a quantity typed above the stock is lowered to it, and the line and note totals follow
+    <Fact>
+    Public Sub JualMelebihiStokDiturunkanBesertaTotal()
+        Barang("TRXST", 1000, 3000, 5)
+        Dim pesan As List(Of String) = Nothing, baris = ""
+        Umum_Var_disable_jual_stok_tidak_mencukupi = True
+        Try
+            pesan = NotaBaru(utama.SalesInvoiceToolStripMenuItem, Sub(f)
+                                                                      Kepala(f, pelanggan)
+                                                                      Ketik(f, "TRXST", 2)
+                                                                      Isi(f.DataGridView1, 0, "qty", 8)
+                                                                      Dim r = f.DataGridView1.Rows(0)
+                                                                      baris = String.Join("|", r.Cells("qty").Value, r.Cells("total_qty_satuan").Value, r.Cells("total").Value, f.tbFooterGrandTotal.Text)
+                                                                  End Sub)
+        Finally
+            Umum_Var_disable_jual_stok_tidak_mencukupi = False
+        End Try
+        Assert.StartsWith("Stok Tidak Mencukupi", pesan.Single())
+        Assert.Equal("5|5|15000|15,000", baris)
+    End Sub
+
     <Fact>
     Public Sub BeliMemperbaruiHargaBeli()
         Dim a = Barang("TRXB1", 4000, 6000, 0)
